@@ -1,0 +1,50 @@
+Partial Class FrmAgDetalle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents xLista As DataGridView
+    Friend WithEvents xFechaConsulta As TextBox
+    Friend WithEvents xDetalle As TextBox
+    Friend WithEvents MnuAgenda As MenuStrip
+    Friend WithEvents MenuSalir As ToolStripMenuItem
+    Friend WithEvents MenuRefrescar As ToolStripMenuItem
+    Friend WithEvents Label1 As Label
+    Friend WithEvents xSucursal As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents p_CambiaFecha As Panel
+    Friend WithEvents xCalendario As MonthCalendar
+    Friend WithEvents xAceptaFecha As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents xCancelaFecha As Button
+    Friend WithEvents xMenuOtraFecha As ToolStripMenuItem
+    Friend WithEvents xSelFecha As Button
+    Friend WithEvents xRefresh As Button
+    Friend WithEvents xSalir As Button
+    Friend WithEvents MenuClick As ContextMenuStrip
+    Friend WithEvents COMIDA_STATUS As ToolStripMenuItem
+    Friend WithEvents DESCANSO_STATUS As ToolStripMenuItem
+    Friend WithEvents VACACIONES_STATUS As ToolStripMenuItem
+    Friend WithEvents FESTIVO_STATUS As ToolStripMenuItem
+    Friend WithEvents CONFIRMACITA_STATUS As ToolStripMenuItem
+    Friend WithEvents WHATSAPP_STATUS As ToolStripMenuItem
+    Friend WithEvents RESERVAR_STATUS As ToolStripMenuItem
+    Friend WithEvents xMenuBuscaPx As ToolStripMenuItem
+    Friend WithEvents xBuscaCte As Button
+    Friend WithEvents xMenuDiaAnterior As ToolStripMenuItem
+    Friend WithEvents xMenuDiaSiguiente As ToolStripMenuItem
+    Friend WithEvents CANCELARCITA_ACCION As ToolStripMenuItem
+    Friend WithEvents CALIFICACITA_ACCION As ToolStripMenuItem
+    Friend WithEvents ASISTIÓ_CALIF As ToolStripMenuItem
+    Friend WithEvents NOASISTIO_CALIF As ToolStripMenuItem
+    Friend WithEvents CALIF_ASISTE As ToolStripMenuItem
+    Friend WithEvents CALIFICACITA_MENU As ToolStripMenuItem
+    Friend WithEvents ASISTE_PAGA_NUEVACITA As ToolStripMenuItem
+    Friend WithEvents ASISTE_PAGA_NONUEVA As ToolStripMenuItem
+    Friend WithEvents ASISTE_NOPAGA_NUEVA As ToolStripMenuItem
+    Friend WithEvents ASISTE_NOPAGA_NONUEVA As ToolStripMenuItem
+    Friend WithEvents Datos_Cita As Panel
+    Friend WithEvents dato_Calificacion As TextBox
+    Friend WithEvents dato_TipoCita As TextBox
+    Friend WithEvents dato_usuario As TextBox
+    Friend WithEvents dato_telefono As TextBox
+    Friend WithEvents dato_Duracion As TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class FrmAgDetalle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents xMenuBuscaPaciente As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pClienteBuscar As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents xDatoBuscado As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents xCierraBuscar As System.Windows.Forms.Button
+    Friend WithEvents xBuscarSiguiente As System.Windows.Forms.Button
+    Friend WithEvents xBuscarPrimero As System.Windows.Forms.Button
+    Friend WithEvents xCampoaBuscar As System.Windows.Forms.ComboBox
+    Friend WithEvents COPIARTELEFONO As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xDentistas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dato_reasignaciones As System.Windows.Forms.TextBox
+    Friend WithEvents pInfo As System.Windows.Forms.Panel
+    Friend WithEvents xMesActual As System.Windows.Forms.MonthCalendar
+    Friend WithEvents xListaColores As System.Windows.Forms.DataGridView
+    Friend WithEvents Descripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codigocolor As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Contador As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EN_SALADEESPERA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dato_orden As System.Windows.Forms.TextBox
+    Friend WithEvents CAMBIARCITA_ACCION As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblRecepcionLogin As System.Windows.Forms.Label
+    Friend WithEvents pConteoCitas As System.Windows.Forms.Panel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents xMenuVerConteo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xMenuWhatsEnviados As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xRepMasivosEsp As System.Windows.Forms.Button
+    Friend WithEvents xLConteoCitas As System.Windows.Forms.DataGridView
+    Friend WithEvents AMERICAATONALToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KARLAMORENOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xMenuConteoSuc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xMenuConteoTodos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BLOQUEARCELDAS_ACCION As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BLOQUEARToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DESBLOQUEARToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PXMOLESTO As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xReporte_xConfirmar As System.Windows.Forms.Button
+    Friend WithEvents EDITARPACIENTE_ACCION As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DESCANSO_SR_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DESCANSO_JR_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VACANTE__MENU As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VACANTESR_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VACANTEJR_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents xRepConfirmaEspecs As System.Windows.Forms.Button
+End Class
