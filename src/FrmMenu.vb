@@ -27,6 +27,7 @@ Public Class FrmMenu
         ' Login records are written only after a successful login, because a failed one never
         ' reaches this line.
         Call GrabaRegistrosLogin()
+        Call ProcesosDiarios()
     End Sub
 
     Private Sub xMnuInicio_Click(sender As Object, e As EventArgs) Handles xMnuInicio.Click
@@ -81,7 +82,7 @@ Public Class FrmMenu
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        FrmInicial.Show()
+        FrmConsulta.Show()
     End Sub
 
     Private Sub xMenu_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles xMenu.ItemClicked

@@ -1,0 +1,63 @@
+Imports SIGC
+
+Public Class LoginTests
+    Inherits PruebaSIGC
+
+    <Fact>
+    Public Sub UnUsuarioSembradoEntraYFrmMenuHabilitaSusBotones()
+        Dim llAntes As Long = Escalar("SELECT COUNT(*) FROM fmsmovslog WHERE ESTADO='LOGIN' AND usuario='RECEPCION1'")
+        Using xDialogos As New Dialogos
+            xDialogos.AlAbrir("FrmLogin", Sub(f)
+                                              Dim xLogin As FrmLogin = f
+                                              xLogin.xUsuario.Text = "RECEPCION1"
+                                              xLogin.xPassword.Text = "recep1"
+                                              xLogin.xAceptar.PerformClick()
+                                          End Sub)
+            Global.SIGC.My.MyProject.Forms.FrmMenu.xMnuLogin.PerformClick()
+        End Using
+
+        Dim xMenu As FrmMenu = Global.SIGC.My.MyProject.Forms.FrmMenu
+        Assert.Equal("RECEPCION1", gsUsuario)
+        Assert.Equal("RECEPCION", gsRolUsuario)
+        Assert.Equal("CENTRO", gsSucursal)
+        Assert.Equal("ANA LOPEZ", xMenu.xUserLogin.Text)
+        Assert.True(xMenu.xMnuInicio.Enabled And xMenu.xMnuCatalogos.Enabled And xMenu.xMnuReportes.Enabled And xMenu.xMenuTickets.Enabled)
+        Assert.False(xMenu.xMenuAsignaEspecs.Enabled)
+        Assert.Equal(llAntes + 1, Escalar("SELECT COUNT(*) FROM fmsmovslog WHERE ESTADO='LOGIN' AND usuario='RECEPCION1'"))
+    End Sub
+
+    <Fact>
+    Public Sub FrmLoginRechazaContrasenaIncorrectaYCamposVacios()
+        Dim xLogin As FrmLogin = Global.SIGC.My.MyProject.Forms.FrmLogin
+        xLogin.Show()
+        Using xDialogos As New Dialogos
+            xLogin.xUsuario.Text = "RECEPCION1"
+            xLogin.xPassword.Text = "otra"
+            xLogin.xAceptar.PerformClick()
+            xLogin.xUsuario.Text = ""
+            xLogin.xPassword.Text = "recep1"
+            xLogin.xAceptar.PerformClick()
+            Assert.Equal(2, xDialogos.Mensajes.Count)
+            Assert.Contains("incorrectos", xDialogos.Mensajes(0))
+            Assert.Contains("Capture", xDialogos.Mensajes(1))
+        End Using
+        Assert.Equal("", gsUsuario)
+        Assert.Equal("No User", Global.SIGC.My.MyProject.Forms.FrmMenu.xUserLogin.Text)
+        xLogin.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FrmPasswordAutorizaSoloAceptaGerenciaOSistemas()
+        For Each xCaso In {({"RECEPCION1", "recep1", ""}), ({"GERENTE1", "mala", ""}), ({"GERENTE1", "gerente1", "SI"}), ({"SISTEMAS", "sistemas", "SI"})}
+            Dim xGate As New FrmPasswordAutoriza With {.Tag = ""}
+            xGate.Show()
+            Using xDialogos As New Dialogos
+                xGate.txtUsuario.Text = xCaso(0)
+                xGate.txtPassword.Text = xCaso(1)
+                xGate.xAceptar.PerformClick()
+            End Using
+            Assert.Equal(xCaso(2), xGate.Tag)
+            xGate.Dispose()
+        Next
+    End Sub
+End Class
