@@ -163,7 +163,7 @@ Partial Public Class FrmAgDetalle
                     e.CellStyle.ForeColor = Color.Red
                 ElseIf Mid(sEstado, 1, 9) = "RESERVADO" Then
                     e.CellStyle.ForeColor = Color.Red
-                ElseIf sDoctor = "CANCELADA" Then
+                ElseIf sEstado = "CANCELADA" Then
                     e.CellStyle.BackColor = Color.Gray
                     e.CellStyle.ForeColor = Color.Black
                 Else

@@ -133,7 +133,7 @@ Partial Public Class FrmAgDetalle
     End Sub
 
     Private Sub SCOREMAXToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SCOREMAXToolStripMenuItem.Click
-        FrmScoreCitasBig.Show()
+        FrmReporteCitas.Show()
     End Sub
     Private Sub xTipoVista_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xTipoVista.SelectedIndexChanged
         'ESTE NO TENDRIA QUE LLAMARSE PORQUE MODIFICA EN LA MISMA AGENDA
@@ -203,7 +203,6 @@ Partial Public Class FrmAgDetalle
         Else
             FrmPromesaPagoAdd.TxOpcion.Checked = True
         End If
-        FrmPromesaPagoAdd.TxOpcion.Checked = True
 
         ' Reception users get their own entry preselected. Entries are split on "-" and the text
         ' before it is matched to gsUsuario. If nothing matches, the selection stays as it was.
@@ -225,7 +224,7 @@ Partial Public Class FrmAgDetalle
         FrmPromesaPagoAdd.xNotas.Text = ""
         FrmPromesaPagoAdd.Show()
     End Sub
-    Private Sub PromesasPagoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PromesasPagoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PromesasPagoToolStripMenuItem.Click
         FrmPromesasdePago.Show()
     End Sub
     '---------PART FOR TIMER 
@@ -233,7 +232,7 @@ Partial Public Class FrmAgDetalle
     ''' When UsaTimer is set, a tick returns to the login. Otherwise the timer is stopped without
     ''' logging out.
     ''' </summary>
-    Private Sub xtimer_Tick(sender As Object, e As EventArgs)
+    Private Sub xtimer_Tick(sender As Object, e As EventArgs) Handles xtimer.Tick
         If UsaTimer = True Then
             xtimer.Stop()
             FrmMenu.xMnuLogin.PerformClick()
@@ -281,12 +280,12 @@ Partial Public Class FrmAgDetalle
     End Sub
 
  
-    Private Sub VerDisponiblesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub VerDisponiblesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VerDisponiblesToolStripMenuItem.Click
         FrmEspaciosOcupados.lblEncabezado.Text = "CONSULTANDO AGENDA"
         FrmEspaciosOcupados.Show()
     End Sub
 
-    Private Sub xMostrarDisp_Click(sender As Object, e As EventArgs)
+    Private Sub xMostrarDisp_Click(sender As Object, e As EventArgs) Handles xMostrarDisp.Click
         DisponiblesEspecs()
     End Sub
 
@@ -357,7 +356,7 @@ Partial Public Class FrmAgDetalle
         xDisponiblesLista.Refresh()
     End Sub
 
-    Private Sub xDispEspecialidad_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub xDispEspecialidad_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xDispEspecialidad.SelectedIndexChanged
         CargaEspecialistas()
     End Sub
 

@@ -167,7 +167,7 @@ Partial Public Class FrmAgDetalle
 
     End Sub
 
-    Private Sub CapacidadDisponiblesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CapacidadDisponiblesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CapacidadDisponiblesToolStripMenuItem.Click
         FrmCapacidadDisponibles.Show()
     End Sub
 

@@ -317,7 +317,7 @@ Public Class FrmAgendaEspejo
                 e.CellStyle.ForeColor = Color.Red
             ElseIf Mid(lsSup, 1, 9) = "RESERVADO" Then
                 e.CellStyle.ForeColor = Color.Red
-            ElseIf lsEspecialidad = "CANCELADA" Then
+            ElseIf lsSup = "CANCELADA" Then
                 e.CellStyle.BackColor = Color.Gray
                 e.CellStyle.ForeColor = Color.Black
             Else
@@ -430,7 +430,7 @@ Public Class FrmAgendaEspejo
         CambiaStatus("VACANTE JR", 1, "CERRAR")
     End Sub
     Private Sub VACACIONES_STATUS_Click(sender As Object, e As EventArgs) Handles VACACIONES_STATUS.Click
-        CambiaStatus("FESTIVO", 1, "CERRAR")
+        CambiaStatus("VACACIONES", 1, "CERRAR")
     End Sub
 
     Private Sub FESTIVO_STATUS_Click(sender As Object, e As EventArgs) Handles FESTIVO_STATUS.Click

@@ -1,0 +1,591 @@
+Imports System.Data.SqlClient
+Partial Public Class FrmAgDetalle
+    Inherits System.Windows.Forms.Form
+
+    ' Set by the auditor items, so that CambiaStatus reserves for that auditor without the dialog.
+    Private msAuditor As String = ""
+
+    Private Sub FrmAgDetalle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim liI As Integer
+        Dim lbCambiaEstatus As Boolean
+        Me.KeyPreview = True
+
+        xFechaConsulta.Text = xCalendario.SelectionStart.Date.ToString("dddd-dd-MMMM-yyyy")
+        xFechaConsulta.Tag = xCalendario.SelectionStart.Date.ToString("yyyy-MM-dd")
+        If xTipoVista.Text = "" Then xTipoVista.Text = "POR ESTATUS"
+
+        ' Reception roles can't change statuses, so their status items stay hidden.
+        lbCambiaEstatus = Not (gsRolUsuario = "RECEPCION" Or gsRolUsuario = "RECEPCION DOMINGO")
+        For Each xItem As ToolStripItem In {LIBRE_STATUS, COMIDA_STATUS, DESCANSO_STATUS, VACANTE__MENU, FESTIVO_STATUS,
+                                           VACACIONES_STATUS, RESERVA_ESPECIALIDAD, AMERICAATONALToolStripMenuItem, KARLAMORENOToolStripMenuItem}
+            xItem.Visible = lbCambiaEstatus
+        Next
+
+        ' Colour legend: one row per status, painted by xListaColores_CellFormatting.
+        If xListaColores.Rows.Count = 0 Then
+            For Each lsEstado As String In {"LIBRE", "CITA POR CONFIRMAR", "PACIENTE CONFIRMÓ SU CITA", "PACIENTE SE LE ENVIÓ WHATSAPP",
+                                            "PACIENTE CANCELA/ REAGENDA", "PACIENTE SIN NÚMERO/ EQUIVOCADO", "PACIENTE MOLESTO/TEMA ESPECIAL",
+                                            "PACIENTE ESPECIALIDAD", "PX MOLESTO", "FESTIVO", "BLOQUEADO", "RESERVADO AUDITORIA",
+                                            "RESERVADO ENDODONCIA", "RESERVADO PEDIATRIA", "RESERVADO PERIODONCIA", "RESERVADO PROTESIS",
+                                            "RESERVADO CX", "RESERVADO ORTODONCIA"}
+                xListaColores.Rows.Add(lsEstado, "", 0)
+            Next
+        End If
+
+        ' The user's branch, ignoring case; the first one when it isn't listed. Choosing it loads
+        ' the day.
+        If xSucursal.Text = "" Then
+            For liI = 0 To xSucursal.Items.Count - 1
+                If xSucursal.Items(liI).ToString.ToLower = gsSucursal.ToLower Then Exit For
+            Next
+            If liI >= xSucursal.Items.Count Then liI = 0
+            xSucursal.SelectedIndex = liI
+        Else
+            LlenaGrid()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The day of xFechaConsulta.Tag at the branch: a row per period, each cubicle's cell as
+    ''' "Anuncio-Estado-Especialidad-Calificación" with no dash inside a field. The cubicle
+    ''' headers come from fmsDoctores, and the current cell is kept.
+    ''' </summary>
+    Sub LlenaGrid()
+        Dim liCol As Integer
+        Dim liRow As Integer
+        Dim liI As Integer
+        Dim liCuenta As Integer
+        Dim lsSQL As String
+
+        liCuenta = xLista.GetCellCount(DataGridViewElementStates.Selected)
+        If liCuenta > 0 AndAlso xLista.CurrentCell IsNot Nothing Then
+            liRow = xLista.CurrentCell.RowIndex
+            liCol = xLista.CurrentCell.ColumnIndex
+        Else
+            liCuenta = 0
+        End If
+
+        lsSQL = "SELECT fecha, sucursal, periodo, MAX(rango) AS rango"
+        For liI = 1 To 4
+            lsSQL &= ", COALESCE(MAX(CASE WHEN cubiculo=" & liI & " THEN CONCAT(REPLACE(CASE WHEN cliente_nombre<>'' THEN cliente_nombre ELSE estado END,'-',' '),"
+            lsSQL &= " '-', REPLACE(estado,'-',' '), '-', REPLACE(especialidad,'-',' '), '-', REPLACE(calificacion,'-',' ')) END), '---') AS [Cub " & liI & "]"
+        Next
+        lsSQL &= " FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal GROUP BY fecha, sucursal, periodo ORDER BY periodo"
+
+        Dim conn As New SqlConnection(gsConexion)
+        Dim comm As New SqlCommand(lsSQL, conn)
+        comm.Parameters.AddWithValue("@fecha", If(xFechaConsulta.Tag, ""))
+        comm.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+        Dim ds As New DataSet()
+        Try
+            Dim da As New SqlDataAdapter(comm)
+            da.Fill(ds)
+        Catch ex As Exception
+            MsgBox("Error! " & Err.Description)
+            Exit Sub
+        End Try
+
+        xLista.DataSource = ds.Tables(0).DefaultView
+        If xLista.Rows.Count = 0 Then Exit Sub
+        xLista.Columns(0).Visible = False
+        xLista.Columns(1).Visible = False
+        xLista.Columns(2).Visible = False
+        xLista.Columns(3).Width = 80
+        xLista.Columns(3).SortMode = DataGridViewColumnSortMode.NotSortable
+        xLista.ColumnHeadersHeight = 50
+        xLista.ColumnHeadersDefaultCellStyle.BackColor = Color.Black
+        xLista.ColumnHeadersDefaultCellStyle.ForeColor = Color.White
+        For liI = 4 To xLista.Columns.Count - 1
+            xLista.Columns(liI).MinimumWidth = 160
+            xLista.Columns(liI).SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
+        For liI = 0 To xLista.Rows.Count - 1
+            xLista.Rows(liI).MinimumHeight = 50
+        Next
+
+        ' Each cubicle's header names its dentist.
+        Dim doctor_Conexion As New SqlConnection(gsConexion)
+        Dim doctor_Comando As New SqlCommand("Select * from fmsDoctores Where doc_sucursal=@sucursal And doc_cubiculo Between 1 And 4 Order by doc_cubiculo", doctor_Conexion)
+        Dim doctor_dataReader As SqlDataReader
+        doctor_Comando.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+        Try
+            doctor_Conexion.Open()
+            doctor_dataReader = doctor_Comando.ExecuteReader()
+            Do While doctor_dataReader.Read
+                liI = CType(doctor_dataReader.Item("doc_cubiculo"), Integer)
+                xLista.Columns(liI + 3).HeaderText = "Cubículo " & CType(liI, String) & " - " & doctor_dataReader.Item("doc_nombre") & " " & doctor_dataReader.Item("doc_apellidos")
+            Loop
+            doctor_dataReader.Close()
+        Catch ex As Exception
+            MsgBox("No hay doctores designados para esta sucursal")
+        End Try
+        doctor_Conexion.Close()
+
+        If liCuenta > 0 AndAlso liRow < xLista.Rows.Count Then
+            xLista.CurrentCell = xLista.Rows(liRow).Cells(liCol)
+            If xLista.Rows(liRow).Displayed = False Then xLista.FirstDisplayedScrollingRowIndex = liRow
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the current slot in xDetalle.
+    ''' </summary>
+    Private Sub LeeRegistro()
+        If gsEditando = "SI" Then Exit Sub
+        SacaDatos(xFechaConsulta.Tag, xSucursal.Text, xLista.CurrentCell.ColumnIndex - 3, xLista.CurrentRow.Cells(2).Value)
+        xDetalle.Text = "HORARIO: " & dato_Rango.Text & "   CUBÍCULO: " & dato_Cubiculo.Text & vbCrLf &
+                        "PACIENTE: " & dato_ClienteNombre.Text & "   TELÉFONO: " & dato_telefono.Text & vbCrLf &
+                        "ESTADO: " & dato_Estado.Text & "   CALIFICACIÓN: " & dato_Calificacion.Text & vbCrLf &
+                        "ESPECIALIDAD: " & dato_especialidad.Text & "   DENTISTA: " & dato_Dentista.Text & vbCrLf &
+                        "NOTAS: " & dato_notas.Text & vbCrLf &
+                        "USUARIO: " & dato_usuario.Text & "   MEDIO: " & dato_mediocontacto.Text
+    End Sub
+
+    ''' <summary>
+    ''' Applies psEstatus to every selected cubicle cell. psTipoMov picks the path: CERRAR closes,
+    ''' RESERVAR reserves, ESTATUS reassigns and DESBLOQUEAR frees blocked slots; any other path
+    ''' skips BLOQUEADO slots. The grid is reloaded once at the end.
+    ''' </summary>
+    Private Sub CambiaStatus(ByVal psEstatus As String, ByVal piReset As Integer, ByVal psTipoMov As String)
+        Dim liI As Integer
+        Dim lsFecha As String
+        Dim lsSucursal As String
+        Dim liPeriodo As Integer
+        Dim liCubiculo As Integer
+        Dim liCuenta As Integer
+        Dim liRownow As Integer
+        Dim liColumnNow As Integer
+        Dim lsEspecialidad1 As String = ""
+        Dim strEspecialista(3) As String
+
+        If xLista.RowCount = 0 Then Exit Sub
+        liCuenta = xLista.GetCellCount(DataGridViewElementStates.Selected)
+        If liCuenta = 0 Then Exit Sub
+        If xLista.AreAllCellsSelected(True) = True Then
+            MsgBox("Están seleccionadas todas las celdas, por favor solo seleccione las celdas que desea cambiar de estatus")
+            Exit Sub
+        End If
+        If gsRolUsuario = "RECEPCION" Or gsRolUsuario = "RECEPCION DOMINGO" Then
+            MsgBox("No tiene autorización para realizar esta acción")
+            Exit Sub
+        End If
+
+        liRownow = xLista.SelectedCells(0).RowIndex
+        liColumnNow = xLista.SelectedCells(0).ColumnIndex
+        strEspecialista(0) = ""
+
+        If psTipoMov = "RESERVAR" Then
+            ' "RESERVADO ENDODONCIA".Substring(10) gives "ENDODONCIA".
+            lsEspecialidad1 = psEstatus.Substring(10)
+            If msAuditor <> "" Then
+                strEspecialista(1) = Split(msAuditor, " ")(0)
+                strEspecialista(2) = Mid(msAuditor, strEspecialista(1).Length + 2)
+            Else
+                FrmDoctores.Tag = ""
+                FrmDoctores.xEspecialidad.Text = lsEspecialidad1
+                FrmDoctores.LlenaGrid()
+                FrmDoctores.ShowDialog()
+                strEspecialista = FrmDoctores.gsEspecialista
+                If strEspecialista(0) = "" Then Exit Sub
+                My.Forms.FrmDoctores = Nothing
+            End If
+        End If
+
+        For liI = 0 To liCuenta - 1
+            Dim xCelda As DataGridViewCell = xLista.SelectedCells(liI)
+            If xCelda.ColumnIndex >= 4 And xCelda.ColumnIndex <= 7 Then
+                lsFecha = Format(xLista.Rows(xCelda.RowIndex).Cells(0).Value, "yyyy-MM-dd")
+                lsSucursal = xLista.Rows(xCelda.RowIndex).Cells(1).Value
+                liPeriodo = xLista.Rows(xCelda.RowIndex).Cells(2).Value
+                liCubiculo = xCelda.ColumnIndex - 3
+                SacaDatos(lsFecha, lsSucursal, liCubiculo, liPeriodo)
+                If dato_Estado.Text = "BLOQUEADO" Then
+                    If psTipoMov = "DESBLOQUEAR" Then CierraCubiculo(lsFecha, lsSucursal, liPeriodo, liCubiculo, "")
+                Else
+                    Select Case psTipoMov
+                        Case "CERRAR"
+                            ' Closing and reserving apply only to slots with no patient.
+                            If dato_ClienteNombre.Text = "" Then CierraCubiculo(lsFecha, lsSucursal, liPeriodo, liCubiculo, psEstatus)
+                        Case "RESERVAR"
+                            If dato_ClienteNombre.Text = "" Then ReservaCubiculo(lsFecha, lsSucursal, liPeriodo, liCubiculo, lsEspecialidad1, strEspecialista(1), strEspecialista(2))
+                        Case "ESTATUS"
+                            ' With a patient, only the appointment's first slot takes the status.
+                            If dato_ClienteNombre.Text = "" Or dato_idcita.Text = "" Or dato_orden.Text = "1" Then
+                                AsignaEstatus(lsFecha, lsSucursal, dato_idcita.Text, psEstatus)
+                            End If
+                    End Select
+                End If
+            End If
+        Next
+        LlenaGrid()
+        xLista.CurrentCell = xLista.Rows(liRownow).Cells(liColumnNow)
+    End Sub
+
+    ''' <summary>
+    ''' Closes (or blocks, or with "" frees) a slot that has no patient, and logs it.
+    ''' </summary>
+    Private Sub CierraCubiculo(ByVal psFecha As String, ByVal psSuc As String, ByVal piPeriodo As Integer, piCubiculo As Integer, ByVal psStatusNuevo As String)
+        Select Case psStatusNuevo
+            Case "VACANTE", "COMIDA", "DESCANSO", "VACACIONES", "FESTIVO", "DESCANSO SR", "DESCANSO JR", "VACANTE SR", "VACANTE JR", "BLOQUEADO", ""
+            Case Else
+                Exit Sub
+        End Select
+        Dim lsSql As String = "UPDATE FSAGENDACITAS SET telefono='', cliente_nombre='', cliente_clave=''"
+        lsSql &= ", notas='', duracion=1, estado=@estado, fsusuario=@usuario, id_Cita='' "
+        lsSql &= ", especialidad='', mediocontacto='', orden=0 "
+        lsSql &= " WHERE fecha=@fecha and sucursal=@sucursal and periodo=@periodo And cubiculo=@cubiculo "
+        EscribeSlot(lsSql, psFecha, psSuc, piPeriodo, piCubiculo, psStatusNuevo, "", If(psStatusNuevo = "", "DESBLOQUEADO", psStatusNuevo))
+    End Sub
+
+    Private Sub ReservaCubiculo(ByVal psFecha As String, ByVal psSuc As String, ByVal piPeriodo As Integer, piCubiculo As Integer, ByVal psEspecialidad As String, psEspecNombre As String, psEspecApellidos As String)
+        ' The stored state is "RESERVADO " and the specialist's name.
+        Dim lsEstado As String = "RESERVADO " & psEspecNombre & " " & psEspecApellidos
+        Select Case psEspecialidad
+            Case "ESPECIALIDADES", "ENDODONCIA", "PEDIATRIA", "PERIODONCIA", "PROTESIS", "CX", "ORTODONCIA", "PATOLOGÍA", "AUDITORIA"
+            Case Else
+                Exit Sub
+        End Select
+        Dim lsSql As String = "UPDATE FSAGENDACITAS SET telefono='', cliente_nombre=''"
+        lsSql &= ", notas='', duracion=1, estado=@estado, fsusuario=@usuario, id_Cita='', orden=1  "
+        lsSql &= ", especialidad=@especialidad, mediocontacto='', dentista=@dentista "
+        lsSql &= " WHERE fecha=@fecha and sucursal=@sucursal and periodo=@periodo And cubiculo=@cubiculo"
+        EscribeSlot(lsSql, psFecha, psSuc, piPeriodo, piCubiculo, lsEstado, psEspecialidad, lsEstado, psEspecNombre & " " & psEspecApellidos)
+    End Sub
+
+    ''' <summary>
+    ''' Runs one slot UPDATE keyed by fecha, sucursal, periodo and cubiculo, and logs it with the
+    ''' slot's branch.
+    ''' </summary>
+    Private Sub EscribeSlot(psSql As String, psFecha As String, psSuc As String, piPeriodo As Integer, piCubiculo As Integer,
+                            psEstado As String, psEspecialidad As String, psMovimiento As String, Optional psDentista As String = "",
+                            Optional psIdCita As String = "")
+        Dim conn As New SqlConnection(gsConexion)
+        Dim comm As New SqlCommand(psSql, conn)
+        comm.Parameters.AddWithValue("@estado", psEstado)
+        comm.Parameters.AddWithValue("@usuario", gsUsuario)
+        comm.Parameters.AddWithValue("@especialidad", psEspecialidad)
+        comm.Parameters.AddWithValue("@dentista", psDentista)
+        comm.Parameters.AddWithValue("@idcita", psIdCita)
+        comm.Parameters.AddWithValue("@fecha", psFecha)
+        comm.Parameters.AddWithValue("@sucursal", psSuc)
+        comm.Parameters.AddWithValue("@periodo", piPeriodo)
+        comm.Parameters.AddWithValue("@cubiculo", piCubiculo)
+        Try
+            conn.Open()
+            comm.ExecuteNonQuery()
+            GrabaLog(Today, Now, psSuc, psFecha, piCubiculo, piPeriodo, psMovimiento, " ", 1, "", gsUsuario, "", "")
+        Catch ex As Exception
+            MsgBox("ERROR " & Err.Description)
+        End Try
+        conn.Close()
+    End Sub
+
+    ''' <summary>
+    ''' One of several UPDATEs by the new status. The slot comes from the dato_ boxes of the last
+    ''' SacaDatos.
+    ''' </summary>
+    Private Sub AsignaEstatus(ByVal psFecha As String, ByVal psSuc As String, psLlave As String, ByVal psStatusNuevo As String)
+        Dim lsSql As String = ""
+        Dim lsPermitido As String = "NO"
+
+        Select Case psStatusNuevo
+            Case "", "LIBRE", "OG_SR", "OG_JR"
+                lsSql = "UPDATE FSAGENDACITAS SET ESTADO=@estado, fsusuario=@usuario, id_Cita='',cliente_nombre='', cliente_clave='', telefono='' "
+                lsSql &= " WHERE fecha=@fecha and sucursal=@sucursal and cubiculo=@cubiculo And periodo=@periodo "
+                ' A slot with a patient can't be freed.
+                If dato_ClienteNombre.Text = "" Then
+                    lsPermitido = "SI"
+                Else
+                    MsgBox("No puede asignar ese estado a una cita asignada a un paciente")
+                End If
+            Case "CITA POR CONFIRMAR", "PACIENTE CONFIRMÓ SU CITA", "PACIENTE SE LE ENVIÓ WHATSAPP"
+                ' Confirmation statuses need a patient, and go to every slot of the appointment.
+                If dato_ClienteNombre.Text <> "" Then
+                    lsSql = "UPDATE FSAGENDACITAS SET ESTADO=@estado, fsusuario=@usuariocita WHERE id_cita=@llave"
+                    lsPermitido = "SI"
+                Else
+                    MsgBox("Esta cita no ha sido asignada a un paciente")
+                End If
+        End Select
+        If lsPermitido = "SI" Then
+            Dim conn As New SqlConnection(gsConexion)
+            Dim comm As New SqlCommand(lsSql, conn)
+            comm.Parameters.AddWithValue("@estado", psStatusNuevo)
+            comm.Parameters.AddWithValue("@usuario", gsUsuario)
+            comm.Parameters.AddWithValue("@usuariocita", dato_usuario.Text)
+            comm.Parameters.AddWithValue("@llave", psLlave)
+            comm.Parameters.AddWithValue("@fecha", dato_Fecha.Text)
+            comm.Parameters.AddWithValue("@sucursal", dato_Sucursal.Text)
+            comm.Parameters.AddWithValue("@cubiculo", dato_Cubiculo.Text)
+            comm.Parameters.AddWithValue("@periodo", dato_Periodo.Text)
+            Try
+                conn.Open()
+                comm.ExecuteNonQuery()
+                GrabaLog(Today, Now, psSuc, psFecha, CInt(dato_Cubiculo.Text), CInt(dato_Periodo.Text), psStatusNuevo, " ", 1, dato_telefono.Text, gsUsuario, psLlave, dato_mediocontacto.Text)
+            Catch ex As Exception
+                MsgBox("ERROR " & Err.Description)
+            End Try
+            conn.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes one slot's status: an empty slot (piReset 1) by its key, an assigned one by its
+    ''' appointment.
+    ''' </summary>
+    Private Sub GrabaStatus(psFecha As String, psSuc As String, piPeriodo As Integer, piCubiculo As Integer, psEstatus As String, piReset As Integer, psIdCita As String)
+        Dim lsSql As String = "UPDATE FSAGENDACITAS SET estado=@estado, fsusuario=@usuario WHERE "
+        If piReset = 1 Then
+            lsSql &= "fecha=@fecha and sucursal=@sucursal and periodo=@periodo And cubiculo=@cubiculo"
+        Else
+            lsSql &= "id_cita=@idcita"
+        End If
+        EscribeSlot(lsSql, psFecha, psSuc, piPeriodo, piCubiculo, psEstatus, "", psEstatus, "", psIdCita)
+    End Sub
+
+    Private Sub CancelarCita(psAccion As String)
+        If psAccion = "CANCELACITA" Then CancelaCitaNvo()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the appointment being cancelled (its first slot) in fmsCitasCanceladas.
+    ''' </summary>
+    Private Sub GrabaCancelaSol(psFecha As String, psSuc As String, piPeriodo As Integer, piCubiculo As Integer, psMotivo As String, psIdCita As String)
+        Dim lsSql As String = "INSERT INTO fmsCitasCanceladas (FECHA, SUCURSAL, CUBICULO, PERIODO, ESPECIALIDAD, CLIENTE_NOMBRE, TELEFONO, FECHA_CANCELA, ESTADO, NOTAS)"
+        lsSql &= " SELECT fecha, sucursal, cubiculo, periodo, especialidad, cliente_nombre, telefono, @fechacancela, estado, CONCAT(notas, @motivo)"
+        lsSql &= " FROM fsAgendaCitas WHERE id_cita=@idcita AND orden=1"
+        Dim conn As New SqlConnection(gsConexion)
+        Dim comm As New SqlCommand(lsSql, conn)
+        comm.Parameters.AddWithValue("@fechacancela", Format(Now, "yyyy-MM-dd HH:mm:ss"))
+        comm.Parameters.AddWithValue("@motivo", psMotivo)
+        comm.Parameters.AddWithValue("@idcita", psIdCita)
+        Try
+            conn.Open()
+            comm.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("ERROR " & Err.Description)
+        End Try
+        conn.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The payment promise recorded for the cancelled slot and patient is cancelled with it.
+    ''' </summary>
+    Private Sub CancelaMovtoCitas(psFecha As String, psSuc As String, piCubiculo As Integer, piPeriodo As Integer, psTelefono As String, psClienteClave As String, psClienteNombre As String)
+        Dim lsSql As String = "UPDATE FmsPromesasdePago SET estatus='CANCELADA', userlastmov=@usuario"
+        lsSql &= " WHERE Fecha=@fecha AND Clinica=@sucursal AND Cubiculo=@cubiculo AND Periodo=@periodo AND telefono=@telefono AND cliente_nombre=@nombre"
+        Dim conn As New SqlConnection(gsConexion)
+        Dim comm As New SqlCommand(lsSql, conn)
+        comm.Parameters.AddWithValue("@usuario", gsUsuario)
+        comm.Parameters.AddWithValue("@fecha", psFecha)
+        comm.Parameters.AddWithValue("@sucursal", psSuc)
+        comm.Parameters.AddWithValue("@cubiculo", piCubiculo)
+        comm.Parameters.AddWithValue("@periodo", piPeriodo)
+        comm.Parameters.AddWithValue("@telefono", psTelefono)
+        comm.Parameters.AddWithValue("@nombre", psClienteNombre)
+        Try
+            conn.Open()
+            comm.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("ERROR " & Err.Description)
+        End Try
+        conn.Close()
+    End Sub
+    ' ---- Statuses of the selected slots ----
+    Private Sub COMIDA_STATUS_Click(sender As Object, e As EventArgs) Handles COMIDA_STATUS.Click
+        CambiaStatus("COMIDA", 1, "CERRAR")
+    End Sub
+    Private Sub DESCANSO_SR_Menu_Click(sender As Object, e As EventArgs) Handles DESCANSO_SR_Menu.Click
+        CambiaStatus("DESCANSO SR", 1, "CERRAR")
+    End Sub
+    Private Sub DESCANSO_JR_Menu_Click(sender As Object, e As EventArgs) Handles DESCANSO_JR_Menu.Click
+        CambiaStatus("DESCANSO JR", 1, "CERRAR")
+    End Sub
+    Private Sub VACANTESR_Menu_Click(sender As Object, e As EventArgs) Handles VACANTESR_Menu.Click
+        CambiaStatus("VACANTE SR", 1, "CERRAR")
+    End Sub
+    Private Sub VACANTEJR_Menu_Click(sender As Object, e As EventArgs) Handles VACANTEJR_Menu.Click
+        CambiaStatus("VACANTE JR", 1, "CERRAR")
+    End Sub
+    Private Sub FESTIVO_STATUS_Click(sender As Object, e As EventArgs) Handles FESTIVO_STATUS.Click
+        CambiaStatus("FESTIVO", 1, "CERRAR")
+    End Sub
+    Private Sub VACACIONES_STATUS_Click(sender As Object, e As EventArgs) Handles VACACIONES_STATUS.Click
+        CambiaStatus("VACACIONES", 1, "CERRAR")
+    End Sub
+    Private Sub OGSR_Menu_Click(sender As Object, e As EventArgs) Handles OGSR_Menu.Click
+        CambiaStatus("OG_SR", 1, "ESTATUS")
+    End Sub
+    Private Sub OGJR_Menu_Click(sender As Object, e As EventArgs) Handles OGJR_Menu.Click
+        CambiaStatus("OG_JR", 1, "ESTATUS")
+    End Sub
+    Private Sub CONFIRMACITA_STATUS_Click(sender As Object, e As EventArgs) Handles CONFIRMACITA_STATUS.Click
+        CambiaStatus("PACIENTE CONFIRMÓ SU CITA", 0, "ESTATUS")
+    End Sub
+    Private Sub WHATSAPP_STATUS_Click(sender As Object, e As EventArgs) Handles WHATSAPP_STATUS.Click
+        CambiaStatus("PACIENTE SE LE ENVIÓ WHATSAPP", 0, "ESTATUS")
+    End Sub
+    Private Sub BLOQUEARToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BLOQUEARToolStripMenuItem.Click
+        CambiaStatus("BLOQUEADO", 1, "CERRAR")
+    End Sub
+    Private Sub DESBLOQUEARToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DESBLOQUEARToolStripMenuItem.Click
+        CambiaStatus("", 1, "DESBLOQUEAR")
+    End Sub
+    ''' <summary>
+    ''' Each auditor item reserves AUDITORIA for the auditor it names.
+    ''' </summary>
+    Private Sub Auditor_Click(sender As Object, e As EventArgs) Handles AMERICAATONALToolStripMenuItem.Click, KARLAMORENOToolStripMenuItem.Click
+        msAuditor = CType(sender, ToolStripItem).Text
+        CambiaStatus("RESERVADO AUDITORIA", 1, "RESERVAR")
+        msAuditor = ""
+    End Sub
+
+    Private Sub EN_SALADEESPERA_Click(sender As Object, e As EventArgs) Handles EN_SALADEESPERA.Click
+        GRABACALIFICACION("SALA DE ESPERA")
+    End Sub
+    Private Sub PXMOLESTO_Click(sender As Object, e As EventArgs) Handles PXMOLESTO.Click
+        GRABACALIFICACION("PX MOLESTO")
+    End Sub
+
+    ' ---- Date, branch and navigation ----
+    Private Sub xSucursal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xSucursal.SelectedIndexChanged
+        If xFechaConsulta.Tag Is Nothing Then xFechaConsulta.Tag = xCalendario.SelectionStart.Date.ToString("yyyy-MM-dd")
+        LlenaGrid()
+    End Sub
+
+    Private Sub xMenuOtraFecha_Click(sender As Object, e As EventArgs) Handles xMenuOtraFecha.Click, xSelFecha.Click
+        p_CambiaFecha.Visible = True
+        p_CambiaFecha.BringToFront()
+    End Sub
+
+    Private Sub xCancelaFecha_Click(sender As Object, e As EventArgs) Handles xCancelaFecha.Click
+        p_CambiaFecha.Visible = False
+    End Sub
+
+    Private Sub xAceptaFecha_Click(sender As Object, e As EventArgs) Handles xAceptaFecha.Click
+        If xSucursal.Text = "" Then
+            MsgBox("Seleccione una sucursal")
+            Exit Sub
+        End If
+        xFechaConsulta.Text = xCalendario.SelectionStart.Date.ToString("dddd-dd-MMMM-yyyy")
+        xFechaConsulta.Tag = xCalendario.SelectionStart.Date.ToString("yyyy-MM-dd")
+        LlenaGrid()
+        p_CambiaFecha.Visible = False
+    End Sub
+
+    Private Sub MenuRefrescar_Click(sender As Object, e As EventArgs) Handles MenuRefrescar.Click, xRefresh.Click
+        LlenaGrid()
+    End Sub
+
+    Private Sub xSalir_Click(sender As Object, e As EventArgs) Handles xSalir.Click
+        Close()
+    End Sub
+
+    Private Sub COPIARTELEFONO_Click(sender As Object, e As EventArgs) Handles COPIARTELEFONO.Click
+        If xLista.Rows.Count = 0 OrElse xLista.CurrentCell.ColumnIndex < 4 Then Exit Sub
+        SacaDatos(xFechaConsulta.Tag, xSucursal.Text, xLista.CurrentCell.ColumnIndex - 3, xLista.CurrentRow.Cells(2).Value)
+        If dato_telefono.Text = "" Then
+            MsgBox("La cita no tiene teléfono")
+            Exit Sub
+        End If
+        Clipboard.Clear()
+        Clipboard.SetText(dato_telefono.Text)
+        MsgBox("Se ha copiado el número de teléfono " & dato_telefono.Text)
+    End Sub
+
+    Private Sub xLista_Click(sender As Object, e As EventArgs) Handles xLista.Click
+        ResetTimer()
+    End Sub
+
+    Private Sub xListaColores_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles xListaColores.CellFormatting
+        ' The colour cell takes the colours the agenda gives that status.
+        If e.ColumnIndex <> 1 OrElse e.RowIndex < 0 Then Exit Sub
+        xLista_CellFormatting(xLista, New DataGridViewCellFormattingEventArgs(4, e.RowIndex, "-" & xListaColores.Rows(e.RowIndex).Cells(0).Value & "--", GetType(String), e.CellStyle))
+    End Sub
+
+    ''' <summary>
+    ''' Books an appointment into piPeriodos consecutive periods of a cubicle from piPeriodo, as
+    ''' CITA POR CONFIRMAR, with id_cita "fecha|sucursal|cubículo|periodo|duración". Occupied,
+    ''' closed or blocked periods, too few periods or no patient are refused with a message.
+    ''' Returns the id_cita, or "" when refused.
+    ''' </summary>
+    Friend Function AgendaCita(psFecha As String, psSuc As String, piCubiculo As Integer, piPeriodo As Integer, piPeriodos As Integer,
+                               psClave As String, psNombre As String, psTelefono As String, psEspecialidad As String, psDentista As String,
+                               psTipoCita As String, psMedio As String, psNotas As String, piReasignaciones As Integer) As String
+        Dim liLibres As Integer = 0
+        Dim lsIdCita As String = ""
+        Dim xReader As SqlDataReader
+
+        If psNombre = "" Or psTelefono = "" Then
+            MsgBox("Seleccione el paciente de la cita")
+            Return ""
+        End If
+        Dim xConexion As New SqlConnection(gsConexion)
+        Dim xComando As New SqlCommand("SELECT cliente_nombre, estado FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND cubiculo=@cubiculo AND periodo BETWEEN @periodo AND @ultimo", xConexion)
+        xComando.Parameters.AddWithValue("@fecha", psFecha)
+        xComando.Parameters.AddWithValue("@sucursal", psSuc)
+        xComando.Parameters.AddWithValue("@cubiculo", piCubiculo)
+        xComando.Parameters.AddWithValue("@periodo", piPeriodo)
+        xComando.Parameters.AddWithValue("@ultimo", piPeriodo + piPeriodos - 1)
+        Try
+            xConexion.Open()
+            xReader = xComando.ExecuteReader
+            While xReader.Read
+                Select Case xReader("estado")
+                    Case "COMIDA", "DESCANSO", "DESCANSO SR", "DESCANSO JR", "VACANTE", "VACANTE SR", "VACANTE JR", "FESTIVO", "VACACIONES", "BLOQUEADO"
+                    Case Else
+                        If xReader("cliente_nombre") = "" Or xReader("estado") = "CANCELADA" Then liLibres += 1
+                End Select
+            End While
+            xReader.Close()
+            If liLibres < piPeriodos Then
+                MsgBox("No hay " & piPeriodos & " periodo(s) libre(s) a partir de este horario en el cubículo")
+                xConexion.Close()
+                Return ""
+            End If
+
+            lsIdCita = psFecha & "|" & psSuc & "|" & piCubiculo & "|" & piPeriodo & "|" & piPeriodos
+            xComando.CommandText = "UPDATE fsAgendaCitas SET estado='CITA POR CONFIRMAR', cliente_clave=@clave, cliente_nombre=@nombre, telefono=@telefono,"
+            xComando.CommandText &= " especialidad=@especialidad, dentista=@dentista, tipocita=@tipocita, mediocontacto=@medio, notas=@notas, duracion=@duracion,"
+            xComando.CommandText &= " fsusuario=@usuario, calificacion='', id_cita=@idcita, reasignaciones=@reasignaciones, orden=periodo-@periodo+1"
+            xComando.CommandText &= " WHERE fecha=@fecha AND sucursal=@sucursal AND cubiculo=@cubiculo AND periodo BETWEEN @periodo AND @ultimo"
+            xComando.Parameters.AddWithValue("@clave", psClave)
+            xComando.Parameters.AddWithValue("@nombre", psNombre)
+            xComando.Parameters.AddWithValue("@telefono", psTelefono)
+            xComando.Parameters.AddWithValue("@especialidad", psEspecialidad)
+            xComando.Parameters.AddWithValue("@dentista", psDentista)
+            xComando.Parameters.AddWithValue("@tipocita", psTipoCita)
+            xComando.Parameters.AddWithValue("@medio", psMedio)
+            xComando.Parameters.AddWithValue("@notas", psNotas)
+            xComando.Parameters.AddWithValue("@duracion", piPeriodos)
+            xComando.Parameters.AddWithValue("@usuario", gsUsuario)
+            xComando.Parameters.AddWithValue("@idcita", lsIdCita)
+            xComando.Parameters.AddWithValue("@reasignaciones", piReasignaciones)
+            xComando.ExecuteNonQuery()
+            GrabaLog(Today, Now, psSuc, psFecha, piCubiculo, piPeriodo, "CITA AGENDADA", psEspecialidad, piPeriodos, psTelefono, gsUsuario, lsIdCita, psMedio)
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+            lsIdCita = ""
+        End Try
+        xConexion.Close()
+        Return lsIdCita
+    End Function
+
+    ''' <summary>
+    ''' A free slot opens the booking dialog; an occupied one shows its details.
+    ''' </summary>
+    Private Sub xLista_DoubleClick(sender As Object, e As EventArgs) Handles xLista.DoubleClick
+        If xLista.RowCount = 0 OrElse xLista.CurrentCell.ColumnIndex < 4 Then Exit Sub
+        SacaDatos(xFechaConsulta.Tag, xSucursal.Text, xLista.CurrentCell.ColumnIndex - 3, xLista.CurrentRow.Cells(2).Value)
+        If dato_ClienteNombre.Text <> "" And dato_Estado.Text <> "CANCELADA" Then
+            LeeRegistro()
+            MsgBox(xDetalle.Text, MsgBoxStyle.Information, "Cita asignada")
+            Exit Sub
+        End If
+        FrmCapturar.Tag = ""
+        FrmCapturar.Limpiar()
+        If dato_especialidad.Text <> "" Then FrmCapturar.xEspecialidad.Text = dato_especialidad.Text
+        FrmCapturar.ShowDialog()
+        LlenaGrid()
+    End Sub
+End Class
