@@ -334,8 +334,8 @@ INSERT INTO fmsdoctores (doc_nombre, doc_apellidos, doc_especialista, doc_sucurs
   ('IVAN', 'CRUZ', 'SI', 'IZTAPALAPA', 0, 'CX', 'CIRUGIA', 'SR', 'SI', 40, 'COMPLETO'),
   ('LAURA', 'DIAZ', 'SI', 'CENTRO', 0, 'ORTODONCIA', 'ORTODONCIA', 'SR', 'SI', 40, 'COMPLETO'),
   ('HUGO', 'LARA', 'SI', 'CENTRO', 0, 'PATOLOGÍA', 'PATOLOGIA', 'SR', 'SI', 40, 'TM'),
-  ('AMERICA', 'ATONAL', 'SI', 'CENTRO', 0, 'AUDITORIA', 'AUDITORIA', 'SR', 'SI', 0, 'COMPLETO'),
-  ('KARLA', 'MORENO', 'SI', 'CENTRO', 0, 'AUDITORIA', 'AUDITORIA', 'SR', 'SI', 0, 'COMPLETO');
+  ('SOFIA', 'RUIZ', 'SI', 'CENTRO', 0, 'AUDITORIA', 'AUDITORIA', 'SR', 'SI', 0, 'COMPLETO'),
+  ('LUCIA', 'DIAZ', 'SI', 'CENTRO', 0, 'AUDITORIA', 'AUDITORIA', 'SR', 'SI', 0, 'COMPLETO');
 
 -- The agenda's free slots: 56 periods of 15 minutes from 07:00, cubicles 1-4, every branch,
 -- from 30 days before to 60 days after the day the database is loaded.

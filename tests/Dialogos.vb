@@ -47,10 +47,17 @@ Public Class Dialogos
     End Sub
 End Class
 
-''' <summary>Each test starts with no session and no open form of the program.</summary>
+''' <summary>
+''' Each test starts with no session and no open form of the program; Avisos answers the
+''' dialogs and message boxes of the whole test.
+''' </summary>
 Public MustInherit Class PruebaSIGC
+    Implements IDisposable
+
+    Protected ReadOnly Avisos As New Dialogos
+
     Protected Sub New()
-        Dim xFormas As Object = Global.SIGC.My.MyProject.Forms
+        Dim xFormas As Object = Proyecto.Forms
         For Each xCampo In xFormas.GetType.GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             Dim xForma As Form = TryCast(xCampo.GetValue(xFormas), Form)
             If xForma IsNot Nothing Then
@@ -61,10 +68,55 @@ Public MustInherit Class PruebaSIGC
         gsUsuario = "" : gsRolUsuario = "" : gsSucursal = "" : gsApiKey = ""
     End Sub
 
-    Protected Shared Function Escalar(psSql As String) As Object
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Avisos.Dispose()
+    End Sub
+
+    ''' <summary>A value read from the database; @p0, @p1 and on take the values given.</summary>
+    Protected Shared Function Escalar(psSql As String, ParamArray pxValores() As Object) As Object
         Using xConexion As New SqlClient.SqlConnection(gsConexion)
             xConexion.Open()
-            Return New SqlClient.SqlCommand(psSql, xConexion).ExecuteScalar()
+            Dim xComando As New SqlClient.SqlCommand(psSql, xConexion)
+            For i As Integer = 0 To pxValores.Length - 1
+                xComando.Parameters.AddWithValue("@p" & i, pxValores(i))
+            Next
+            Return xComando.ExecuteScalar()
         End Using
     End Function
+
+    ''' <summary>A column of one agenda slot.</summary>
+    Protected Shared Function Slot(pdFecha As Date, psSucursal As String, piCubiculo As Integer, piPeriodo As Integer, psColumna As String) As Object
+        Return Escalar("SELECT " & psColumna & " FROM fsAgendaCitas WHERE fecha=@p0 AND sucursal=@p1 AND cubiculo=@p2 AND periodo=@p3",
+                       Format(pdFecha, "yyyy-MM-dd"), psSucursal, piCubiculo, piPeriodo)
+    End Function
+
+    ''' <summary>Logs in through FrmMenu's login dialog, as a user does.</summary>
+    Protected Sub Entra(psLogin As String, psPassword As String)
+        Avisos.AlAbrir("FrmLogin", Sub(f)
+                                       Dim xLogin As SIGC.FrmLogin = f
+                                       xLogin.xUsuario.Text = psLogin
+                                       xLogin.xPassword.Text = psPassword
+                                       xLogin.xAceptar.PerformClick()
+                                   End Sub)
+        Proyecto.Forms.FrmMenu.xMnuLogin.PerformClick()
+    End Sub
+
+    ''' <summary>Opens the agenda from FrmMenu's Inicio, then shows a branch and day.</summary>
+    Protected Shared Function AbreAgenda(psSucursal As String, pdFecha As Date) As SIGC.FrmAgDetalle
+        Proyecto.Forms.FrmMenu.xMnuInicio.PerformClick()
+        Dim xAgenda As SIGC.FrmAgDetalle = Proyecto.Forms.FrmAgDetalle
+        xAgenda.xSucursal.Text = psSucursal
+        xAgenda.xMenuOtraFecha.PerformClick()
+        xAgenda.xCalendario.SetDate(pdFecha)
+        xAgenda.xAceptaFecha.PerformClick()
+        Return xAgenda
+    End Function
+
+    ''' <summary>Selects the slots of one cubicle, from the first period given to the last.</summary>
+    Protected Shared Sub Selecciona(xAgenda As SIGC.FrmAgDetalle, piCubiculo As Integer, piDesde As Integer, Optional piHasta As Integer = 0)
+        xAgenda.xLista.CurrentCell = xAgenda.xLista.Rows(piDesde - 1).Cells(piCubiculo + 3)
+        For liPeriodo As Integer = piDesde To piHasta
+            xAgenda.xLista.Rows(liPeriodo - 1).Cells(piCubiculo + 3).Selected = True
+        Next
+    End Sub
 End Class

@@ -6,17 +6,15 @@ Public Class LoginTests
     <Fact>
     Public Sub UnUsuarioSembradoEntraYFrmMenuHabilitaSusBotones()
         Dim llAntes As Long = Escalar("SELECT COUNT(*) FROM fmsmovslog WHERE ESTADO='LOGIN' AND usuario='RECEPCION1'")
-        Using xDialogos As New Dialogos
-            xDialogos.AlAbrir("FrmLogin", Sub(f)
-                                              Dim xLogin As FrmLogin = f
-                                              xLogin.xUsuario.Text = "RECEPCION1"
-                                              xLogin.xPassword.Text = "recep1"
-                                              xLogin.xAceptar.PerformClick()
-                                          End Sub)
-            Global.SIGC.My.MyProject.Forms.FrmMenu.xMnuLogin.PerformClick()
-        End Using
+        Avisos.AlAbrir("FrmLogin", Sub(f)
+                                          Dim xLogin As FrmLogin = f
+                                          xLogin.xUsuario.Text = "RECEPCION1"
+                                          xLogin.xPassword.Text = "recep1"
+                                          xLogin.xAceptar.PerformClick()
+                                      End Sub)
+        Proyecto.Forms.FrmMenu.xMnuLogin.PerformClick()
 
-        Dim xMenu As FrmMenu = Global.SIGC.My.MyProject.Forms.FrmMenu
+        Dim xMenu As FrmMenu = Proyecto.Forms.FrmMenu
         Assert.Equal("RECEPCION1", gsUsuario)
         Assert.Equal("RECEPCION", gsRolUsuario)
         Assert.Equal("CENTRO", gsSucursal)
@@ -28,21 +26,19 @@ Public Class LoginTests
 
     <Fact>
     Public Sub FrmLoginRechazaContrasenaIncorrectaYCamposVacios()
-        Dim xLogin As FrmLogin = Global.SIGC.My.MyProject.Forms.FrmLogin
+        Dim xLogin As FrmLogin = Proyecto.Forms.FrmLogin
         xLogin.Show()
-        Using xDialogos As New Dialogos
-            xLogin.xUsuario.Text = "RECEPCION1"
-            xLogin.xPassword.Text = "otra"
-            xLogin.xAceptar.PerformClick()
-            xLogin.xUsuario.Text = ""
-            xLogin.xPassword.Text = "recep1"
-            xLogin.xAceptar.PerformClick()
-            Assert.Equal(2, xDialogos.Mensajes.Count)
-            Assert.Contains("incorrectos", xDialogos.Mensajes(0))
-            Assert.Contains("Capture", xDialogos.Mensajes(1))
-        End Using
+        xLogin.xUsuario.Text = "RECEPCION1"
+        xLogin.xPassword.Text = "otra"
+        xLogin.xAceptar.PerformClick()
+        xLogin.xUsuario.Text = ""
+        xLogin.xPassword.Text = "recep1"
+        xLogin.xAceptar.PerformClick()
+        Assert.Equal(2, Avisos.Mensajes.Count)
+        Assert.Contains("incorrectos", Avisos.Mensajes(0))
+        Assert.Contains("Capture", Avisos.Mensajes(1))
         Assert.Equal("", gsUsuario)
-        Assert.Equal("No User", Global.SIGC.My.MyProject.Forms.FrmMenu.xUserLogin.Text)
+        Assert.Equal("No User", Proyecto.Forms.FrmMenu.xUserLogin.Text)
         xLogin.Close()
     End Sub
 
@@ -51,11 +47,9 @@ Public Class LoginTests
         For Each xCaso In {({"RECEPCION1", "recep1", ""}), ({"GERENTE1", "mala", ""}), ({"GERENTE1", "gerente1", "SI"}), ({"SISTEMAS", "sistemas", "SI"})}
             Dim xGate As New FrmPasswordAutoriza With {.Tag = ""}
             xGate.Show()
-            Using xDialogos As New Dialogos
-                xGate.txtUsuario.Text = xCaso(0)
-                xGate.txtPassword.Text = xCaso(1)
-                xGate.xAceptar.PerformClick()
-            End Using
+            xGate.txtUsuario.Text = xCaso(0)
+            xGate.txtPassword.Text = xCaso(1)
+            xGate.xAceptar.PerformClick()
             Assert.Equal(xCaso(2), xGate.Tag)
             xGate.Dispose()
         Next

@@ -10,7 +10,7 @@ export MONO_IOMAP=all LANG=es_MX.UTF-8
 mkdir -p "$HOME/Desktop"
 set +e
 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/bin/Debug/net48/SIGC.Tests.dll -noshadow -parallel none | tee /tmp/sigc-tests.log
+  tests/bin/Debug/net48/SIGC.Tests.dll -noshadow -parallel none -verbose | tee /tmp/sigc-tests.log
 rc=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/sigc-tests.log |
   { read -r t e f s && echo "$((t - e - f - s)) passed, $((e + f)) failed, $s skipped"; }
