@@ -588,4 +588,217 @@ Partial Public Class FrmAgDetalle
         FrmCapturar.ShowDialog()
         LlenaGrid()
     End Sub
+
+    ' ---- Moving an appointment and the hand-offs of the other lists (panel pMensajecopiando) ----
+    ' The appointment being moved: id_cita, clave, nombre, teléfono, especialidad, dentista,
+    ' tipo, medio, notas, reasignaciones and duración, kept apart from the dato_ boxes that every
+    ' cell move rewrites.
+    Private msMover(10) As String
+
+    Private Sub GuardaOrigen()
+        msMover = {dato_idcita.Text, dato_clienteclave.Text, dato_ClienteNombre.Text, dato_telefono.Text, dato_especialidad.Text, dato_Dentista.Text,
+                   dato_TipoCita.Text, dato_mediocontacto.Text, dato_notas.Text, dato_reasignaciones.Text, dato_Duracion.Text}
+    End Sub
+
+    ''' <summary>
+    ''' Reads the current slot; refuses a non-cubicle column or a slot with no appointment.
+    ''' </summary>
+    Private Function CitaActual() As Boolean
+        If xLista.RowCount = 0 OrElse xLista.CurrentCell.ColumnIndex < 4 Then
+            MsgBox("Debe seleccionar una columna correspondiente a algún cubículo")
+            Return False
+        End If
+        SacaDatos(xFechaConsulta.Tag, xSucursal.Text, xLista.CurrentCell.ColumnIndex - 3, xLista.CurrentRow.Cells(2).Value)
+        If dato_idcita.Text = "" Then
+            MsgBox("El lugar seleccionado no tiene una cita asignada a un paciente")
+            Return False
+        End If
+        Return True
+    End Function
+
+    Private Sub MOVERCITA_ACCION_Click(sender As Object, e As EventArgs) Handles MOVERCITA_ACCION.Click
+        If Not CitaActual() Then Exit Sub
+        GuardaOrigen()
+        xMensajeCopia.Text = "Seleccione el nuevo lugar de la cita de " & dato_ClienteNombre.Text & " y luego presione Asignar Cita"
+        xPeriodos.Text = dato_Duracion.Text
+        panelPeriodos.Visible = False
+        pMensajecopiando.Tag = Me.Name
+        pMensajecopiando.Visible = True
+        pMensajecopiando.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the pending appointment into the selected slot, by who handed it over (the panel's
+    ''' Tag): this form moves its appointment; the lists book their current row and are told.
+    ''' </summary>
+    Private Sub xConfirmaMover_Click(sender As Object, e As EventArgs) Handles xConfirmaMover.Click
+        Dim lsOrigen As String = pMensajecopiando.Tag & ""
+        Dim xRen As DataGridViewRow
+        Dim lsFecha As String, lsSuc As String, liCub As Integer, liPer As Integer
+        Dim liPeriodos As Integer = Val(xPeriodos.Text)
+
+        If xLista.RowCount = 0 OrElse xLista.CurrentCell.ColumnIndex < 4 Then
+            MsgBox("Seleccione el cubículo y el horario donde se asignará la cita")
+            Exit Sub
+        End If
+        lsFecha = Format(xLista.CurrentRow.Cells(0).Value, "yyyy-MM-dd")
+        lsSuc = xLista.CurrentRow.Cells(1).Value
+        liPer = xLista.CurrentRow.Cells(2).Value
+        liCub = xLista.CurrentCell.ColumnIndex - 3
+
+        Select Case lsOrigen
+            Case Me.Name, ""
+                ' FrmConsultasPx hands over its current appointment with no Tag.
+                If lsOrigen = "" Then
+                    SacaDatos(FrmConsultasPx.dato_Fecha.Tag, FrmConsultasPx.dato_Sucursal.Text, FrmConsultasPx.dato_Cubiculo.Text, FrmConsultasPx.dato_Periodo.Text)
+                    GuardaOrigen()
+                    liPeriodos = Val(msMover(10))
+                End If
+                If AgendaCita(lsFecha, lsSuc, liCub, liPer, liPeriodos, msMover(1), msMover(2), msMover(3), msMover(4), msMover(5), msMover(6),
+                              msMover(7), msMover(8), Val(msMover(9)) + 1) = "" Then Exit Sub
+                LiberaCita(msMover(0), msMover(4), msMover(5))
+            Case "FrmCitasSolicitadas"
+                xRen = FrmCitasSolicitadas.xLista.CurrentRow
+                If AgendaCita(lsFecha, lsSuc, liCub, liPer, liPeriodos, xRen.Cells("CLIENTE").Value & "", xRen.Cells("NOMBRE").Value & "", xRen.Cells("TELEFONO").Value & "",
+                              xRen.Cells("especialidadDeseada").Value & "", xRen.Cells("dentistaDeseado").Value & "", xRen.Cells("tipoCita").Value & "", "",
+                              xRen.Cells("NOTAS").Value & "", 0) = "" Then Exit Sub
+                FrmCitasSolicitadas.ActualizaReg()
+            Case "FrmEspecialidadesPdtes"
+                xRen = FrmEspecialidadesPdtes.xLista.CurrentRow
+                If AgendaCita(lsFecha, lsSuc, liCub, liPer, liPeriodos, xRen.Cells("cliente_clave").Value & "", xRen.Cells("Nombre Paciente").Value & "", xRen.Cells("Telefono").Value & "",
+                              xRen.Cells("Especialidad").Value & "", xRen.Cells("Especialista").Value & "", xRen.Cells("procedimiento").Value & "", xRen.Cells("medioContacto").Value & "",
+                              xRen.Cells("notas").Value & "", 0) = "" Then Exit Sub
+                FrmEspecialidadesPdtes.ActualizaReg()
+            Case "FrmNoConfirmados"
+                xRen = FrmNoConfirmados.xLista.CurrentRow
+                If AgendaCita(lsFecha, lsSuc, liCub, liPer, liPeriodos, xRen.Cells("cliente_clave").Value & "", xRen.Cells("cliente_nombre").Value & "", xRen.Cells("telefono").Value & "",
+                              xRen.Cells("especialidad").Value & "", xRen.Cells("dentista").Value & "", xRen.Cells("tipocita").Value & "", xRen.Cells("mediocontacto").Value & "",
+                              xRen.Cells("notas").Value & "", Val(xRen.Cells("reasignaciones").Value & "")) = "" Then Exit Sub
+                FrmNoConfirmados.ActualizaRegistro(xRen.Cells("id").Value, "REVIVIDA")
+        End Select
+        LlenaGrid()
+        pMensajecopiando.Visible = False
+        panelPeriodos.Visible = False
+        pMensajecopiando.Tag = ""
+    End Sub
+
+    ''' <summary>
+    ''' Frees every slot of an appointment as CancelaCitaNvo frees them: a specialty keeps them
+    ''' reserved for its dentist.
+    ''' </summary>
+    Private Sub LiberaCita(psIdCita As String, psEspecialidad As String, psDentista As String)
+        Dim lsSql As String = "UPDATE FSAGENDACITAS SET ESTADO=@estado, ID_CITA='', CLIENTE_CLAVE='', CLIENTE_NOMBRE='', DURACION=1, NOTAS='', TELEFONO='',"
+        lsSql &= " calificacion='', ORDEN=1 WHERE ID_CITA=@idcita"
+        Dim conn As New SqlConnection(gsConexion)
+        Dim comm As New SqlCommand(lsSql, conn)
+        comm.Parameters.AddWithValue("@estado", If(psEspecialidad = "" Or psEspecialidad = "CONSULTA GENERAL", "", "RESERVADO " & psDentista))
+        comm.Parameters.AddWithValue("@idcita", psIdCita)
+        Try
+            conn.Open()
+            comm.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+        End Try
+        conn.Close()
+    End Sub
+
+    Private Sub xCancelaCopia_Click(sender As Object, e As EventArgs) Handles xCancelaCopia.Click
+        ' The list that handed the appointment over hid itself; it shows again.
+        For Each xForma As Form In Application.OpenForms.Cast(Of Form).ToList
+            If xForma.Name = pMensajecopiando.Tag & "" And xForma IsNot Me Then xForma.Visible = True
+        Next
+        pMensajecopiando.Visible = False
+        panelPeriodos.Visible = False
+        pMensajecopiando.Tag = ""
+    End Sub
+
+    Private Sub lblHabilitaPeriodos_Click(sender As Object, e As EventArgs) Handles lblHabilitaPeriodos.Click
+        panelPeriodos.Visible = Not panelPeriodos.Visible
+        panelPeriodos.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' A new request (a follow-up, or reception's re-booking) for the slot's patient.
+    ''' </summary>
+    Private Sub SOLICITARCITASEG_Click(sender As Object, e As EventArgs) Handles SOLICITARCITASEGToolStripMenuItem.Click, AGENDANUEVA_ACCION.Click
+        If Not CitaActual() Then Exit Sub
+        FrmCitaSolicNueva.Limpiar()
+        FrmCitaSolicNueva.Tag = "AGENDA"
+        FrmCitaSolicNueva.xSucursal.Text = dato_Sucursal.Text
+        FrmCitaSolicNueva.xTelefono.Text = dato_telefono.Text
+        FrmCitaSolicNueva.xNombre.Text = dato_ClienteNombre.Text
+        FrmCitaSolicNueva.xPxId.Text = dato_clienteclave.Text
+        If dato_especialidad.Text <> "" Then FrmCitaSolicNueva.xEspecialidad.Text = dato_especialidad.Text
+        FrmCitaSolicNueva.ShowDialog()
+    End Sub
+
+    Private Sub CAMBIARCITA_ACCION_Click(sender As Object, e As EventArgs) Handles CAMBIARCITA_ACCION.Click
+        If Not CitaActual() Then Exit Sub
+        FrmCapturar.Limpiar()
+        FrmCapturar.Tag = "CAMBIAR"
+        FrmCapturar.xTelefono.Text = dato_telefono.Text
+        FrmCapturar.xNombre.Text = dato_ClienteNombre.Text
+        FrmCapturar.xPxId.Text = dato_clienteclave.Text
+        If dato_especialidad.Text <> "" Then FrmCapturar.xEspecialidad.Text = dato_especialidad.Text
+        FrmCapturar.xPeriodos.Text = dato_Duracion.Text
+        FrmCapturar.TxOpcion.Checked = (dato_TipoCita.Text = "TX")
+        If dato_mediocontacto.Text <> "" Then FrmCapturar.xMedioContacto.Text = dato_mediocontacto.Text
+        FrmCapturar.xNotas.Text = dato_notas.Text
+        FrmCapturar.ShowDialog()
+        LlenaGrid()
+    End Sub
+
+    Private Sub EDITARPACIENTE_ACCION_Click(sender As Object, e As EventArgs) Handles EDITARPACIENTE_ACCION.Click
+        If Not CitaActual() Then Exit Sub
+        If dato_clienteclave.Text = "" Then
+            MsgBox("La cita no tiene la clave del paciente")
+            Exit Sub
+        End If
+        FrmPacienteAdd.Tag = "EDITAR"
+        FrmPacienteAdd.xMensajepx.Text = "Paciente Existente"
+        FrmPacienteAdd.Limpiar()
+        FrmPacienteAdd.xTelefono.Tag = dato_telefono.Text
+        FrmPacienteAdd.xPacienteID.Text = dato_clienteclave.Text
+        FrmPacienteAdd.BuscaCliente(dato_clienteclave.Text)
+        FrmPacienteAdd.xConsultaPx.Checked = True
+        FrmPacienteAdd.xAltaPx.Enabled = False
+        FrmPacienteAdd.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The appointment goes to the pending list of its kind: a specialty to FmsPendientesEsp, a
+    ''' general consultation to fmsogpdtes.
+    ''' </summary>
+    Private Sub ENVIARAPENDIENTES_Click(sender As Object, e As EventArgs) Handles ENVIARAPENDIENTESToolStripMenuItem.Click
+        Dim lsSql As String
+        If Not CitaActual() Then Exit Sub
+        If dato_especialidad.Text = "" Or dato_especialidad.Text = "CONSULTA GENERAL" Then
+            lsSql = "INSERT INTO fmsogpdtes (Fecha_Captura,Clinica,recep_login,Recepcionista,Odontologo,pac_NombreCompleto,Telefono,Telefono2,"
+            lsSql &= " especialidad,procedimiento,Comentarios,regStatus,origen)"
+            lsSql &= " SELECT @hoy, sucursal, @usuario, @usuario, dentista, cliente_nombre, telefono, '', 'CONSULTA GENERAL', tipocita, notas, 'PENDIENTE', 'AGENDA'"
+        Else
+            lsSql = "INSERT INTO FmsPendientesEsp (Fecha_Captura,Clinica,cubiculo,dentista,periodo,rango,especialidad,telefono,cliente_clave,"
+            lsSql &= " cliente_nombre,estado,notas,duracion,fsusuario,procedimiento,Calificacion,ID_CITA,medioContacto,reasignaciones,orden,"
+            lsSql &= " recep_login,Recepcionista,OG_Refiere,Telefono2,Especialista,Comentarios,regStatus,origen,sigmesllam,ultimodif,idnocf)"
+            lsSql &= " SELECT @hoy, sucursal, cubiculo, dentista, periodo, rango, especialidad, telefono, cliente_clave, cliente_nombre, estado, notas,"
+            lsSql &= " duracion, fsusuario, tipocita, calificacion, id_cita, mediocontacto, reasignaciones, orden, @usuario, @usuario, '', '', dentista,"
+            lsSql &= " notas, 'PENDIENTE', 'AGENDA', '', @usuario, 0"
+        End If
+        lsSql &= " FROM fsAgendaCitas WHERE id_cita=@idcita AND orden=1"
+        Dim conn As New SqlConnection(gsConexion)
+        Dim comm As New SqlCommand(lsSql, conn)
+        comm.Parameters.AddWithValue("@hoy", Format(Today, "yyyy-MM-dd"))
+        comm.Parameters.AddWithValue("@usuario", gsUsuario)
+        comm.Parameters.AddWithValue("@idcita", dato_idcita.Text)
+        Try
+            conn.Open()
+            comm.ExecuteNonQuery()
+            GrabaLog(Today, Now, dato_Sucursal.Text, dato_Fecha.Text, CInt(dato_Cubiculo.Text), CInt(dato_Periodo.Text), "ENVIADA A PENDIENTES",
+                     dato_especialidad.Text, CInt(dato_Duracion.Text), dato_telefono.Text, gsUsuario, dato_idcita.Text, dato_mediocontacto.Text)
+            MsgBox("La cita se envió a pendientes")
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+        End Try
+        conn.Close()
+    End Sub
 End Class
