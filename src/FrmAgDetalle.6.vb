@@ -801,4 +801,15 @@ Partial Public Class FrmAgDetalle
         End Try
         conn.Close()
     End Sub
+
+    ' ---- The lists and screens the agenda opens ----
+    Private Sub HistoricoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistóricoToolStripMenuItem.Click
+        If Not CitaActual() Then Exit Sub
+        FrmPxHistorico.xID.Text = dato_clienteclave.Text
+        FrmPxHistorico.xTelefono.Text = dato_telefono.Text
+        FrmPxHistorico.xNombre.Text = dato_ClienteNombre.Text
+        FrmPxHistorico.LlenaGrid()
+        FrmPxHistorico.ShowDialog()
+        FrmPxHistorico = Nothing
+    End Sub
 End Class

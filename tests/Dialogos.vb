@@ -8,6 +8,8 @@ Public Class Dialogos
     Implements IDisposable
 
     Public ReadOnly Mensajes As New List(Of String)
+    ' What an answer threw, or an error window of the program; the test fails on it.
+    Public ReadOnly Fallas As New List(Of String)
     Private ReadOnly xReloj As New Timer With {.Interval = 50}
     Private ReadOnly xAcciones As New Dictionary(Of String, Action(Of Form))
 
@@ -29,14 +31,27 @@ Public Class Dialogos
     Private Sub Revisa(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If Not f.Visible Then Continue For
-            If f.GetType.Name = "MessageBoxForm" Then
+            If f.GetType.Name = "ThreadExceptionDialog" Then
+                Fallas.Add(f.Text)
+                f.Close()
+            ElseIf f.GetType.Name = "MessageBoxForm" Then
                 Mensajes.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
                 f.DialogResult = DialogResult.Yes
                 f.Close()
             ElseIf xAcciones.ContainsKey(f.Name) Then
                 Dim xAccion As Action(Of Form) = xAcciones(f.Name)
+                Dim xForma As Form = f
                 xAcciones.Remove(f.Name)
-                xAccion(f)
+                ' Run after this tick, so that the timer goes on ticking inside the dialogs the
+                ' answer opens.
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        xAccion(xForma)
+                                                    Catch ex As Exception
+                                                        Fallas.Add(xForma.Name & ": " & ex.ToString)
+                                                        xForma.Close()
+                                                    End Try
+                                                End Sub))
             End If
         Next
     End Sub
@@ -70,6 +85,7 @@ Public MustInherit Class PruebaSIGC
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Avisos.Dispose()
+        Assert.Empty(Avisos.Fallas)
     End Sub
 
     ''' <summary>A value read from the database; @p0, @p1 and on take the values given.</summary>
