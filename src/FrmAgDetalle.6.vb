@@ -812,4 +812,230 @@ Partial Public Class FrmAgDetalle
         FrmPxHistorico.ShowDialog()
         FrmPxHistorico = Nothing
     End Sub
+
+    ' ---- Search in the shown day (panel pClienteBuscar) ----
+    Private miBuscado As Integer = -1
+
+    Private Sub xMenuBuscaPaciente_Click(sender As Object, e As EventArgs) Handles xMenuBuscaPaciente.Click
+        MuestraPanel(pClienteBuscar)
+        If xCampoaBuscar.Text = "" Then xCampoaBuscar.Text = "NOMBRE"
+        xDatoBuscado.Select()
+    End Sub
+
+    Private Sub xCierraBuscar_Click(sender As Object, e As EventArgs) Handles xCierraBuscar.Click
+        pClienteBuscar.Visible = False
+    End Sub
+
+    Private Sub ReiniciaBusqueda(sender As Object, e As EventArgs) Handles xDatoBuscado.TextChanged, xCampoaBuscar.SelectedIndexChanged
+        miBuscado = -1
+    End Sub
+
+    Private Sub xDatoBuscado_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xDatoBuscado.KeyPress
+        e.KeyChar = UCase(e.KeyChar)
+        If e.KeyChar = vbCr Then xBuscarPrimero.PerformClick()
+    End Sub
+
+    Private Sub xBuscarPrimero_Click(sender As Object, e As EventArgs) Handles xBuscarPrimero.Click
+        miBuscado = -1
+        BuscaEnElDia()
+    End Sub
+
+    Private Sub xBuscarSiguiente_Click(sender As Object, e As EventArgs) Handles xBuscarSiguiente.Click
+        BuscaEnElDia()
+    End Sub
+
+    ''' <summary>
+    ''' Selects the next appointment of the shown day whose patient name or phone (per
+    ''' xCampoaBuscar) contains the text, in period and cubicle order.
+    ''' </summary>
+    Private Sub BuscaEnElDia()
+        Dim lsSql As String = "SELECT periodo, cubiculo FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND id_cita<>'' AND orden=1 AND "
+        lsSql &= If(xCampoaBuscar.Text = "TELEFONO", "telefono", "cliente_nombre") & " LIKE @dato ORDER BY periodo, cubiculo"
+        Dim xTabla As New DataTable
+        Dim comm As New SqlCommand(lsSql, New SqlConnection(gsConexion))
+        comm.Parameters.AddWithValue("@fecha", If(xFechaConsulta.Tag, ""))
+        comm.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+        comm.Parameters.AddWithValue("@dato", "%" & xDatoBuscado.Text & "%")
+        Try
+            Call New SqlDataAdapter(comm).Fill(xTabla)
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+            Exit Sub
+        End Try
+        If miBuscado + 1 >= xTabla.Rows.Count Then
+            MsgBox(If(miBuscado < 0, "No se encontró el paciente en el día", "No hay más coincidencias en el día"))
+            miBuscado = -1
+            Exit Sub
+        End If
+        miBuscado += 1
+        For Each xRen As DataGridViewRow In xLista.Rows
+            If xRen.Cells(2).Value = xTabla.Rows(miBuscado)("periodo") Then xLista.CurrentCell = xRen.Cells(xTabla.Rows(miBuscado)("cubiculo") + 3)
+        Next
+    End Sub
+
+    ' ---- Summaries of the shown day ----
+    ''' <summary>Shows a panel, moved into the window when it lies outside it.</summary>
+    Private Sub MuestraPanel(pPanel As Panel)
+        If pPanel.Right > ClientSize.Width Or pPanel.Bottom > ClientSize.Height Then
+            pPanel.Location = New Point(Math.Max(0, (ClientSize.Width - pPanel.Width) \ 2), Math.Max(0, (ClientSize.Height - pPanel.Height) \ 2))
+        End If
+        pPanel.Visible = True
+        pPanel.BringToFront()
+    End Sub
+
+    ''' <summary>The shown day and branch's rows of a query with @fecha and @sucursal.</summary>
+    Private Function DatosDelDia(psSql As String) As DataTable
+        Dim xTabla As New DataTable
+        Dim comm As New SqlCommand(psSql, New SqlConnection(gsConexion))
+        comm.Parameters.AddWithValue("@fecha", If(xFechaConsulta.Tag, ""))
+        comm.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+        Try
+            Call New SqlDataAdapter(comm).Fill(xTabla)
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+        End Try
+        Return xTabla
+    End Function
+
+    Private Sub LlenaResumen(xGrid As DataGridView, psColumna As String)
+        xGrid.Rows.Clear()
+        For Each xRen As DataRow In DatosDelDia("SELECT " & psColumna & ", COUNT(*) AS TOTAL FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND orden=1 GROUP BY " & psColumna & " ORDER BY " & psColumna).Rows
+            xGrid.Rows.Add(If(xRen(0) & "" = "", "(SIN " & psColumna.ToUpper & ")", xRen(0)), xRen(1))
+        Next
+    End Sub
+
+    Private Sub xMenuCalificaciones_Click(sender As Object, e As EventArgs) Handles xMenuCalificaciones.Click
+        LlenaResumen(xListaCalifs, "calificacion")
+        MuestraPanel(pResumenCalifs)
+    End Sub
+
+    Private Sub OcupacionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OcupaciónToolStripMenuItem.Click
+        LlenaResumen(xListaOcupacion, "estado")
+        MuestraPanel(pResumenOcupa)
+    End Sub
+
+    Private Sub xMenuConteoSuc_Click(sender As Object, e As EventArgs) Handles xMenuConteoSuc.Click
+        xLConteoCitas.DataSource = DatosDelDia("SELECT especialidad AS ESPECIALIDAD, COUNT(*) AS CITAS FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND id_cita<>'' AND orden=1 GROUP BY especialidad")
+        MuestraPanel(pConteoCitas)
+    End Sub
+
+    Private Sub xMenuConteoTodos_Click(sender As Object, e As EventArgs) Handles xMenuConteoTodos.Click
+        xLConteoCitas.DataSource = DatosDelDia("SELECT sucursal AS SUCURSAL, COUNT(*) AS CITAS FROM fsAgendaCitas WHERE fecha=@fecha AND id_cita<>'' AND orden=1 GROUP BY sucursal")
+        MuestraPanel(pConteoCitas)
+    End Sub
+
+    Private Sub xMenuWhatsEnviados_Click(sender As Object, e As EventArgs) Handles xMenuWhatsEnviados.Click
+        xLConteoCitas.DataSource = DatosDelDia("SELECT rango AS HORARIO, cubiculo AS CUBICULO, cliente_nombre AS PACIENTE, telefono AS TELEFONO FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND orden=1 AND estado='PACIENTE SE LE ENVIÓ WHATSAPP' ORDER BY periodo")
+        MuestraPanel(pConteoCitas)
+    End Sub
+
+    Private Sub xMensajepx_Click(sender As Object, e As EventArgs) Handles xMensajepx.Click
+        pResumenCalifs.Visible = False
+    End Sub
+
+    Private Sub xCerrarOcupa_Click(sender As Object, e As EventArgs) Handles xCerrarOcupa.Click
+        pResumenOcupa.Visible = False
+    End Sub
+
+    Private Sub Label9_Click(sender As Object, e As EventArgs) Handles Label9.Click
+        pConteoCitas.Visible = False
+    End Sub
+
+    ' ---- Score: the appointments booked, by who booked them, from the movement log ----
+    Private Sub MnuScore_Click(sender As Object, e As EventArgs) Handles MnuScore.Click
+        TabMostrar.Visible = True
+        TabMostrar.BringToFront()
+        TabMostrar.SelectedTab = PageScore
+        xScore.PerformClick()
+    End Sub
+
+    Private Sub xScore_Click(sender As Object, e As EventArgs) Handles xScore.Click
+        Dim xTabla As DataTable
+        Dim lsSql As String = "SELECT {0}, COUNT(*) AS CITAS, SUM(CASE WHEN l.fecha=@hoy THEN 1 ELSE 0 END) AS HOY FROM fmsmovslog l"
+        lsSql &= " LEFT JOIN fsusuarios u ON u.login=l.usuario WHERE l.ESTADO='CITA AGENDADA' AND l.fecha BETWEEN @desde AND @hasta {1} GROUP BY {2} ORDER BY CITAS DESC"
+        xListaScore.Rows.Clear()
+        xTabla = Score(String.Format(lsSql, "l.usuario AS RECEPCIONISTA, MAX(u.nombre) AS NOMBRE", "AND u.area LIKE 'RECEPCION%'", "l.usuario"))
+        For Each xRen As DataRow In xTabla.Rows
+            xListaScore.Rows.Add(xRen("RECEPCIONISTA"), xRen("NOMBRE"), xRen("CITAS"), xRen("HOY"))
+        Next
+        lblTopScore.Text = If(xTabla.Rows.Count > 0, "1er lugar: " & xTabla.Rows(0)("NOMBRE") & " (" & xTabla.Rows(0)("CITAS") & " citas)", "")
+        lblScoreMensaje.Text = xTabla.Rows.Count & " recepcionistas"
+        xTabla = Score(String.Format(lsSql, "l.usuario AS EJECUTIVO, MAX(u.nombre) AS NOMBRE", "AND (u.area IS NULL OR u.area NOT LIKE 'RECEPCION%')", "l.usuario"))
+        xListaScoreCC.DataSource = xTabla
+        lblScoreMensajeCC.Text = xTabla.Rows.Count & " ejecutivos"
+        xListaXClinica.Rows.Clear()
+        xTabla = Score(String.Format(lsSql, "l.sucursal AS CLINICA", "", "l.sucursal"))
+        For Each xRen As DataRow In xTabla.Rows
+            xListaXClinica.Rows.Add(xRen("CLINICA"), xRen("CITAS"), xRen("HOY"))
+        Next
+        lblTotalesXClinica.Text = "Total: " & Val(xTabla.Compute("SUM(CITAS)", "") & "") & " citas"
+    End Sub
+
+    Private Function Score(psSql As String) As DataTable
+        Dim xTabla As New DataTable
+        Dim comm As New SqlCommand(psSql, New SqlConnection(gsConexion))
+        comm.Parameters.AddWithValue("@hoy", Format(Today, "yyyy-MM-dd"))
+        comm.Parameters.AddWithValue("@desde", Format(xFecha_desde.Value, "yyyy-MM-dd"))
+        comm.Parameters.AddWithValue("@hasta", Format(xFecha_Hasta.Value, "yyyy-MM-dd"))
+        Try
+            Call New SqlDataAdapter(comm).Fill(xTabla)
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+        End Try
+        Return xTabla
+    End Function
+
+    ' ---- Reports panel ----
+    Private Sub xMenuReportes_Click(sender As Object, e As EventArgs) Handles xMenuReportes.Click
+        MuestraPanel(PanelReportes)
+    End Sub
+
+    Private Sub xCierraReportes_Click(sender As Object, e As EventArgs) Handles xCierraReportes.Click
+        PanelReportes.Visible = False
+    End Sub
+
+    Private Sub xReporteCitas_Click(sender As Object, e As EventArgs) Handles xReporteCitas.Click
+        FrmReporteCitas.Show()
+    End Sub
+
+    ' ---- Lists ----
+    Private Sub xMenuListaEspera_Click(sender As Object, e As EventArgs) Handles xMenuListaEspera.Click
+        FrmListaEspera.Show()
+    End Sub
+
+    Private Sub xMenuListaCancelados_Click(sender As Object, e As EventArgs) Handles xMenuListaCancelados.Click
+        FrmListaCanceladas.xFechaConsulta.Text = xFechaConsulta.Text
+        FrmListaCanceladas.xFechaConsulta.Tag = xFechaConsulta.Tag
+        FrmListaCanceladas.xSucursal.Text = xSucursal.Text
+        FrmListaCanceladas.Show()
+        FrmListaCanceladas.CargaGrid()
+    End Sub
+
+    Private Sub xDentistas_Click(sender As Object, e As EventArgs) Handles xDentistas.Click
+        FrmDentistas.xSucursal.Text = xSucursal.Text
+        If xLista.CurrentCell IsNot Nothing AndAlso xLista.CurrentCell.ColumnIndex >= 4 Then FrmDentistas.xCubiculo.Text = xLista.CurrentCell.ColumnIndex - 3
+        FrmDentistas.ShowDialog()
+        LlenaGrid()
+    End Sub
+
+    Private Sub EspecialidadesPendientes_Click(sender As Object, e As EventArgs) Handles ESPECIALIDADESToolStripMenuItem1.Click, ESPECIALIDADESToolStripMenuItem.Click
+        FrmEspecialidadesPdtes.Show()
+    End Sub
+
+    Private Sub CONSULTAGENERALToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CONSULTAGENERALToolStripMenuItem1.Click
+        FrmOGPdtes.xSucursal.Text = xSucursal.Text
+        FrmOGPdtes.Show()
+    End Sub
+
+    Private Sub CONSULTAGENERALToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CONSULTAGENERALToolStripMenuItem.Click
+        FrmNoConfirmados.Show()
+    End Sub
+
+    Private Sub MnuCitasSolic_Click(sender As Object, e As EventArgs) Handles MnuCitasSolic.Click
+        FrmCitasSolicitadas.Show()
+    End Sub
+
+    Private Sub MnuCitasXHorario_Click(sender As Object, e As EventArgs) Handles MnuCitasXHorario.Click
+        FrmCitasXHorario.Show()
+    End Sub
 End Class

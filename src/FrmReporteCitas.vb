@@ -109,10 +109,10 @@ Public Class FrmReporteCitas
         da = New SqlDataAdapter(Command)
         ds = New DataSet()
         da.Fill(ds)
-        xLista.DataSource = ds.Tables(0).DefaultView
+        xLista2.DataSource = ds.Tables(0).DefaultView
 
         For I = 1 To 11
-            xLista.Columns(I).Visible = False
+            xLista2.Columns(I).Visible = False
 
         Next
 
@@ -137,10 +137,10 @@ Public Class FrmReporteCitas
         da = New SqlDataAdapter(Command)
         ds = New DataSet()
         da.Fill(ds)
-        xLista.DataSource = ds.Tables(0).DefaultView
+        DataGridView1.DataSource = ds.Tables(0).DefaultView
 
         For I = 1 To 11
-            xLista.Columns(I).Visible = False
+            DataGridView1.Columns(I).Visible = False
 
         Next
 
