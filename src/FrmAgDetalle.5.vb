@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class FrmAgDetalle
     Inherits System.Windows.Forms.Form
 
-    Private Sub xReporteNoAsiste_Click(sender As Object, e As EventArgs)
+    Private Sub xReporteNoAsiste_Click(sender As Object, e As EventArgs) Handles xReporteNoAsiste.Click
         Dim connection As New SqlConnection(gsConexion)
         Dim cmd As SqlCommand
         Dim reader As SqlDataReader

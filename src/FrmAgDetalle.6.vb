@@ -1038,4 +1038,67 @@ Partial Public Class FrmAgDetalle
     Private Sub MnuCitasXHorario_Click(sender As Object, e As EventArgs) Handles MnuCitasXHorario.Click
         FrmCitasXHorario.Show()
     End Sub
+
+    ' ---- Exports of the shown day to Excel, in the way of xReporteNoAsiste_Click ----
+    Private Sub xMenuExcel_Click(sender As Object, e As EventArgs) Handles xMenuExcel.Click
+        ExportaDia("1=1", "AgendaDelDia.xlsx")
+    End Sub
+
+    Private Sub xRepMasivos_Click(sender As Object, e As EventArgs) Handles xRepMasivos.Click
+        ExportaDia("id_cita<>'' AND orden=1 AND especialidad IN ('CONSULTA GENERAL','')", "MasivosConsultaGeneral.xlsx")
+    End Sub
+
+    Private Sub xRepMasivosEsp_Click(sender As Object, e As EventArgs) Handles xRepMasivosEsp.Click
+        ExportaDia("id_cita<>'' AND orden=1 AND especialidad NOT IN ('CONSULTA GENERAL','')", "MasivosEspecialidades.xlsx")
+    End Sub
+
+    Private Sub xReporte_xConfirmar_Click(sender As Object, e As EventArgs) Handles xReporte_xConfirmar.Click
+        ExportaDia("id_cita<>'' AND orden=1 AND estado='CITA POR CONFIRMAR'", "PxSinConfirmar.xlsx")
+    End Sub
+
+    Private Sub xRepConfirmaEspecs_Click(sender As Object, e As EventArgs) Handles xRepConfirmaEspecs.Click
+        ExportaDia("id_cita<>'' AND orden=1 AND estado='CITA POR CONFIRMAR' AND especialidad NOT IN ('CONSULTA GENERAL','')", "ConfirmacionEspecialidades.xlsx")
+    End Sub
+
+    Private Sub xCitasFacebook_Click(sender As Object, e As EventArgs) Handles xCitasFacebook.Click
+        ExportaDia("id_cita<>'' AND orden=1 AND mediocontacto='FACEBOOK'", "CitasFacebook.xlsx")
+    End Sub
+
+    ''' <summary>
+    ''' The shown day and branch's slots that meet psCondicion, one row each, saved on the desktop.
+    ''' </summary>
+    Private Sub ExportaDia(psCondicion As String, psArchivo As String)
+        Dim oExcel, oLibro, oHoja As Object
+        Dim liFila As Integer = 2
+        Dim lsColumna As String
+
+        oExcel = CreateObject("Excel.Application")
+        oLibro = oExcel.Workbooks.Add
+        oHoja = oLibro.Worksheets(1)
+        lsColumna = "A"
+        For Each lsTitulo As String In {"TELEFONO", "NOMBRE", "ESTATUS", "FECHA", "HORA", "ESPECIALIDAD", "CALIFICACIÓN", "CUBICULO"}
+            oHoja.Range(lsColumna & "1").Value = lsTitulo
+            lsColumna = Chr(Asc(lsColumna) + 1)
+        Next
+        oHoja.Range("A:A").NumberFormat = "@"
+        oHoja.Range("D:D").NumberFormat = "@"
+        oHoja.Range("E:E").NumberFormat = "@"
+        Try
+            For Each xRen As DataRow In DatosDelDia("SELECT * FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND " & psCondicion & " ORDER BY periodo, cubiculo").Rows
+                oHoja.Range("A" & liFila).Value = If(xRen("telefono") & "" = "", "", "+521" & xRen("telefono"))
+                oHoja.Range("B" & liFila).Value = xRen("cliente_nombre")
+                oHoja.Range("C" & liFila).Value = xRen("estado")
+                oHoja.Range("D" & liFila).Value = xFechaConsulta.Text
+                oHoja.Range("E" & liFila).Value = Split(xRen("rango"), "-")(0)
+                oHoja.Range("F" & liFila).Value = xRen("especialidad")
+                oHoja.Range("G" & liFila).Value = xRen("calificacion")
+                oHoja.Range("H" & liFila).Value = xRen("cubiculo")
+                liFila += 1
+            Next
+            oLibro.SaveAs(My.Computer.FileSystem.SpecialDirectories.Desktop & "\" & psArchivo)
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+        End Try
+        oExcel.Visible = True
+    End Sub
 End Class
