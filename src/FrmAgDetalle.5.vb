@@ -86,7 +86,7 @@ Partial Public Class FrmAgDetalle
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
 
     End Sub
-    Private Sub ENVIARCONFIRMACIÓNWAToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ENVIARCONFIRMACIÓNWAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ENVIARCONFIRMACIÓNWAToolStripMenuItem.Click
         Dim pic As Integer
         Dim pid As Integer
         Dim mens As String

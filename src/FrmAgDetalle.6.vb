@@ -883,12 +883,13 @@ Partial Public Class FrmAgDetalle
         pPanel.BringToFront()
     End Sub
 
-    ''' <summary>The shown day and branch's rows of a query with @fecha and @sucursal.</summary>
-    Private Function DatosDelDia(psSql As String) As DataTable
+    ''' <summary>The shown day and branch's rows of a query with @fecha, @sucursal (and @nombre).</summary>
+    Private Function DatosDelDia(psSql As String, Optional psNombre As String = "") As DataTable
         Dim xTabla As New DataTable
         Dim comm As New SqlCommand(psSql, New SqlConnection(gsConexion))
         comm.Parameters.AddWithValue("@fecha", If(xFechaConsulta.Tag, ""))
         comm.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+        comm.Parameters.AddWithValue("@nombre", psNombre)
         Try
             Call New SqlDataAdapter(comm).Fill(xTabla)
         Catch ex As Exception
@@ -1100,5 +1101,38 @@ Partial Public Class FrmAgDetalle
             MsgBox("ERROR " & ex.Message)
         End Try
         oExcel.Visible = True
+    End Sub
+
+    ' ---- Messages to the patient (FrmSendMsg) from the templates of Cat_Mensajes ----
+    Private Sub MSG_CITAAGENDADA_Click(sender As Object, e As EventArgs) Handles MSG_CITAAGENDADA.Click
+        MensajePaciente("CITA AGENDADA")
+    End Sub
+
+    Private Sub MSG_REAGENDACITA_Click(sender As Object, e As EventArgs) Handles MSG_REAGENDACITA.Click
+        MensajePaciente("REAGENDA CITA")
+    End Sub
+
+    ''' <summary>
+    ''' Opens FrmSendMsg with the template of that name, its [CAMPO] fields taken from the slot.
+    ''' </summary>
+    Private Sub MensajePaciente(psPlantilla As String)
+        If Not CitaActual() Then Exit Sub
+        Dim xPlantilla As DataTable = DatosDelDia("SELECT MENSAJE FROM Cat_Mensajes WHERE NOMBRE=@nombre", psPlantilla)
+        If xPlantilla.Rows.Count = 0 Then
+            MsgBox("No existe la plantilla de mensaje " & psPlantilla)
+            Exit Sub
+        End If
+        Dim lsMensaje As String = xPlantilla.Rows(0)(0) & ""
+        For Each xCampo In New Dictionary(Of String, TextBox) From {{"FECHA", dato_Fecha}, {"SUCURSAL", dato_Sucursal}, {"CUBICULO", dato_Cubiculo},
+                                                                    {"DENTISTA", dato_Dentista}, {"PERIODO", dato_Periodo}, {"RANGO", dato_Rango},
+                                                                    {"ESPECIALIDAD", dato_especialidad}, {"CLIENTE_CLAVE", dato_clienteclave},
+                                                                    {"CLIENTE_NOMBRE", dato_ClienteNombre}, {"TELEFONO", dato_telefono}}
+            lsMensaje = lsMensaje.Replace("[" & xCampo.Key & "]", xCampo.Value.Text)
+        Next
+        FrmSendMsg.Limpiar()
+        FrmSendMsg.xTelefono.Text = dato_telefono.Text
+        FrmSendMsg.xMensaje.Text = lsMensaje
+        FrmSendMsg.xmediocontacto.Text = dato_mediocontacto.Text
+        FrmSendMsg.Show()
     End Sub
 End Class
