@@ -675,6 +675,13 @@ Partial Public Class FrmAgDetalle
                               xRen.Cells("especialidad").Value & "", xRen.Cells("dentista").Value & "", xRen.Cells("tipocita").Value & "", xRen.Cells("mediocontacto").Value & "",
                               xRen.Cells("notas").Value & "", Val(xRen.Cells("reasignaciones").Value & "")) = "" Then Exit Sub
                 FrmNoConfirmados.ActualizaRegistro(xRen.Cells("id").Value, "REVIVIDA")
+            Case "FrmListaEspera"
+                xRen = FrmListaEspera.xLista.CurrentRow
+                If AgendaCita(lsFecha, lsSuc, liCub, liPer, liPeriodos, xRen.Cells("pac_clave").Value & "",
+                              Trim(xRen.Cells("APELLIDO PATERNO").Value & " " & xRen.Cells("APELLIDO MAT").Value & " " & xRen.Cells("NOMBRE PACIENTE").Value),
+                              xRen.Cells("TELEFONO").Value & "", "CONSULTA GENERAL", "", "", "", "", 0) = "" Then Exit Sub
+                FrmListaEspera.RetiraPaciente()
+                FrmListaEspera.Close()
         End Select
         LlenaGrid()
         pMensajecopiando.Visible = False

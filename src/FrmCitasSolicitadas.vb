@@ -312,8 +312,7 @@ Public Class FrmCitasSolicitadas
         Dim insCubiculo As Integer
         insCubiculo = xLista.CurrentRow.Cells("cubiculoDeseado").Value
         Dim inPeriodo As Integer
-        ' @periodo takes the origin PERIODO column, not periodoDeseado.
-        inPeriodo = xLista.CurrentRow.Cells("periodo").Value
+        inPeriodo = xLista.CurrentRow.Cells("periodoDeseado").Value
         Dim sHorario As String
         sHorario = xLista.CurrentRow.Cells("horariodeseado").Value
 
@@ -467,7 +466,7 @@ Public Class FrmCitasSolicitadas
             Exit Sub
         End If
 
-        If gsRolUsuario <> "SISTEMAS" And gsRolUsuario <> "GERENTE" Then
+        If gsRolUsuario <> "SISTEMAS" And gsRolUsuario <> "GERENCIA" Then
         End If
         Dim inRow As Integer = xLista.SelectedRows.Count
         If inRow = 0 Then Exit Sub
@@ -543,7 +542,7 @@ Public Class FrmCitasSolicitadas
 
         ' Other roles need FrmPasswordAutoriza to come back with Tag "SI". Setting the default
         ' instance to Nothing makes the next use create a fresh form with an empty Tag.
-        If gsRolUsuario <> "SISTEMAS" And gsRolUsuario <> "GERENTE" Then
+        If gsRolUsuario <> "SISTEMAS" And gsRolUsuario <> "GERENCIA" Then
             FrmPasswordAutoriza.Tag = ""
             FrmPasswordAutoriza.ShowDialog()
             If FrmPasswordAutoriza.Tag <> "SI" Then
@@ -608,7 +607,7 @@ Public Class FrmCitasSolicitadas
 
     Private Sub xAsignaEspecialidad_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xAsignaEspecialidad.SelectedIndexChanged
 
-        If xEspecialidad.Text = "CONSULTA GENERAL" Then
+        If xAsignaEspecialidad.Text = "CONSULTA GENERAL" Then
             CargaOOGG()
         Else
             CargaEspecialistas()
@@ -752,5 +751,15 @@ Public Class FrmCitasSolicitadas
         ' Disabling the grid keeps CurrentRow fixed while the panel is open. Aceptar and Cancelar
         ' re-enable it.
         xLista.Enabled = False
+    End Sub
+
+    Private Sub xLimpiar_Click(sender As Object, e As EventArgs) Handles xLimpiar.Click
+        xFiltroStatus.Text = "PENDIENTES"
+        xEspecialidad.Text = "TODAS"
+        xSucursal.Text = "TODAS"
+        xTelefono.Text = ""
+        xNombre.Text = ""
+        xFecha.Checked = False
+        LlenaGrid()
     End Sub
 End Class

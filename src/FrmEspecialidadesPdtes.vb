@@ -378,15 +378,16 @@ Public Class FrmEspecialidadesPdtes
 
         For Each xlRdr As DataGridViewRow In Me.xLista.SelectedRows
 
-            lID = xlRdr.Cells("id").Value
+            lID = xlRdr.Cells("Ren").Value
 
-            sSQL = "UPDATE FMSCITASSOLICITUD  SET ESTATUS='ASIGNADA' WHERE id=" & lID
+            sSQL = "UPDATE FmsPendientesEsp SET regStatus='RESTAURADA' WHERE id=@id"
             Dim SAD As New SqlCommand(sSQL, xConn)
+            SAD.Parameters.AddWithValue("@id", lID)
             Try
                 xConn.Open()
                 SAD.ExecuteNonQuery()
 
-                iContador = GrabaLog(Today(), Now(), gsSucursal, Format(Today(), "yyyy-MM-dd"), 0, 0, "SOLICITUD MARCADA ASIGNADA", " ", 1, "", gsUsuario, "", "")
+                iContador = GrabaLog(Today(), Now(), gsSucursal, Format(Today(), "yyyy-MM-dd"), 0, 0, "PENDIENTE RESTAURADA", " ", 1, "", gsUsuario, "", "")
             Catch ex As Exception
                 MsgBox("ERROR " & Err.Description)
             End Try
@@ -576,7 +577,7 @@ Public Class FrmEspecialidadesPdtes
     End Sub
 
     Private Sub xAsignaEspecialidad_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xAsignaEspecialidad.SelectedIndexChanged
-        If xEspecialidad.Text = "CONSULTA GENERAL" Then
+        If xAsignaEspecialidad.Text = "CONSULTA GENERAL" Then
             Call CargaOOGG()
 
         Else
@@ -703,5 +704,10 @@ Public Class FrmEspecialidadesPdtes
         panelEspecialidad.Visible = False
         xAsignaEspecialidad.Text = ""
         xAsignaDentista.Text = ""
+    End Sub
+
+    Private Sub xLimpiar_Click(sender As Object, e As EventArgs) Handles xLimpiar.Click
+        Limpiar()
+        Call LlenaGrid()
     End Sub
 End Class

@@ -260,4 +260,49 @@ Public Class FrmListaEspera
     Private Sub xRefrescar_Click(sender As Object, e As EventArgs) Handles xRefrescar.Click
         CargaGrid()
     End Sub
+
+    Private Sub Menu_Cancelar_Click(sender As Object, e As EventArgs) Handles Menu_Cancelar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Mnu_RetirarCliente_Click(sender As Object, e As EventArgs) Handles Mnu_RetirarCliente.Click
+        If xLista.CurrentRow Is Nothing Then Exit Sub
+        RetiraPaciente()
+        CargaGrid()
+    End Sub
+
+    ''' <summary>
+    ''' Takes the selected patient off the waiting list.
+    ''' </summary>
+    Public Sub RetiraPaciente()
+        Dim sSql As String = "DELETE FROM fmsListaEspera WHERE telefono=@telefono AND pac_nombre=@nombre AND fecha=@fecha AND sucursal=@sucursal"
+        Dim Conex As New SqlConnection(gsConexion)
+        Dim Codi As New SqlCommand(sSql, Conex)
+        Codi.Parameters.AddWithValue("@telefono", xLista.CurrentRow.Cells("TELEFONO").Value & "")
+        Codi.Parameters.AddWithValue("@nombre", xLista.CurrentRow.Cells("NOMBRE PACIENTE").Value & "")
+        Codi.Parameters.AddWithValue("@fecha", Format(xLista.CurrentRow.Cells("FECHA DESEADA").Value, "yyyy-MM-dd"))
+        Codi.Parameters.AddWithValue("@sucursal", xLista.CurrentRow.Cells("SUCURSAL").Value & "")
+        Try
+            Conex.Open()
+            Codi.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("ERROR " & ex.Message)
+        End Try
+        Conex.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Hands the selected patient to the agenda's assign panel; Asignar Cita books it and takes it
+    ''' off the list.
+    ''' </summary>
+    Private Sub Mnu_AsignarCita_Click(sender As Object, e As EventArgs) Handles Mnu_AsignarCita.Click
+        If xLista.CurrentRow Is Nothing Then Exit Sub
+        FrmAgDetalle.xMensajeCopia.Text = "Seleccione el lugar donde se asignará la cita y luego presione Asignar Cita"
+        FrmAgDetalle.pMensajecopiando.Visible = True
+        FrmAgDetalle.pMensajecopiando.BringToFront()
+        FrmAgDetalle.panelPeriodos.Visible = False
+        FrmAgDetalle.xPeriodos.Text = 1
+        FrmAgDetalle.pMensajecopiando.Tag = Me.Name
+        Me.Visible = False
+    End Sub
 End Class

@@ -51,7 +51,7 @@ Public Class FrmNoConfirmados
             Case "EN PENDIENTES"
                 ls_sql = ls_sql & " regStatus ='EN PENDIENTES' "
             Case "NO CONFIRMADAS", "NOCONFIRMADAS"
-                ls_sql = ls_sql & " regStatus ='NOCONFIRMADAS' "
+                ls_sql = ls_sql & " regStatus ='NO CONFIRMADA' "
         End Select
 
         If xTelefono.Text <> "" Then
@@ -374,6 +374,19 @@ Public Class FrmNoConfirmados
         End Try
         cnn.Close()
         cmd = Nothing
+        Call LlenaGrid()
+    End Sub
+
+    Private Sub SalirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalirToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub xLimpiar_Click(sender As Object, e As EventArgs) Handles xLimpiar.Click
+        xTelefono.Text = ""
+        xNombre.Text = ""
+        xSucursal.Text = "TODAS"
+        xFiltroStatus.Text = "TODAS"
+        xFecha.Value = Today
         Call LlenaGrid()
     End Sub
 End Class

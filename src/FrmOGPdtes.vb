@@ -51,12 +51,11 @@ Public Class FrmOGPdtes
         Dim lsWhere As String
 
         lsWhere = ""
-        ' The status filter is ANDed onto the fixed PENDIENTE condition, so a row must satisfy
-        ' both.
+        ' Pending rows by default; a chosen status replaces that condition.
         lsSQL = "SELECT * from FMSOGPDTES where regstatus ='PENDIENTE' "
 
         If xFiltroStatus.Text <> "" Then
-            lsWhere = lsWhere + " And regstatus=@regstatus"
+            lsSQL = "SELECT * from FMSOGPDTES where regstatus=@regstatus"
         End If
 
         conn = New SqlConnection(gsConexion)
@@ -78,6 +77,10 @@ Public Class FrmOGPdtes
     End Sub
 
     Private Sub RefrescarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RefrescarToolStripMenuItem.Click
+        LlenaGrid()
+    End Sub
+
+    Private Sub xFiltrar_Click(sender As Object, e As EventArgs) Handles xFiltrar.Click
         LlenaGrid()
     End Sub
 End Class

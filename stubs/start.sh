@@ -45,11 +45,11 @@ fi
 
 if [ ! -f "$data/whatsapp.pfx" ]; then
   openssl req -x509 -newkey rsa:2048 -nodes -keyout "$data/whatsapp.key" -out "$data/whatsapp.crt" -days 3650 \
-    -subj "/CN=127.0.0.1" -addext "subjectAltName=IP:127.0.0.1" >/dev/null 2>&1
+    -subj "/CN=127.0.0.1/O=SIGC $(date +%s%N)" -addext "subjectAltName=IP:127.0.0.1" >/dev/null 2>&1
   openssl pkcs12 -export -out "$data/whatsapp.pfx" -inkey "$data/whatsapp.key" -in "$data/whatsapp.crt" -passout pass: >/dev/null 2>&1
-  cert-sync --quiet "$data/whatsapp.crt"
 fi
 if ! listening $wa_port; then
+  cert-sync --quiet --user "$data/whatsapp.crt"
   dotnet build "$here/WhatsAppStandIn" -c Release -o "$data/whatsapp" >"$data/whatsapp-build.log" 2>&1
   nohup dotnet "$data/whatsapp/WhatsAppStandIn.dll" $wa_port "$data/whatsapp.pfx" "$wa_key" "$data/whatsapp.jsonl" \
     >"$data/whatsapp.log" 2>&1 &
