@@ -239,7 +239,7 @@ Public Class FrmEspecialidadesPdtes
 
 
         If xLista.RowCount = 0 Then Exit Sub
-        iNumSeleccion = xLista.GetCellCount(DataGridViewElementStates.Selected)
+        iNumSeleccion = xLista.SelectedCells.Count
         If iNumSeleccion = 0 Then Exit Sub
         ' A bulk change is refused when every cell is selected and the grid has more than one row.
         ' A grid with a single row may still be changed.
@@ -442,7 +442,7 @@ Public Class FrmEspecialidadesPdtes
         Dim iNumSeleccion As Integer
 
         If xLista.RowCount = 0 Then Exit Sub
-        iNumSeleccion = xLista.GetCellCount(DataGridViewElementStates.Selected)
+        iNumSeleccion = xLista.SelectedCells.Count
         If iNumSeleccion = 0 Then Exit Sub
         If xLista.AreAllCellsSelected(True) = True And xLista.RowCount > 1 Then
             MsgBox("Están seleccionadas todas las celdas, por favor solo seleccione las celdas que desea cambiar de estatus")

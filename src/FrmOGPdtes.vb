@@ -83,4 +83,10 @@ Public Class FrmOGPdtes
     Private Sub xFiltrar_Click(sender As Object, e As EventArgs) Handles xFiltrar.Click
         LlenaGrid()
     End Sub
+
+    Private Sub BuscarCitasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BuscarCitasToolStripMenuItem.Click
+        ' The filters are off until asked for.
+        panelGeneral.Enabled = True
+        panelBuscar.Visible = True
+    End Sub
 End Class

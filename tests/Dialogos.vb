@@ -12,6 +12,8 @@ Public Class Dialogos
     Public ReadOnly Fallas As New List(Of String)
     Private ReadOnly xReloj As New Timer With {.Interval = 50}
     Private ReadOnly xAcciones As New Dictionary(Of String, Action(Of Form))
+    ' When each unanswered dialog was first seen: after 20 seconds it is closed as a failure.
+    Private ReadOnly xVistos As New Dictionary(Of Form, Date)
 
     Public Sub New()
         AddHandler xReloj.Tick, AddressOf Revisa
@@ -38,10 +40,12 @@ Public Class Dialogos
                 Mensajes.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
                 f.DialogResult = DialogResult.Yes
                 f.Close()
-            ElseIf xAcciones.ContainsKey(f.Name) Then
-                Dim xAccion As Action(Of Form) = xAcciones(f.Name)
+            ElseIf xAcciones.ContainsKey(f.Name) OrElse xAcciones.ContainsKey(f.Text) Then
+                ' By the form's name, or by its title (an InputBox).
+                Dim lsClave As String = If(xAcciones.ContainsKey(f.Name), f.Name, f.Text)
+                Dim xAccion As Action(Of Form) = xAcciones(lsClave)
                 Dim xForma As Form = f
-                xAcciones.Remove(f.Name)
+                xAcciones.Remove(lsClave)
                 ' Run after this tick, so that the timer goes on ticking inside the dialogs the
                 ' answer opens.
                 f.BeginInvoke(New MethodInvoker(Sub()
@@ -52,6 +56,12 @@ Public Class Dialogos
                                                         xForma.Close()
                                                     End Try
                                                 End Sub))
+            ElseIf f.Modal Then
+                If Not xVistos.ContainsKey(f) Then xVistos(f) = Now
+                If Now > xVistos(f).AddSeconds(20) Then
+                    Fallas.Add("sin respuesta: " & f.Name)
+                    f.Close()
+                End If
             End If
         Next
     End Sub
