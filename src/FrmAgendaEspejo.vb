@@ -870,4 +870,12 @@ Public Class FrmAgendaEspejo
         FrmEspaciosOcupados.lblEncabezado.Text = "CONSULTANDO ESPECIALIDADES"
         FrmEspaciosOcupados.Show()
     End Sub
+
+    Private Sub RESERVA_ESPECIALIDAD_Click(sender As Object, e As EventArgs) Handles RESERVA_ESPECIALIDAD.Click
+        CambiaStatus("RESERVADO AUDITORIA", 1, "RESERVAR")
+    End Sub
+
+    Private Sub OcupacionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OcupaciónToolStripMenuItem.Click
+        FrmCuentaEspacios.Show()
+    End Sub
 End Class

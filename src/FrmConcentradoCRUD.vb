@@ -107,7 +107,6 @@ Public Class FrmConcentradoCRUD
         Dim sHoraFin As String = xHoraFin.Text
         Dim sHoras As String = xHoras.Text
 
-        ' LISTA is not part of this update, so editing never changes the stored comment.
         sSQL = "UPDATE FMSCONCENTRADO" & _
                " SET ANIO=@ANIO, " & _
                "MES_NUM=@MES_NUM, " & _
@@ -117,6 +116,7 @@ Public Class FrmConcentradoCRUD
                "especialista=" & _
                "@ESPECIALISTA, " & _
                "clinica=@CLINICA," & _
+               "LISTA=@LISTA, " & _
                "INICIO=@INICIO, " & _
                "FIN=@FIN, " & _
                "HORAS=@HORAS" & _
@@ -130,6 +130,7 @@ Public Class FrmConcentradoCRUD
         myCommand.Parameters.AddWithValue("@ESPECIALIDAD", sEspecialidad)
         myCommand.Parameters.AddWithValue("@ESPECIALISTA", sEspecialista)
         myCommand.Parameters.AddWithValue("@CLINICA", sClinica)
+        myCommand.Parameters.AddWithValue("@LISTA", sLista)
         myCommand.Parameters.AddWithValue("@INICIO", sHoraInicio)
         myCommand.Parameters.AddWithValue("@FIN", sHoraFin)
         myCommand.Parameters.AddWithValue("@HORAS", sHoras)

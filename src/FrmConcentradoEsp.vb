@@ -609,4 +609,8 @@ Public Class FrmConcentradoEsp
         xFiltrar.PerformClick()
 
     End Sub
+
+    Private Sub SalirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalirToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

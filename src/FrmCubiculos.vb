@@ -29,6 +29,7 @@ Public Class FrmCubiculos
     End Sub
 
     Private Sub MenuAgregar_Click(sender As Object, e As EventArgs) Handles MenuAgregar.Click
+        lblAccion.Text = "AGREGAR"
         Limpiar()
         pCapturar.Visible = True
     End Sub
@@ -321,5 +322,29 @@ Public Class FrmCubiculos
     Private Sub xCancelar_Click(sender As Object, e As EventArgs) Handles xCancelar.Click
         ' The panel is only hidden here. Its fields are reset when Agregar opens it again.
         pCapturar.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The selected shift in the capture panel, saved by Guarda_Modificar.
+    ''' </summary>
+    Private Sub MenuModificar_Click(sender As Object, e As EventArgs) Handles MenuModificar.Click
+        If xLista.CurrentRow Is Nothing Then Exit Sub
+        Dim xRen As DataGridViewRow = xLista.CurrentRow
+        xSelClinicas.Text = xRen.Cells("id_clinica").Value & "-" & xRen.Cells("nombre_clinica").Value
+        xSelCubiculo.Text = xRen.Cells("cubiculo").Value
+        xSelTurno.Text = xRen.Cells("turno").Value
+        xHoraInicio.Text = xRen.Cells("horainicio").Value
+        xHoraFin.Text = xRen.Cells("horafin").Value
+        xHoraUltima.Text = xRen.Cells("ultimacita").Value
+        xSelOG.Text = xRen.Cells("id_OG").Value & "-" & xRen.Cells("nombre_og").Value
+        xOGid.Text = xRen.Cells("id_OG").Value
+        xSelHoraComida.Text = xRen.Cells("horaComida").Value
+        xSelDescanso.Text = xRen.Cells("diaDescanso").Value
+        lblAccion.Text = "MODIFICAR"
+        pCapturar.Visible = True
+    End Sub
+
+    Private Sub MenuSalir_Click(sender As Object, e As EventArgs) Handles MenuSalir.Click
+        Me.Close()
     End Sub
 End Class

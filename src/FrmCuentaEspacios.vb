@@ -147,4 +147,8 @@ Public Class FrmCuentaEspacios
         xClinica.Text = "TODAS"
         xEstatus.Text = "TODO"
     End Sub
+
+    Private Sub MnuSalir_Click(sender As Object, e As EventArgs) Handles MnuSalir.Click
+        Me.Close()
+    End Sub
 End Class

@@ -146,7 +146,11 @@ Public Class FrmDoctoresCat
     End Sub
 
     Private Sub MnuNuevo_Click(sender As Object, e As EventArgs) Handles MnuNuevo.Click
-
+        Limpiar()
+        xID.Text = ""
+        xmsgAccion.Text = "NUEVO"
+        panel_Datos.Enabled = True
+        panel_Filtro.Enabled = False
     End Sub
 
     Private Sub xLista_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles xLista.CellContentClick

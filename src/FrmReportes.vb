@@ -92,7 +92,7 @@ Public Class FrmReportes
     End Sub
 
     Private Sub Mnu_EspecialidadesConc_Click(sender As Object, e As EventArgs) Handles Mnu_EspecialidadesConc.Click
-        FrmEspecsConcentrado.Show()
+        FrmConcentradoEsp.Show()
     End Sub
 
     Private Sub MenuProyeccion_Click(sender As Object, e As EventArgs) Handles MenuProyeccion.Click

@@ -86,4 +86,7 @@ Public Class FrmTicket_Agregar
         oCmd = Nothing
     End Sub
 
+    Private Sub xCancelar_Click(sender As Object, e As EventArgs) Handles xCancelar.Click
+        Me.Close()
+    End Sub
 End Class

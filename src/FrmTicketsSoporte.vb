@@ -84,4 +84,8 @@ Public Class FrmTicketsSoporte
     Private Sub MenuAbrirTicket_Click(sender As Object, e As EventArgs) Handles MenuAbrirTicket.Click
         FrmTicket_Agregar.ShowDialog()
     End Sub
+
+    Private Sub SalirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalirToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

@@ -26,12 +26,13 @@ Partial Class FrmCalendariosEspecs
         Me.SalirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PorClínicaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AgendaEspejoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.xMenuPrincipal.SuspendLayout()
         Me.SuspendLayout()
         '
         'xMenuPrincipal
         '
-        Me.xMenuPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalirToolStripMenuItem, Me.ToolStripMenuItem1, Me.PorClínicaToolStripMenuItem})
+        Me.xMenuPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalirToolStripMenuItem, Me.ToolStripMenuItem1, Me.PorClínicaToolStripMenuItem, Me.AgendaEspejoToolStripMenuItem})
         Me.xMenuPrincipal.Location = New System.Drawing.Point(0, 0)
         Me.xMenuPrincipal.Name = "xMenuPrincipal"
         Me.xMenuPrincipal.Size = New System.Drawing.Size(800, 24)
@@ -56,6 +57,12 @@ Partial Class FrmCalendariosEspecs
         Me.PorClínicaToolStripMenuItem.Size = New System.Drawing.Size(76, 20)
         Me.PorClínicaToolStripMenuItem.Text = "Por Clínica"
         '
+        'AgendaEspejoToolStripMenuItem
+        '
+        Me.AgendaEspejoToolStripMenuItem.Name = "AgendaEspejoToolStripMenuItem"
+        Me.AgendaEspejoToolStripMenuItem.Size = New System.Drawing.Size(96, 20)
+        Me.AgendaEspejoToolStripMenuItem.Text = "Agenda Espejo"
+        '
         'FrmCalendariosEspecs
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -74,4 +81,5 @@ Partial Class FrmCalendariosEspecs
     Friend WithEvents SalirToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents PorClínicaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AgendaEspejoToolStripMenuItem As ToolStripMenuItem
 End Class
