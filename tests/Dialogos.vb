@@ -82,6 +82,15 @@ Public MustInherit Class PruebaSIGC
     Protected ReadOnly Avisos As New Dialogos
 
     Protected Sub New()
+        Cierra()
+        gsUsuario = "" : gsRolUsuario = "" : gsSucursal = "" : gsApiKey = ""
+    End Sub
+
+    ''' <summary>Disposes every form of the program, so none is left for the finalizer.</summary>
+    Private Shared Sub Cierra()
+        For Each xAbierta As Form In Application.OpenForms.Cast(Of Form).ToList
+            xAbierta.Dispose()
+        Next
         Dim xFormas As Object = Proyecto.Forms
         For Each xCampo In xFormas.GetType.GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             Dim xForma As Form = TryCast(xCampo.GetValue(xFormas), Form)
@@ -90,11 +99,11 @@ Public MustInherit Class PruebaSIGC
                 xCampo.SetValue(xFormas, Nothing)
             End If
         Next
-        gsUsuario = "" : gsRolUsuario = "" : gsSucursal = "" : gsApiKey = ""
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Avisos.Dispose()
+        Cierra()
         Assert.Empty(Avisos.Fallas)
     End Sub
 
