@@ -482,8 +482,7 @@ Partial Public Class FrmAgDetalle
     End Sub
 
     Private Sub COPIARTELEFONO_Click(sender As Object, e As EventArgs) Handles COPIARTELEFONO.Click
-        If xLista.Rows.Count = 0 OrElse xLista.CurrentCell.ColumnIndex < 4 Then Exit Sub
-        SacaDatos(xFechaConsulta.Tag, xSucursal.Text, xLista.CurrentCell.ColumnIndex - 3, xLista.CurrentRow.Cells(2).Value)
+        If Not CitaActual() Then Exit Sub
         If dato_telefono.Text = "" Then
             MsgBox("La cita no tiene teléfono")
             Exit Sub
@@ -857,18 +856,8 @@ Partial Public Class FrmAgDetalle
     ''' </summary>
     Private Sub BuscaEnElDia()
         Dim lsSql As String = "SELECT periodo, cubiculo FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND id_cita<>'' AND orden=1 AND "
-        lsSql &= If(xCampoaBuscar.Text = "TELEFONO", "telefono", "cliente_nombre") & " LIKE @dato ORDER BY periodo, cubiculo"
-        Dim xTabla As New DataTable
-        Dim comm As New SqlCommand(lsSql, New SqlConnection(gsConexion))
-        comm.Parameters.AddWithValue("@fecha", If(xFechaConsulta.Tag, ""))
-        comm.Parameters.AddWithValue("@sucursal", xSucursal.Text)
-        comm.Parameters.AddWithValue("@dato", "%" & xDatoBuscado.Text & "%")
-        Try
-            Call New SqlDataAdapter(comm).Fill(xTabla)
-        Catch ex As Exception
-            MsgBox("ERROR " & ex.Message)
-            Exit Sub
-        End Try
+        lsSql &= If(xCampoaBuscar.Text = "TELEFONO", "telefono", "cliente_nombre") & " LIKE @nombre ORDER BY periodo, cubiculo"
+        Dim xTabla As DataTable = DatosDelDia(lsSql, "%" & xDatoBuscado.Text & "%")
         If miBuscado + 1 >= xTabla.Rows.Count Then
             MsgBox(If(miBuscado < 0, "No se encontró el paciente en el día", "No hay más coincidencias en el día"))
             miBuscado = -1
