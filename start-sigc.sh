@@ -10,4 +10,4 @@ mkdir -p "$HOME/Desktop"
 if [ -n "$DISPLAY" ]; then
   exec mono src/bin/Debug/net48/SIGC.exe
 fi
-exec xvfb-run -a -s "-screen 0 1280x1024x24" sh -c 'openbox >/dev/null 2>&1 & exec mono src/bin/Debug/net48/SIGC.exe'
+exec xvfb-run -a -s "-screen 0 1920x1080x24" sh -c 'openbox >/dev/null 2>&1 & exec mono src/bin/Debug/net48/SIGC.exe'

@@ -894,20 +894,21 @@ Partial Public Class FrmAgDetalle
         Return xTabla
     End Function
 
-    Private Sub LlenaResumen(xGrid As DataGridView, psColumna As String)
+    ''' <summary>The shown day's slots that meet psCondicion, counted by psColumna.</summary>
+    Private Sub LlenaResumen(xGrid As DataGridView, psColumna As String, psCondicion As String)
         xGrid.Rows.Clear()
-        For Each xRen As DataRow In DatosDelDia("SELECT " & psColumna & ", COUNT(*) AS TOTAL FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND orden=1 GROUP BY " & psColumna & " ORDER BY " & psColumna).Rows
+        For Each xRen As DataRow In DatosDelDia("SELECT " & psColumna & ", COUNT(*) AS TOTAL FROM fsAgendaCitas WHERE fecha=@fecha AND sucursal=@sucursal AND " & psCondicion & " GROUP BY " & psColumna & " ORDER BY " & psColumna).Rows
             xGrid.Rows.Add(If(xRen(0) & "" = "", "(SIN " & psColumna.ToUpper & ")", xRen(0)), xRen(1))
         Next
     End Sub
 
     Private Sub xMenuCalificaciones_Click(sender As Object, e As EventArgs) Handles xMenuCalificaciones.Click
-        LlenaResumen(xListaCalifs, "calificacion")
+        LlenaResumen(xListaCalifs, "calificacion", "id_cita<>'' AND orden=1")
         MuestraPanel(pResumenCalifs)
     End Sub
 
     Private Sub OcupacionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OcupaciónToolStripMenuItem.Click
-        LlenaResumen(xListaOcupacion, "estado")
+        LlenaResumen(xListaOcupacion, "estado", "1=1")
         MuestraPanel(pResumenOcupa)
     End Sub
 
@@ -1042,11 +1043,11 @@ Partial Public Class FrmAgDetalle
     End Sub
 
     Private Sub xRepMasivos_Click(sender As Object, e As EventArgs) Handles xRepMasivos.Click
-        ExportaDia("id_cita<>'' AND orden=1 AND especialidad IN ('CONSULTA GENERAL','')", "MasivosConsultaGeneral.xlsx")
+        ExportaDia("id_cita<>'' AND orden=1 AND estado<>'CANCELADA' AND especialidad IN ('CONSULTA GENERAL','')", "MasivosConsultaGeneral.xlsx")
     End Sub
 
     Private Sub xRepMasivosEsp_Click(sender As Object, e As EventArgs) Handles xRepMasivosEsp.Click
-        ExportaDia("id_cita<>'' AND orden=1 AND especialidad NOT IN ('CONSULTA GENERAL','')", "MasivosEspecialidades.xlsx")
+        ExportaDia("id_cita<>'' AND orden=1 AND estado<>'CANCELADA' AND especialidad NOT IN ('CONSULTA GENERAL','')", "MasivosEspecialidades.xlsx")
     End Sub
 
     Private Sub xReporte_xConfirmar_Click(sender As Object, e As EventArgs) Handles xReporte_xConfirmar.Click

@@ -130,11 +130,12 @@ Public Class FrmConsultasPx
 
     Private Sub Mnu_CambiarFechaCita_Click(sender As Object, e As EventArgs) Handles Mnu_CambiarFechaCita.Click
         If MsgBox("¿Desea cambiar la fecha de la cita?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            ' Hides this window and FrmBuscaCte and shows the notice on FrmAgDetalle, so staff can
+            ' Closes this window and FrmBuscaCte and shows the notice on FrmAgDetalle, so staff can
             ' pick the new slot on the schedule.
+            FrmAgDetalle.pMensajecopiando.Tag = ""
             FrmAgDetalle.pMensajecopiando.Visible = True
-            Me.Visible = False
-            FrmBuscaCte.Visible = False
+            Me.Close()
+            FrmBuscaCte.Close()
             MsgBox("Seleccione la fecha, cubículo y horario de la nueva cita. De clic en la celda correspondiente y luego doble clic en la leyenda Asignar la cita")
         End If
 

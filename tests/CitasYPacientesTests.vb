@@ -119,13 +119,21 @@ Public Class CitasYPacientesTests
                                           xBusca.xTelefono.Text = "5544445555"
                                           xBusca.xBuscaCte.PerformClick()
                                           Avisos.AlAbrir("FrmConsultasPx", Sub(c)
-                                                                               liCitas = CType(c, FrmConsultasPx).xLista.Rows.Count
-                                                                               c.Close()
+                                                                               Dim xConsultas As FrmConsultasPx = c
+                                                                               liCitas = xConsultas.xLista.Rows.Count
+                                                                               GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(xConsultas.xLista, {New DataGridViewCellEventArgs(1, 0)})
+                                                                               xConsultas.Mnu_CambiarFechaCita.PerformClick()
                                                                            End Sub)
                                           xBusca.xAceptar.PerformClick()
-                                          xBusca.Close()
                                       End Sub)
+        ' An earlier hand-off left unfinished; Cambiar fecha moves this appointment all the same.
+        xAgenda.pMensajecopiando.Tag = "FrmCitasSolicitadas"
         xAgenda.xMenuBuscaPx.PerformClick()
+        Assert.True(xAgenda.Enabled And xAgenda.pMensajecopiando.Visible)
+        Selecciona(xAgenda, 2, 35)
+        xAgenda.xConfirmaMover.PerformClick()
+        Assert.Equal("RIOS JUAN", Slot(Today, "LINDAVISTA", 2, 35, "cliente_nombre"))
+        Assert.Equal("", Slot(Today, "LINDAVISTA", 1, 30, "cliente_nombre"))
         Avisos.AlAbrir("FrmPxHistorico", Sub(h)
                                              Dim xHistorico As FrmPxHistorico = h
                                              Assert.Equal(1, xHistorico.xLista_Agenda.Rows.Count)
@@ -144,12 +152,11 @@ Public Class CitasYPacientesTests
                                              xHistorico.MnuEditaNota.PerformClick()
                                              xHistorico.Close()
                                          End Sub)
-        Selecciona(xAgenda, 1, 30)
         xAgenda.HistóricoToolStripMenuItem.PerformClick()
 
         Assert.Equal(1, liCitas)
         Assert.Equal("LLAMAR EN LA TARDE", Escalar("SELECT COMENTARIO FROM fmsPxComentarios WHERE TELEFONO='5544445555'"))
-        Assert.Equal("TRAE ESTUDIOS", Slot(Today, "LINDAVISTA", 1, 30, "notas"))
+        Assert.Equal("TRAE ESTUDIOS", Slot(Today, "LINDAVISTA", 2, 35, "notas"))
     End Sub
 
     <Fact>

@@ -49,14 +49,19 @@ Public Class PanelesTests
         Cita(xAgenda, ldDia, "LINDAVISTA", 1, 7, "RITA LUZ", "5500001217")
         Escalar("UPDATE fsAgendaCitas SET estado='PACIENTE SE LE ENVIÓ WHATSAPP', calificacion='PX MOLESTO' WHERE telefono='5500001207'")
         xAgenda.LlenaGrid()
+        Selecciona(xAgenda, 2, 3)
+        xAgenda.COMIDA_STATUS.PerformClick()
 
         xAgenda.xMenuCalificaciones.PerformClick()
         Assert.Contains(xAgenda.xListaCalifs.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells(0).Value = "PX MOLESTO" AndAlso r.Cells(1).Value = 1)
+        ' Free slots have no rating either, but only appointments are counted.
+        Assert.Contains(xAgenda.xListaCalifs.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells(0).Value = "(SIN CALIFICACION)" AndAlso r.Cells(1).Value = 1)
         Clic(xAgenda.xMensajepx)
         Assert.False(xAgenda.pResumenCalifs.Visible)
 
         xAgenda.OcupaciónToolStripMenuItem.PerformClick()
         Assert.Contains(xAgenda.xListaOcupacion.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells(0).Value = "CITA POR CONFIRMAR" AndAlso r.Cells(1).Value = 1)
+        Assert.Contains(xAgenda.xListaOcupacion.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells(0).Value = "COMIDA" AndAlso r.Cells(1).Value = 1)
         Assert.True(xAgenda.pResumenOcupa.Right <= xAgenda.ClientSize.Width)
         Clic(xAgenda.xCerrarOcupa)
         Assert.False(xAgenda.pResumenOcupa.Visible)

@@ -9,7 +9,7 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 export MONO_IOMAP=all LANG=es_MX.UTF-8
 mkdir -p "$HOME/Desktop"
 set +e
-timeout 2400 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+timeout 2400 xvfb-run -a -s "-screen 0 1920x1080x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/bin/Debug/net48/SIGC.Tests.dll -noshadow -parallel none -verbose | tee /tmp/sigc-tests.log
 rc=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/sigc-tests.log |
