@@ -129,7 +129,7 @@ Partial Public Class FrmAgDetalle
         GRABACALIFICACION("NO ASISTIÓ")
     End Sub
 
-    Private Sub xCalendario_DoubleClick(sender As Object, e As EventArgs) Handles xCalendario.DoubleClick
+    Private Sub xCalendario_DoubleClick(sender As Object, e As EventArgs) Handles xCalendario.DoubleClick, xCalendario.MouseDoubleClick
         ' Double-clicking the calendar acts as pressing the accept-date button.
         xAceptaFecha.PerformClick()
     End Sub

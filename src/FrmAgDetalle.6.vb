@@ -20,6 +20,11 @@ Partial Public Class FrmAgDetalle
                                            VACACIONES_STATUS, RESERVA_ESPECIALIDAD, AMERICAATONALToolStripMenuItem, KARLAMORENOToolStripMenuItem}
             xItem.Visible = lbCambiaEstatus
         Next
+        ' Reception's own items, hidden in the designer, are shown to every role.
+        CONSULTAGENERALToolStripMenuItem1.Visible = True
+        CAMBIARCITA_ACCION.Visible = True
+        EDITARPACIENTE_ACCION.Visible = True
+        AGENDANUEVA_ACCION.Visible = True
 
         ' Colour legend: one row per status, painted by xListaColores_CellFormatting.
         If xListaColores.Rows.Count = 0 Then
@@ -494,6 +499,36 @@ Partial Public Class FrmAgDetalle
 
     Private Sub xLista_Click(sender As Object, e As EventArgs) Handles xLista.Click
         ResetTimer()
+    End Sub
+
+    ' ---- Events that call for nothing more: drop-down parents, labels, paints, grid clicks ----
+    ' (xMenuExcel.DoubleClick is never raised: DoubleClickEnabled is off.)
+    Private Sub SinAccion_Click(sender As Object, e As EventArgs) Handles LIBRE_STATUS.Click, DESCANSO_STATUS.Click, VACANTE__MENU.Click,
+            RESERVAR_STATUS.Click, BLOQUEARCELDAS_ACCION.Click, CALIFICACITA_ACCION.Click, EspecsPendtesMenu.Click, xMenuNoConfirmados.Click,
+            xMenuVerConteo.Click, xMensajeCopia.Click, xMenuExcel.DoubleClick
+
+    End Sub
+
+    Private Sub SinAccion_Paint(sender As Object, e As PaintEventArgs) Handles Datos_Cita.Paint, pScore.Paint
+
+    End Sub
+
+    ' A date is taken only by Seleccionar Fecha or a double click; xMesActual is disabled.
+    Private Sub SinAccion_DateChanged(sender As Object, e As DateRangeEventArgs) Handles xCalendario.DateChanged, xMesActual.DateChanged
+
+    End Sub
+
+    Private Sub SinAccion_KeyUp(sender As Object, e As KeyEventArgs) Handles xDatoBuscado.KeyUp
+
+    End Sub
+
+    Private Sub SinAccion_Celda(sender As Object, e As DataGridViewCellEventArgs) Handles xLista.CellContentClick, xLista.RowEnter,
+            xLConteoCitas.CellContentClick, xListaColores.CellContentClick, xListaXClinica.CellContentClick
+
+    End Sub
+
+    Private Sub SinAccion_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles xLConteoCitas.CellFormatting, xListaXClinica.CellFormatting
+
     End Sub
 
     Private Sub xListaColores_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles xListaColores.CellFormatting

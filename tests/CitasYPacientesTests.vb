@@ -181,6 +181,27 @@ Public Class CitasYPacientesTests
     End Sub
 
     <Fact>
+    Public Sub CambiarLosDatosDeUnaCita()
+        Dim ldDia As Date = Today.AddDays(17)
+        Entra("RECEPCION1", "recep1")
+        Dim xAgenda As FrmAgDetalle = AbreAgenda("CENTRO", ldDia)
+        xAgenda.AgendaCita(Format(ldDia, "yyyy-MM-dd"), "CENTRO", 3, 12, 2, "", "TERE LARA", "5500002712", "CONSULTA GENERAL", "", "VAL", "TELEFONO", "", 0)
+        xAgenda.LlenaGrid()
+        Avisos.AlAbrir("FrmCapturar", Sub(f)
+                                          Dim xCaptura As FrmCapturar = f
+                                          Assert.Equal("TERE LARA", xCaptura.xNombre.Text)
+                                          xCaptura.xNotas.Text = "TRAE RADIOGRAFIA"
+                                          xCaptura.xMedioContacto.Text = "FACEBOOK"
+                                          xCaptura.xGuardar.PerformClick()
+                                      End Sub)
+        Selecciona(xAgenda, 3, 12)
+        Assert.True(xAgenda.CAMBIARCITA_ACCION.Available)
+        xAgenda.CAMBIARCITA_ACCION.PerformClick()
+        Assert.Equal("TRAE RADIOGRAFIA", Slot(ldDia, "CENTRO", 3, 13, "notas"))
+        Assert.Equal("FACEBOOK", Slot(ldDia, "CENTRO", 3, 12, "mediocontacto"))
+    End Sub
+
+    <Fact>
     Public Sub CrearYAsignarUnaSolicitudOCancelarLaEntrega()
         Dim ldDia As Date = Today.AddDays(9)
         Entra("GERENTE1", "gerente1")

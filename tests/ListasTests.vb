@@ -98,6 +98,7 @@ Public Class ListasTests
         Escalar("INSERT INTO fmsogpdtes (Fecha_Captura, Clinica, pac_NombreCompleto, Telefono, regStatus) VALUES (@p0,'MIXCOAC','YA AGENDADO','5500002201','AGENDADO')", Format(Today, "yyyy-MM-dd"))
         Entra("GERENTE1", "gerente1")
         Dim xAgenda As FrmAgDetalle = AbreAgenda("MIXCOAC", Today)
+        Assert.True(xAgenda.CONSULTAGENERALToolStripMenuItem1.Available)
         xAgenda.CONSULTAGENERALToolStripMenuItem1.PerformClick()
         Dim xPendientes As FrmOGPdtes = Proyecto.Forms.FrmOGPdtes
         Avisos.AlAbrir("FrmOGPdtesAgregar", Sub(f)

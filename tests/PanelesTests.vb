@@ -166,11 +166,12 @@ Public Class PanelesTests
 
     <Fact>
     Public Sub AbrirLasListasConLaFechaYSucursalDeLaAgenda()
-        Entra("GERENTE1", "gerente1")
+        Entra("RECEPCION1", "recep1")
         Dim xAgenda As FrmAgDetalle = AbreAgenda("MIXCOAC", Today.AddDays(2))
         xAgenda.xMenuListaCancelados.PerformClick()
         Assert.Equal(Format(Today.AddDays(2), "yyyy-MM-dd"), Proyecto.Forms.FrmListaCanceladas.xFechaConsulta.Tag)
         Assert.Equal("MIXCOAC", Proyecto.Forms.FrmListaCanceladas.xSucursal.Text)
+        Assert.True(xAgenda.CONSULTAGENERALToolStripMenuItem1.Available)
         xAgenda.CONSULTAGENERALToolStripMenuItem1.PerformClick()
         Assert.Equal("MIXCOAC", Proyecto.Forms.FrmOGPdtes.xSucursal.Text)
         Assert.True(Proyecto.Forms.FrmOGPdtes.Visible)
