@@ -9,8 +9,13 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 export MONO_IOMAP=all LANG=es_MX.UTF-8
 mkdir -p "$HOME/Desktop"
 set +e
-timeout 2400 xvfb-run -a -s "-screen 0 1920x1080x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/bin/Debug/net48/SIGC.Tests.dll -noshadow -parallel none -verbose | tee /tmp/sigc-tests.log
+# The runner runs beside the tests with their config (the connection strings) and no app domain of
+# its own: unloading one at the end can hang Mono when the unload aborts its timer thread.
+bin=tests/bin/Debug/net48
+cp "$packages"/xunit.runner.console/2.9.3/tools/net48/xunit.{console.exe,runner.*.dll} "$bin/"
+cp "$bin/SIGC.Tests.dll.config" "$bin/xunit.console.exe.config"
+timeout 1200 xvfb-run -a -s "-screen 0 1920x1080x24" mono "$bin/xunit.console.exe" \
+  "$bin/SIGC.Tests.dll" -appdomains denied -parallel none -verbose | tee /tmp/sigc-tests.log
 rc=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/sigc-tests.log |
   { read -r t e f s && echo "$((t - e - f - s)) passed, $((e + f)) failed, $s skipped"; }
