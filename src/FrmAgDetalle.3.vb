@@ -79,6 +79,8 @@ Partial Public Class FrmAgDetalle
                     Catch ex As Exception
                         MsgBox("ERROR " & Err.Description)
                         gsEditando = ""
+                    Finally
+                        cn.Close()
                     End Try
                     ' For appointments longer than one period, the slots with orden other than 1
                     ' are freed. With a duration of 3, the orden=1 slot stays CANCELADA and the
@@ -106,6 +108,8 @@ Partial Public Class FrmAgDetalle
                         Catch ex As Exception
                             MsgBox("ERROR " & Err.Description)
                             gsEditando = ""
+                        Finally
+                            cn2.Close()
                         End Try
                     End If
                     ' LlenaGrid rebuilds the rows, so the current position is saved first and
@@ -193,6 +197,8 @@ Partial Public Class FrmAgDetalle
         cmdx.Parameters.AddWithValue("@periodo", piPeriodo)
         cmdx.Parameters.AddWithValue("@cubiculo", piCubiculo)
         Try
+            dato_idcita.Text = ""
+            dato_ClienteNombre.Text = ""
             cn.Open()
             cmd = cmdx.ExecuteReader
             ' Only the first matching row is read into the dato_ boxes. Callers then read the
@@ -223,6 +229,9 @@ Partial Public Class FrmAgDetalle
             cn.Close()
             cmd = Nothing
         Catch ex As Exception
+        Finally
+            If cmd IsNot Nothing Then cmd.Close()
+            cn.Close()
         End Try
     End Sub
     Private Sub CalificarCita(psFecha As String, psSuc As String, piPeriodo As Integer, piCubiculo As Integer, psCalif As String)
