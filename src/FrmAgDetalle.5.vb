@@ -6,7 +6,7 @@ Partial Public Class FrmAgDetalle
     Private Sub xReporteNoAsiste_Click(sender As Object, e As EventArgs) Handles xReporteNoAsiste.Click
         Dim connection As New SqlConnection(gsConexion)
         Dim cmd As SqlCommand
-        Dim reader As SqlDataReader
+        Dim reader As SqlDataReader = Nothing
         Dim sSQL As String = ""
         Dim sTel As String
         Dim sCB As Integer
@@ -77,6 +77,10 @@ Partial Public Class FrmAgDetalle
             vlDesktop = My.Computer.FileSystem.SpecialDirectories.Desktop
             oLibro.saveas(vlDesktop & "\PxNoAsistió.xlsx")
         Catch ex As Exception
+            MsgBox("No se pudo generar el reporte: " & ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            connection.Close()
         End Try
         ' This runs after the Try block, so Excel is shown even when the query or the save raised
         ' an exception.
