@@ -23,7 +23,7 @@ Public Class FrmBuscaCte
     Sub CargaGrid()
         Dim sLoc As String = ""
         Dim sLoc2 As String = ""
-        Dim TL As SqlConnection
+        Dim TL As SqlConnection = Nothing
         Dim TC As SqlCommand
         Dim Adapter As SqlDataAdapter
         Dim DS As DataSet
@@ -90,6 +90,9 @@ Public Class FrmBuscaCte
             xLista.Columns(2).MinimumWidth = 265
             xLista.Columns(3).MinimumWidth = 265
         Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            If TL IsNot Nothing Then TL.Dispose()
         End Try
     End Sub
 
