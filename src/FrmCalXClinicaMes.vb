@@ -22,10 +22,10 @@ Public Class FrmCalXClinicaMes
         Dim primerDiaDelMes As New DateTime(yEleccionFecha.Year, yEleccionFecha.Month, 1)
         Dim ultimoDiaDelMes As New DateTime(yEleccionFecha.Year, yEleccionFecha.Month, DateTime.DaysInMonth(yEleccionFecha.Year, yEleccionFecha.Month))
 
-        ' DatePart counts weeks from Sunday by default, so the row count follows Sunday-start
-        ' weeks.
-        Dim ySemanaPrimerDia As Integer = DatePart(DateInterval.WeekOfYear, primerDiaDelMes)
-        Dim ySemanaUltimoDia As Integer = DatePart(DateInterval.WeekOfYear, ultimoDiaDelMes)
+        ' Weeks are counted from Monday, the same weeks the day loop below walks, so every week
+        ' gets its block of three rows.
+        Dim ySemanaPrimerDia As Integer = DatePart(DateInterval.WeekOfYear, primerDiaDelMes, FirstDayOfWeek.Monday)
+        Dim ySemanaUltimoDia As Integer = DatePart(DateInterval.WeekOfYear, ultimoDiaDelMes, FirstDayOfWeek.Monday)
 
         Dim yNumSemanas As Integer = ySemanaUltimoDia - ySemanaPrimerDia + 1
 
@@ -65,8 +65,8 @@ Public Class FrmCalXClinicaMes
             Dim yFechaRecorre As New DateTime(yEleccionAño, yEleccionMes, yDiaSelect)
             yColumnaDiaSelect = yFechaRecorre.DayOfWeek
 
-            ' Week 1 maps to row index 0 and week 2 to row index 2.
-            yFilaDiaSelect = (yNumSemana * 2) - 1
+            ' Week 1 maps to row index 0 and week 2 to row index 3.
+            yFilaDiaSelect = (yNumSemana * 3) - 2
 
             ' Sunday (0) becomes column 7, and the week advances only after the row was set, so
             ' Sunday closes its Monday-based week row.
