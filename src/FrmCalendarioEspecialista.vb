@@ -39,7 +39,7 @@ Public Class FrmCalendarioEspecialista
             lector = Nothing
         Catch ex As Exception
             mi_conexion.Close()
-            MsgBox("No se encontraron especialistas asignados")
+            MsgBox("Error al cargar especialistas: " & ex.Message)
         End Try
     End Sub
 
@@ -168,7 +168,6 @@ Public Class FrmCalendarioEspecialista
     Private Sub xCalendarioSemanal_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles xCalendarioSemanal.CellFormatting
 
         Dim columna As Integer
-        Dim dia As VariantType
 
 
         If PintarGrid = False Then Exit Sub
@@ -183,13 +182,10 @@ Public Class FrmCalendarioEspecialista
         If e.ColumnIndex = 0 Then Exit Sub
 
 
-        dia = CType(e.Value, Integer)
-
-
         ' Odd columns in even rows are the day-number cells, and these are painted black.
         If columna Mod 2 > 0 Then
             If e.RowIndex Mod 2 = 0 Then
-                If dia.ToString <> "" Then
+                If e.Value IsNot Nothing AndAlso e.Value.ToString <> "" Then
                     e.CellStyle.ForeColor = Color.White
                     e.CellStyle.BackColor = Color.Black
                 End If
