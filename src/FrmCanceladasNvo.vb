@@ -10,7 +10,7 @@ Public Class FrmCanceladasNvo
 
     End Sub
     Public Sub CargaGrid()
-        Dim Conn As SqlClient.SqlConnection
+        Dim Conn As SqlClient.SqlConnection = Nothing
         Dim Comm As SqlClient.SqlCommand
 
         Dim Adp As SqlClient.SqlDataAdapter
@@ -48,7 +48,9 @@ Public Class FrmCanceladasNvo
             xLista.DataSource = Ds.Tables(0).DefaultView
             xLista.Tag = xSql
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            If Conn IsNot Nothing Then Conn.Dispose()
         End Try
     End Sub
 
