@@ -18,9 +18,10 @@ Public Class FrmCapacidadDisponibles
             mCMD.ExecuteNonQuery()
             mConx.Close()
         Catch ex As Exception
-            ' After this message the four tables below are still read and shown, with whatever
-            ' rows they already hold.
+            ' After this message the four tables below are not read or shown, since their
+            ' rows would not match the chosen date.
             MsgBox("Error! " & Err.Description)
+            Exit Sub
         End Try
         'Cargar Capacidad Citas
         mSql = "SELECT * FROM fms_CapacidadCitas Order by Ren"
@@ -56,5 +57,6 @@ Public Class FrmCapacidadDisponibles
         ds = New DataSet()
         da.Fill(ds)
         xDisponibleEspacios.DataSource = ds.Tables(0).DefaultView
+        conx.Close()
     End Sub
 End Class
