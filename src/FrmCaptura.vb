@@ -58,24 +58,27 @@ Public Class FrmCaptura
         lsInserto = lsInserto & _
         " Values(@fecha,@hora,@telefono,@nombre,@camp,@tipo,@resultado,@comentario,@usuario)"
         Try
-            Dim cn As New SqlConnection(gsConexion) : Dim cm As New SqlCommand(lsInserto, cn)
-            ' Date and time are stored as separate formatted strings, yyyy-MM-dd and HH:mm:ss.
-            cm.Parameters.AddWithValue("@fecha", Format(Today(), "yyyy-MM-dd"))
-            cm.Parameters.AddWithValue("@hora", Format(Now(), "HH:mm:ss"))
-            cm.Parameters.AddWithValue("@telefono", txtTelefono.Text)
-            cm.Parameters.AddWithValue("@nombre", txtNombre.Text)
-            cm.Parameters.AddWithValue("@camp", txtCamp.Text)
-            cm.Parameters.AddWithValue("@tipo", txtTipo.Text)
-            cm.Parameters.AddWithValue("@resultado", txtResultado.Text)
-            cm.Parameters.AddWithValue("@comentario", txtComentario.Text)
-            ' Concatenating with "" sends an empty string when gsUsuario is Nothing.
-            cm.Parameters.AddWithValue("@usuario", "" & gsUsuario)
-            cn.Open()
-            cm.ExecuteNonQuery()
-            cn.Close()
-            cm = Nothing
+            Using cn As New SqlConnection(gsConexion)
+                Dim cm As New SqlCommand(lsInserto, cn)
+                ' Date and time are stored as separate formatted strings, yyyy-MM-dd and HH:mm:ss.
+                cm.Parameters.AddWithValue("@fecha", Format(Today(), "yyyy-MM-dd"))
+                cm.Parameters.AddWithValue("@hora", Format(Now(), "HH:mm:ss"))
+                cm.Parameters.AddWithValue("@telefono", txtTelefono.Text)
+                cm.Parameters.AddWithValue("@nombre", txtNombre.Text)
+                cm.Parameters.AddWithValue("@camp", txtCamp.Text)
+                cm.Parameters.AddWithValue("@tipo", txtTipo.Text)
+                cm.Parameters.AddWithValue("@resultado", txtResultado.Text)
+                cm.Parameters.AddWithValue("@comentario", txtComentario.Text)
+                ' Concatenating with "" sends an empty string when gsUsuario is Nothing.
+                cm.Parameters.AddWithValue("@usuario", "" & gsUsuario)
+                cn.Open()
+                cm.ExecuteNonQuery()
+                cn.Close()
+                cm = Nothing
+            End Using
         Catch ex As Exception
             MsgBox("ERROR " & ex.Message)
+            Exit Sub
         End Try
 
 
@@ -142,6 +145,8 @@ Public Class FrmCaptura
             dtsLee = Nothing
         Catch ex As Exception
             ExisteCliente = False
+        Finally
+            cnConecta.Close()
         End Try
     End Function
 
