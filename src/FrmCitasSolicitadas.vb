@@ -46,6 +46,8 @@ Public Class FrmCitasSolicitadas
                 sSQL = sSQL & " where estatus ='ELIMINADA' "
             Case "TODO", "TODOS"
                 sSQL = sSQL & " where estatus <>'' "
+            Case Else
+                sSQL = sSQL & " where 1=1 "
         End Select
 
         ' The filters below all start with AND, so they rely on a status case above having
@@ -85,7 +87,11 @@ Public Class FrmCitasSolicitadas
 
         Dim cs As New SqlDataAdapter(cmd)
         Dim ds As New DataSet
-        cs.Fill(ds)
+        Try
+            cs.Fill(ds)
+        Finally
+            cn.Close()
+        End Try
 
         xLista.DataSource = ds.Tables(0).DefaultView
         xBarraMsg.Text = xLista.Rows.Count & " Registros"
@@ -194,6 +200,8 @@ Public Class FrmCitasSolicitadas
             rs = cmd.ExecuteReader()
             rs.Read()
             sRes = rs("loginsec")
+            rs.Close()
+            conSQL.Close()
 
         Catch ex As Exception
             conSQL.Close()
@@ -385,9 +393,12 @@ Public Class FrmCitasSolicitadas
                 cmd.Parameters.AddWithValue("@recepcionista", OGRecepcion)
                 cmd.Parameters.AddWithValue("@dentista", OGDentista)
                 cmd.Parameters.AddWithValue("@dentistaOrigen", Trim(xLista.CurrentRow.Cells("Dentista").Value))
-                cn.Open()
-                cmd.ExecuteNonQuery()
-                cn.Close()
+                Try
+                    cn.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cn.Close()
+                End Try
                 cmd = Nothing
 
                 Dim inRow As Integer
@@ -452,7 +463,7 @@ Public Class FrmCitasSolicitadas
         If gsRolUsuario = "RECEPCION" Then
             ' Receptionists get no context menu; the items disabled in Load are already off for
             ' them too.
-            xMenuContextual.Close()
+            e.Cancel = True
 
         End If
     End Sub
@@ -733,6 +744,8 @@ Public Class FrmCitasSolicitadas
         Catch ex As Exception
             MsgBox("Error NO SE PUDO GRABAR LA ESPECIALIDAD DESEADA " & Err.Description)
             ActualizaEspecialidad = False
+        Finally
+            cn.Close()
         End Try
 
     End Function
