@@ -186,6 +186,7 @@ Public Class FrmCitasXHorario
             ' On a failed query the connection is still closed so the next band can open it again;
             ' this band's column keeps its zeros.
             Cnx.Close()
+            MsgBox("Error al consultar el rango 1: " + ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
@@ -241,6 +242,7 @@ Public Class FrmCitasXHorario
             Cnx.Close()
         Catch ex As Exception
             Cnx.Close()
+            MsgBox("Error al consultar el rango 2: " + ex.Message, MsgBoxStyle.Critical)
         End Try
 
         'rango 3
@@ -295,6 +297,7 @@ Public Class FrmCitasXHorario
             Cnx.Close()
         Catch ex As Exception
             Cnx.Close()
+            MsgBox("Error al consultar el rango 3: " + ex.Message, MsgBoxStyle.Critical)
         End Try
 
         'SUMAR TOTALES
