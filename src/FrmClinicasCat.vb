@@ -72,7 +72,7 @@ Public Class FrmClinicasCat
             xCon.Close()
             xGuardar.Tag = "ACTUALIZAR"
         Catch ex As Exception
-            con.Close()
+            xCon.Close()
             MsgBox("No se encuentran datos para esta clínica")
         End Try
     End Sub
@@ -158,13 +158,18 @@ Public Class FrmClinicasCat
 
         Try
             con.Open()
-            sc.ExecuteNonQuery()
+            If sc.ExecuteNonQuery() = 0 Then
+                MessageBox.Show("No se encontró la sucursal, no se realizaron cambios en la BD")
+                Exit Sub
+            End If
             MessageBox.Show("La información se guardó con éxito")
             ' The fields are cleared only after a successful save; on error they are kept so the
             ' user can retry.
             Limpiar()
         Catch ex As Exception
             MessageBox.Show("No se pudo guardar, error " + ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
