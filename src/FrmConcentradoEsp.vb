@@ -89,6 +89,7 @@ Public Class FrmConcentradoEsp
         ds = New DataSet
         sdr.Fill(ds)
         xListaAnterior.DataSource = ds.Tables(0).DefaultView
+        sqlcnx.Close()
     End Sub
 
     Private Sub xLista_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles xLista.CellContentClick
@@ -115,6 +116,9 @@ Public Class FrmConcentradoEsp
     Private Sub xFiltrar_Click(sender As Object, e As EventArgs) Handles xFiltrar.Click
         Dim sqlx As String = ""
         sqlx = " "
+        If xAnio.Text = "" Or xMes.Text = "" Then
+            Exit Sub
+        End If
         Dim lcMesAnterior As String
         Dim lcMesAnio As Integer
         If xMes.Text = "ENERO" Then
@@ -191,6 +195,7 @@ Public Class FrmConcentradoEsp
         xListaAnterior.DataSource = ds.Tables(0).DefaultView
         xListaAnterior.Refresh()
         xListaAnterior.Visible = True
+        sqlcnx.Close()
     End Sub
 
     Private Sub xEspecialidad_SelectedIndexChanged(sender As Object, e As EventArgs) Handles xEspecialidad.SelectedIndexChanged
@@ -217,7 +222,7 @@ Public Class FrmConcentradoEsp
             sdr = Nothing
         Catch ex As Exception
             sqlCnx.Close()
-            MsgBox("No hay ESPECIALISTAS asignados a esa especialidad")
+            MsgBox("ERROR " & ex.Message)
         End Try
         ' The blank item and the cleared text stop a name from the previous specialty from staying
         ' in place as a filter.
@@ -241,7 +246,7 @@ Public Class FrmConcentradoEsp
         For Each item As String In data
             Dim values() = item.Trim().Split(vbTab)
             Dim dataGridViewRow(9)
-            If values.Length > 1 Then
+            If values.Length > 7 Then
                 dataGridViewRow(0) = values(0)
                 dataGridViewRow(1) = values(1)
                 dataGridViewRow(2) = values(2)
@@ -252,7 +257,7 @@ Public Class FrmConcentradoEsp
                 dataGridViewRow(7) = values(7)
                 dataGridViewRow(8) = "PDTE"
             End If
-            If values.Length > 1 Then xLista.Rows.Add(dataGridViewRow)
+            If values.Length > 7 Then xLista.Rows.Add(dataGridViewRow)
         Next
 
 
@@ -269,10 +274,10 @@ Public Class FrmConcentradoEsp
         For Each item As String In data
             Dim values() = item.Trim().Split(vbTab)
             Dim dataGridViewRow(9)
-            ' Lines with fewer than two fields, such as blank lines, are skipped. Any other line
-            ' must have at least eight tab-separated fields, in the order MES, DIA, ESPECIALIDAD,
+            ' Lines with fewer than eight fields, such as blank lines, are skipped. The first
+            ' eight tab-separated fields are taken in the order MES, DIA, ESPECIALIDAD,
             ' ESPECIALISTA, LISTA, CLINICA, INICIO, FIN.
-            If values.Length > 1 Then
+            If values.Length > 7 Then
 
                 dataGridViewRow(0) = values(0)
                 dataGridViewRow(1) = values(1)
@@ -286,7 +291,7 @@ Public Class FrmConcentradoEsp
                 dataGridViewRow(8) = "PDTE"
             End If
 
-            If values.Length > 1 Then xLista.Rows.Add(dataGridViewRow)
+            If values.Length > 7 Then xLista.Rows.Add(dataGridViewRow)
         Next
 
         xWaiting.Visible = False
@@ -347,9 +352,8 @@ Public Class FrmConcentradoEsp
             lcListaResultados = "OK"
             lcTextoBuscado = xLista.Rows(x).Cells("MES").Value
             lcTextoBuscado = lcTextoBuscado.ToUpper
-            ' This is a substring search in the comma-separated list, not a comparison against
-            ' whole entries.
-            y = mesList.IndexOf(lcTextoBuscado)
+            ' This compares against whole entries of the comma-separated list, not substrings.
+            y = Array.IndexOf(mesList.Split(New String() {", "}, StringSplitOptions.None), lcTextoBuscado)
             If y < 0 Then
                 lcListaResultados = "MES INCORRECTO"
             Else
@@ -376,7 +380,7 @@ Public Class FrmConcentradoEsp
             lcTextoBuscado = xLista.Rows(x).Cells("ESPECIALIDAD").Value
             lcTextoBuscado = lcTextoBuscado.ToUpper
             If lcTextoBuscado = "CIRUGIA" Then
-                lcTextoBuscado = "CIRUGÍA"
+                lcTextoBuscado = "CX"
             End If
             y = especialidadList.IndexOf(lcTextoBuscado)
             If y < 0 Then
