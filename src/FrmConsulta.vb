@@ -16,21 +16,25 @@ Public Class FrmConsulta
         sSQL = "Select * FROM fs_contacto_inicial ORDER BY id"
 
         oConexion = New SqlClient.SqlConnection(gsConexion)
-        oConexion.Open()
+        Try
+            oConexion.Open()
 
-        oCommand = New SqlCommand()
-        oCommand.CommandText = sSQL
+            oCommand = New SqlCommand()
+            oCommand.CommandText = sSQL
 
-        oCommand.CommandType = CommandType.Text
-        oCommand.Connection = oConexion
+            oCommand.CommandType = CommandType.Text
+            oCommand.Connection = oConexion
 
-        oAdapter = New SqlDataAdapter(oCommand)
-        oConsulta = New DataSet
+            oAdapter = New SqlDataAdapter(oCommand)
+            oConsulta = New DataSet
 
-        oAdapter.Fill(oConsulta)
+            oAdapter.Fill(oConsulta)
 
-        ' Binding the first table's default view replaces whatever the grid showed before.
-        xLista.DataSource = oConsulta.Tables(0).DefaultView
+            ' Binding the first table's default view replaces whatever the grid showed before.
+            xLista.DataSource = oConsulta.Tables(0).DefaultView
+        Finally
+            oConexion.Dispose()
+        End Try
 
 
     End Sub
