@@ -21,6 +21,7 @@ Public Class FrmCubiculos
 
         Dim ds As New DataSet
         adapter.Fill(ds)
+        conn.Close()
         ' The grid binds to the table's default view, so each reload replaces the whole data
         ' source.
         xLista.DataSource = ds.Tables(0).DefaultView
@@ -173,8 +174,8 @@ Public Class FrmCubiculos
         ' The row key is clinic name, cubicle and shift, the same key ExisteRegistro checks. The
         ' SET clause writes these columns back with the values they were matched on.
         Inserta &= " WHERE nombre_clinica=@nombreClinica and cubiculo=@cubiculo and turno=@turno "
+        Dim conn As New SqlConnection(gsConexion)
         Try
-            Dim conn As New SqlConnection(gsConexion)
 
             Dim cmd As SqlCommand = New SqlCommand(Inserta, conn)
             cmd.Parameters.AddWithValue("@idClinica", idClinica)
@@ -185,7 +186,7 @@ Public Class FrmCubiculos
             cmd.Parameters.AddWithValue("@horafin", xHoraFin.Text)
             cmd.Parameters.AddWithValue("@ultimacita", xHoraUltima.Text)
             cmd.Parameters.AddWithValue("@idOG", idOG(0))
-            cmd.Parameters.AddWithValue("@nombreOG", idOG(1))
+            cmd.Parameters.AddWithValue("@nombreOG", If(idOG.Length > 1, idOG(1), ""))
             cmd.Parameters.AddWithValue("@horaComida", xSelHoraComida.Text)
             cmd.Parameters.AddWithValue("@diaDescanso", xSelDescanso.Text)
 
@@ -196,6 +197,7 @@ Public Class FrmCubiculos
             MsgBox("Los datos se guardaron con éxito")
 
         Catch ex As Exception
+            conn.Close()
             MsgBox("ERROR " + ex.Message)
         End Try
         ' This runs whether or not the save succeeded. The panel stays open and the grid is
@@ -225,8 +227,8 @@ Public Class FrmCubiculos
         Inserta &= " Values(@idClinica,@nombreClinica,@cubiculo,@turno,@horainicio,@horafin"
         Inserta &= ",@ultimacita,@idOG,@nombreOG,@horaComida,@diaDescanso)"
 
+        Dim conn As New SqlConnection(gsConexion)
         Try
-            Dim conn As New SqlConnection(gsConexion)
 
             Dim cmd As SqlCommand = New SqlCommand(Inserta, conn)
             cmd.Parameters.AddWithValue("@idClinica", idClinica)
@@ -237,7 +239,7 @@ Public Class FrmCubiculos
             cmd.Parameters.AddWithValue("@horafin", xHoraFin.Text)
             cmd.Parameters.AddWithValue("@ultimacita", xHoraUltima.Text)
             cmd.Parameters.AddWithValue("@idOG", idOG(0))
-            cmd.Parameters.AddWithValue("@nombreOG", idOG(1))
+            cmd.Parameters.AddWithValue("@nombreOG", If(idOG.Length > 1, idOG(1), ""))
             cmd.Parameters.AddWithValue("@horaComida", xSelHoraComida.Text)
             cmd.Parameters.AddWithValue("@diaDescanso", xSelDescanso.Text)
 
@@ -248,6 +250,7 @@ Public Class FrmCubiculos
             MsgBox("Los datos se guardaron con éxito")
 
         Catch ex As Exception
+            conn.Close()
             MsgBox("ERROR " + ex.Message)
         End Try
         Limpiar()
