@@ -83,6 +83,8 @@ Public Class FrmCuentaEspacios
         End Try
 
 
+        cnAgenda.Close()
+
         '**************fin ASIGNADOS ASIGNADOS **********
 
 
@@ -132,6 +134,7 @@ Public Class FrmCuentaEspacios
             cnLista.Close()
         Catch ex As Exception
             cnLista.Close()
+            MsgBox("Error " & Err.Description)
         End Try
 
         '*************** FIN GENERAR RECORRIDO *************
