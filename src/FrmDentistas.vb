@@ -30,6 +30,8 @@ Public Class FrmDentistas
             rc = Nothing
         Catch ex As Exception
             cn.Close()
+            xDentista.Text = ""
+            xDentista.Tag = Nothing
             MsgBox("No se encontró registro")
         End Try
     End Sub
