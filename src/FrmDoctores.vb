@@ -33,18 +33,22 @@ Public Class FrmDoctores
 
         xCnn = New SqlConnection(Main.gsConexion)
         xCnn.Open()
-        xCmd = New SqlCommand
-        xCmd.CommandText = xQuery & xExtra
-        xCmd.CommandType = CommandType.Text
-        xCmd.Connection = xCnn
-        ' Both parameters are always added; the text only uses those whose clause was appended
-        ' above.
-        xCmd.Parameters.AddWithValue("@sucursal", xSucursal.Text)
-        xCmd.Parameters.AddWithValue("@especialidad", xEspecialidad.Text)
+        Try
+            xCmd = New SqlCommand
+            xCmd.CommandText = xQuery & xExtra
+            xCmd.CommandType = CommandType.Text
+            xCmd.Connection = xCnn
+            ' Both parameters are always added; the text only uses those whose clause was appended
+            ' above.
+            xCmd.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+            xCmd.Parameters.AddWithValue("@especialidad", xEspecialidad.Text)
 
-        xDta = New SqlDataAdapter(xCmd)
-        xDts = New DataSet
-        xDta.Fill(xDts)
+            xDta = New SqlDataAdapter(xCmd)
+            xDts = New DataSet
+            xDta.Fill(xDts)
+        Finally
+            xCnn.Dispose()
+        End Try
         xLista.DataSource = xDts.Tables(0).DefaultView
 
         If xLista.Rows.Count = 0 Then Exit Sub
