@@ -17,7 +17,7 @@ Public Class FrmEditarNotas
         If xID.Text = "" Then MsgBox("No hay un rengñón seleccionado no se puede guardar") : Exit Sub
         If xNotas.Text = "" Then MsgBox("No puede capturar notas en blanco, ingrese el comentario e intente de nuevo") : Exit Sub
         Guardar()
-        Me.Close()
+        If xID.Text = "" Then Me.Close()
     End Sub
     Private Sub Guardar()
         Dim miString As String = "", ingreso As Integer, fechaticks As String = ""
@@ -34,8 +34,10 @@ Public Class FrmEditarNotas
             ' FrmPxHistorico's agenda grid, so that row must be the edited appointment.
             ingreso = GrabaLog(Today, Now(), FrmPxHistorico.xLista_Agenda.CurrentRow.Cells("Sucursal").Value, fechaticks, FrmPxHistorico.xLista_Agenda.CurrentRow.Cells("Cubiculo").Value, FrmPxHistorico.xLista_Agenda.CurrentRow.Cells("periodo").Value, "Modificacion Notas", "", 1, FrmPxHistorico.xLista_Agenda.CurrentRow.Cells("telefono").Value, gsUsuario, "", "")
         Catch ex As Exception
-            ' Errors are only shown; the form still clears and closes.
+            ' Errors are shown; the form keeps the note and stays open.
             MsgBox("Error " & Err.Description)
+            cn.Close()
+            Exit Sub
         End Try
         cn.Close()
         sqlc = Nothing
