@@ -179,7 +179,7 @@ Public Class FrmEspaciosDisp
             rd = cmd.ExecuteReader
             Dim qestado As String
             Dim QClinica As String = ""
-            ' If opening or reading fails, the exception is ignored. The totals then show whatever
+            ' If opening or reading fails, an error message is shown. The totals then show whatever
             ' was counted before the failure.
             While rd.Read
                 qestado = rd("estado")
@@ -223,6 +223,10 @@ Public Class FrmEspaciosDisp
             cc.Close()
             rd = Nothing
         Catch ex As Exception
+            MsgBox("Error " & ex.Message)
+        Finally
+            If rd IsNot Nothing Then rd.Close()
+            cc.Close()
         End Try
         cmd = Nothing
         EtiqTotal15.Text = cont15min
