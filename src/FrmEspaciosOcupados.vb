@@ -53,6 +53,8 @@ Public Class FrmEspaciosOcupados
             xCmm.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Error " & Err.Description)
+        Finally
+            xSql.Close()
         End Try
 
         Dim cn As New SqlConnection(gsConexion)
@@ -73,6 +75,7 @@ Public Class FrmEspaciosOcupados
             cn.Close()
         Catch ex As Exception
             cn.Close()
+            MsgBox("Error " & ex.Message)
         End Try
         xLista.Columns(1).Visible = True
         xLista.Columns(2).Visible = True
