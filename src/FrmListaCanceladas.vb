@@ -19,33 +19,35 @@ Public Class FrmListaCanceladas
 
         Try
 
-            Dim ConSQL As SqlConnection = New SqlConnection(gsConexion)
+            Using ConSQL As SqlConnection = New SqlConnection(gsConexion)
 
-            ConSQL.Open()
+                ConSQL.Open()
 
-            Dim CmdSQL = New SqlCommand
+                Dim CmdSQL = New SqlCommand
 
-            CmdSQL.CommandText = SQL1
-            CmdSQL.CommandType = CommandType.Text
-            CmdSQL.Connection = ConSQL
-            ' The date filter comes from the text box Tag, not its Text. When the Tag is Nothing,
-            ' an empty string is sent.
-            CmdSQL.Parameters.AddWithValue("@FECHA", If(xFechaConsulta.Tag, ""))
-            CmdSQL.Parameters.AddWithValue("@SUCURSAL", xSucursal.Text)
+                CmdSQL.CommandText = SQL1
+                CmdSQL.CommandType = CommandType.Text
+                CmdSQL.Connection = ConSQL
+                ' The date filter comes from the text box Tag, not its Text. When the Tag is Nothing,
+                ' an empty string is sent.
+                CmdSQL.Parameters.AddWithValue("@FECHA", If(xFechaConsulta.Tag, ""))
+                CmdSQL.Parameters.AddWithValue("@SUCURSAL", xSucursal.Text)
 
-            Dim AdpSQL As SqlDataAdapter = New SqlDataAdapter(CmdSQL)
-            Dim dtsSQL As DataSet = New DataSet
+                Dim AdpSQL As SqlDataAdapter = New SqlDataAdapter(CmdSQL)
+                Dim dtsSQL As DataSet = New DataSet
 
-            AdpSQL.Fill(dtsSQL)
+                AdpSQL.Fill(dtsSQL)
 
-            xLista.DataSource = dtsSQL.Tables(0).DefaultView
+                xLista.DataSource = dtsSQL.Tables(0).DefaultView
 
-            ' The export runs this same query text from the grid's Tag. Both places must therefore
-            ' bind the same @FECHA and @SUCURSAL parameters.
-            xLista.Tag = SQL1
+                ' The export runs this same query text from the grid's Tag. Both places must therefore
+                ' bind the same @FECHA and @SUCURSAL parameters.
+                xLista.Tag = SQL1
+
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -141,7 +143,10 @@ Public Class FrmListaCanceladas
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+        Finally
+            If misRegistros IsNot Nothing Then misRegistros.Close()
+            miConex.Close()
         End Try
 
         ' This runs after the Try, so Excel is shown even when the query or the save fails.
