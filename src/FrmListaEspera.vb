@@ -24,20 +24,21 @@ Public Class FrmListaEspera
         ' "id>0" lets extra conditions in sCon be appended with a leading " And ".
         sSql = sSql & " PAC_MATERNO [APELLIDO MAT],  FECHA AS [FECHA DESEADA], SUCURSAL  from fmsListaEspera where id>0 " & sCon & " Order by id"
         Try
-            Dim oConnection As New SqlConnection(gsConexion)
-            oConnection.Open()
+            Using oConnection As New SqlConnection(gsConexion)
+                oConnection.Open()
 
-            Dim oCommand As New SqlCommand()
-            oCommand.CommandText = sSql
-            oCommand.CommandType = CommandType.Text
-            oCommand.Connection = oConnection
-            Dim oDA As New SqlDataAdapter(oCommand)
-            Dim oDs As New DataSet()
-            oDA.Fill(oDs)
-            xLista.DataSource = oDs.Tables(0).DefaultView
-            ' Column 1 is pac_clave, following the SELECT order; reordering the SELECT changes
-            ' which column is hidden.
-            xLista.Columns(1).Visible = False
+                Dim oCommand As New SqlCommand()
+                oCommand.CommandText = sSql
+                oCommand.CommandType = CommandType.Text
+                oCommand.Connection = oConnection
+                Dim oDA As New SqlDataAdapter(oCommand)
+                Dim oDs As New DataSet()
+                oDA.Fill(oDs)
+                xLista.DataSource = oDs.Tables(0).DefaultView
+                ' Column 1 is pac_clave, following the SELECT order; reordering the SELECT changes
+                ' which column is hidden.
+                xLista.Columns(1).Visible = False
+            End Using
         Catch ex As Exception
 
         End Try
@@ -71,26 +72,27 @@ Public Class FrmListaEspera
         ssql = ssql & " Order by pac_telefono"
 
         Try
-            Dim oConnection As New SqlConnection(gsConexion)
-            oConnection.Open()
+            Using oConnection As New SqlConnection(gsConexion)
+                oConnection.Open()
 
-            Dim oCommand As New SqlCommand()
-            oCommand.CommandText = ssql
-            oCommand.CommandType = CommandType.Text
-            oCommand.Connection = oConnection
-            ' All three parameters are always added; the query only uses those that sCon mentions.
-            ' Text is wrapped as "%555%", matching anywhere in the field.
-            oCommand.Parameters.AddWithValue("@telefono", "%" & xBuscaTel.Text & "%")
-            oCommand.Parameters.AddWithValue("@nombre", "%" & xBuscaNombre.Text & "%")
-            oCommand.Parameters.AddWithValue("@paterno", "%" & xBuscaPaterno.Text & "%")
-            Dim oDA As New SqlDataAdapter(oCommand)
-            Dim oDs As New DataSet()
-            oDA.Fill(oDs)
-            xSeleccionaCliente.DataSource = oDs.Tables(0).DefaultView
-            xSeleccionaCliente.Columns(1).MinimumWidth = 265
-            xSeleccionaCliente.Columns(2).MinimumWidth = 265
-            xSeleccionaCliente.Columns(3).MinimumWidth = 265
-            xSeleccionaCliente.Columns(4).Visible = False
+                Dim oCommand As New SqlCommand()
+                oCommand.CommandText = ssql
+                oCommand.CommandType = CommandType.Text
+                oCommand.Connection = oConnection
+                ' All three parameters are always added; the query only uses those that sCon mentions.
+                ' Text is wrapped as "%555%", matching anywhere in the field.
+                oCommand.Parameters.AddWithValue("@telefono", "%" & xBuscaTel.Text & "%")
+                oCommand.Parameters.AddWithValue("@nombre", "%" & xBuscaNombre.Text & "%")
+                oCommand.Parameters.AddWithValue("@paterno", "%" & xBuscaPaterno.Text & "%")
+                Dim oDA As New SqlDataAdapter(oCommand)
+                Dim oDs As New DataSet()
+                oDA.Fill(oDs)
+                xSeleccionaCliente.DataSource = oDs.Tables(0).DefaultView
+                xSeleccionaCliente.Columns(1).MinimumWidth = 265
+                xSeleccionaCliente.Columns(2).MinimumWidth = 265
+                xSeleccionaCliente.Columns(3).MinimumWidth = 265
+                xSeleccionaCliente.Columns(4).Visible = False
+            End Using
         Catch ex As Exception
             ' On failure the results panel stays hidden.
             Exit Sub
@@ -208,23 +210,24 @@ Public Class FrmListaEspera
         sSql = "INSERT INTO fmsListaEspera ([pac_clave],[telefono], [pac_nombre],[pac_paterno],[pac_materno],[especialidad],[notas],[duracion], [fsusuario],[fecha],[sucursal]) "
         sSql = sSql & " Values(@clave,@telefono,@nombre,@paterno,@materno,'CONSULTA GENERAL','',1,@usuario,@fecha,@sucursal)"
         Try
-            Dim Conex As New SqlConnection(gsConexion)
-            Dim Codi As New SqlCommand(sSql, Conex)
-            ' Appending "" turns a Nothing Tag into an empty string.
-            Codi.Parameters.AddWithValue("@clave", xBuscaTel.Tag & "")
-            Codi.Parameters.AddWithValue("@telefono", xBuscaTel.Text)
-            Codi.Parameters.AddWithValue("@nombre", xBuscaNombre.Text)
-            Codi.Parameters.AddWithValue("@paterno", xBuscaPaterno.Text)
-            Codi.Parameters.AddWithValue("@materno", xBuscaPaterno.Tag & "")
-            Codi.Parameters.AddWithValue("@usuario", gsUsuario & "")
-            ' Only the date part is sent, as yyyy-MM-dd text.
-            Codi.Parameters.AddWithValue("@fecha", Format(xFechaDeseada.Value, "yyyy-MM-dd"))
-            Codi.Parameters.AddWithValue("@sucursal", xSucursal.Text)
-            Conex.Open()
-            Codi.ExecuteNonQuery()
-            Conex.Close()
-            Codi = Nothing
-            MsgBox("Los datos del paciente se guardaron con éxito")
+            Using Conex As New SqlConnection(gsConexion)
+                Dim Codi As New SqlCommand(sSql, Conex)
+                ' Appending "" turns a Nothing Tag into an empty string.
+                Codi.Parameters.AddWithValue("@clave", xBuscaTel.Tag & "")
+                Codi.Parameters.AddWithValue("@telefono", xBuscaTel.Text)
+                Codi.Parameters.AddWithValue("@nombre", xBuscaNombre.Text)
+                Codi.Parameters.AddWithValue("@paterno", xBuscaPaterno.Text)
+                Codi.Parameters.AddWithValue("@materno", xBuscaPaterno.Tag & "")
+                Codi.Parameters.AddWithValue("@usuario", gsUsuario & "")
+                ' Only the date part is sent, as yyyy-MM-dd text.
+                Codi.Parameters.AddWithValue("@fecha", Format(xFechaDeseada.Value, "yyyy-MM-dd"))
+                Codi.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+                Conex.Open()
+                Codi.ExecuteNonQuery()
+                Conex.Close()
+                Codi = Nothing
+                MsgBox("Los datos del paciente se guardaron con éxito")
+            End Using
 
         Catch ex As Exception
             MsgBox("ERROR " & ex.Message)
