@@ -30,6 +30,8 @@ Public Class FrmPlantillasMsj
                 xListaMensajes.Items.Add(dr("nombre"))
             Loop
         Catch ex As Exception
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -77,6 +79,8 @@ Public Class FrmPlantillasMsj
         Catch ex As Exception
             MessageBox.Show("No se pudo guardar la plantilla, informe a Sistemas")
             Exit Sub
+        Finally
+            conn.Close()
         End Try
 
         xMensajePlantilla.Text = ""
@@ -122,6 +126,8 @@ Public Class FrmPlantillasMsj
         Catch ex As Exception
             MessageBox.Show("No se pudo guardar la plantilla, informe a Sistemas")
             Exit Sub
+        Finally
+            conn.Close()
         End Try
 
         xMensajePlantilla.Text = ""
@@ -150,6 +156,8 @@ Public Class FrmPlantillasMsj
             xMensajePlantilla.Text = CStr(dr("MENSAJE"))
             xMensajePlantilla.Focus()
         Catch ex As Exception
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class
