@@ -4,9 +4,9 @@ Public Class FrmPromesaPagoAdd
     End Sub
 
     Private Sub xImporte_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xImporte.KeyPress
-        ' Only digit keys get through. Backspace, the decimal point and the minus sign are
-        ' discarded as well.
-        If Not IsNumeric(e.KeyChar) Then
+        ' Only digit keys, backspace and the decimal point get through. The minus sign is
+        ' discarded.
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> "."c AndAlso e.KeyChar <> ControlChars.Back Then
             e.KeyChar = ChrW(0)
         Else
 
@@ -58,8 +58,8 @@ Public Class FrmPromesaPagoAdd
         ssql = ssql & " ,@telefono,@cliente_id,@cliente_nombre"
         ssql = ssql & " ,@notas,'PROMESA',@importe,@userlastmov,'')"
         '   Insertamos Promesa de Pago. 
+        Dim Conn As New SqlClient.SqlConnection(gsConexion)
         Try
-            Dim Conn As New SqlClient.SqlConnection(gsConexion)
             Dim Aptcmd As New SqlClient.SqlCommand(ssql, Conn)
             Aptcmd.Parameters.AddWithValue("@fechaMovto", Hoy)
             Aptcmd.Parameters.AddWithValue("@Fecha", dato_Fecha.Text)
@@ -78,8 +78,7 @@ Public Class FrmPromesaPagoAdd
             Aptcmd.Parameters.AddWithValue("@cliente_nombre", xNombre.Text)
             Aptcmd.Parameters.AddWithValue("@notas", xComentarios.Text)
             ' CDec parses the currency text left by LostFocus. An empty or unparsable amount
-            ' throws here, so nothing is inserted, the error is shown, and the form still closes
-            ' below.
+            ' throws here, so nothing is inserted, the error is shown, and the form stays open.
             Aptcmd.Parameters.AddWithValue("@importe", CDec(xImporte.Text))
             Aptcmd.Parameters.AddWithValue("@userlastmov", gsUsuario)
             Conn.Open()
@@ -94,11 +93,14 @@ Public Class FrmPromesaPagoAdd
             MsgBox("Los datos se guardaron con éxito")
         Catch ex As Exception
             MsgBox("ERROR " & ex.Message)
+            Return
+        Finally
+            Conn.Dispose()
         End Try
         '==  Limpiar
         Limpiar()
 
-        ' The form closes whether or not the save succeeded.
+        ' The form closes only after a successful save.
         Me.Close()
 
     End Sub
