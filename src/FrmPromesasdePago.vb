@@ -21,6 +21,7 @@ Public Class FrmPromesasdePago
         Da = New SqlDataAdapter(xsql)
         Ds = New DataSet
         Da.Fill(Ds)
+        Myconex.Dispose()
         ' Each call binds the grid to a new DataSet, so Mostrar replaces earlier rows; an empty
         ' result still yields table 0 and shows only headers.
         xLista.DataSource = Ds.Tables(0).DefaultView
