@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class FrmPxComentario
+    Private mbErrorAlGuardar As Boolean
     Private Sub FrmPxComentario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
@@ -39,7 +40,9 @@ Public Class FrmPxComentario
             MsgBox("No puede capturar un comentario en blanco, ingrese el comentario e intente de nuevo")
             Exit Sub
         End If
+        mbErrorAlGuardar = False
         Guardar()
+        If mbErrorAlGuardar Then Exit Sub
         Close()
     End Sub
     Private Sub Guardar()
@@ -70,8 +73,11 @@ Public Class FrmPxComentario
 
         Catch ex As Exception
             MsgBox("Error " & Err.Description)
+            mbErrorAlGuardar = True
+            cn.Close()
+            Exit Sub
         End Try
-        ' This runs even when the save failed, so the typed comment is discarded.
+        ' This runs only when the save succeeded; on failure the typed comment is kept.
         cn.Close()
         EjecutaSql = Nothing
         Limpiar()
