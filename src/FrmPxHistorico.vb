@@ -35,54 +35,55 @@ Public Class FrmPxHistorico
         vsSql = vsSql & " Where telefono=@telefono"
         vsSql = vsSql & " Order by fecha, sucursal, cubiculo, periodo "
 
-        Dim xConex As New SqlClient.SqlConnection(Main.gsConexion)
-        xConex.Open()
+        Using xConex As New SqlClient.SqlConnection(Main.gsConexion)
+            xConex.Open()
 
-        Dim xComando As New SqlClient.SqlCommand
-        xComando.CommandText = vsSql
-        xComando.CommandType = CommandType.Text
-        xComando.Connection = xConex
-        xComando.Parameters.AddWithValue("@telefono", xTelefono.Text)
+            Dim xComando As New SqlClient.SqlCommand
+            xComando.CommandText = vsSql
+            xComando.CommandType = CommandType.Text
+            xComando.Connection = xConex
+            xComando.Parameters.AddWithValue("@telefono", xTelefono.Text)
 
-        Dim dr As New SqlClient.SqlDataAdapter(xComando)
-        Dim ds As New DataSet
+            Dim dr As New SqlClient.SqlDataAdapter(xComando)
+            Dim ds As New DataSet
 
-        dr.Fill(ds)
-        xLista_Agenda.DataSource = ds.Tables(0).DefaultView
+            dr.Fill(ds)
+            xLista_Agenda.DataSource = ds.Tables(0).DefaultView
 
-        ''log
-        vsSql = "SELECT * from fmsmovslog  "
-        vsSql = vsSql & " Where telefono=@telefono"
-        vsSql = vsSql & " Order by fecha, sucursal, cubiculo, periodo "
+            ''log
+            vsSql = "SELECT * from fmsmovslog  "
+            vsSql = vsSql & " Where telefono=@telefono"
+            vsSql = vsSql & " Order by fecha, sucursal, cubiculo, periodo "
 
-        Dim xComandolog As New SqlClient.SqlCommand
-        xComandolog.CommandText = vsSql
-        xComandolog.CommandType = CommandType.Text
-        xComandolog.Connection = xConex
-        xComandolog.Parameters.AddWithValue("@telefono", xTelefono.Text)
+            Dim xComandolog As New SqlClient.SqlCommand
+            xComandolog.CommandText = vsSql
+            xComandolog.CommandType = CommandType.Text
+            xComandolog.Connection = xConex
+            xComandolog.Parameters.AddWithValue("@telefono", xTelefono.Text)
 
-        Dim drlog As New SqlClient.SqlDataAdapter(xComandolog)
-        Dim dslog As New DataSet
+            Dim drlog As New SqlClient.SqlDataAdapter(xComandolog)
+            Dim dslog As New DataSet
 
-        drlog.Fill(dslog)
-        xLista_Log.DataSource = dslog.Tables(0).DefaultView
+            drlog.Fill(dslog)
+            xLista_Log.DataSource = dslog.Tables(0).DefaultView
 
-        ''comentarios
-        vsSql = "SELECT * from fmsPxComentarios "
-        vsSql = vsSql & " Where telefono=@telefono"
-        vsSql = vsSql & " Order by fecha "
+            ''comentarios
+            vsSql = "SELECT * from fmsPxComentarios "
+            vsSql = vsSql & " Where telefono=@telefono"
+            vsSql = vsSql & " Order by fecha "
 
-        Dim xComandoComent As New SqlClient.SqlCommand
-        xComandoComent.CommandText = vsSql
-        xComandoComent.CommandType = CommandType.Text
-        xComandoComent.Connection = xConex
-        xComandoComent.Parameters.AddWithValue("@telefono", xTelefono.Text)
+            Dim xComandoComent As New SqlClient.SqlCommand
+            xComandoComent.CommandText = vsSql
+            xComandoComent.CommandType = CommandType.Text
+            xComandoComent.Connection = xConex
+            xComandoComent.Parameters.AddWithValue("@telefono", xTelefono.Text)
 
-        Dim drComment As New SqlClient.SqlDataAdapter(xComandoComent)
-        Dim dsComment As New DataSet
+            Dim drComment As New SqlClient.SqlDataAdapter(xComandoComent)
+            Dim dsComment As New DataSet
 
-        drComment.Fill(dsComment)
-        xLista_Coment.DataSource = dsComment.Tables(0).DefaultView
+            drComment.Fill(dsComment)
+            xLista_Coment.DataSource = dsComment.Tables(0).DefaultView
+        End Using
 
         ' The grids disallow user-added rows, so Rows.Count has no blank new-row and equals the
         ' number of rows fetched.
@@ -160,7 +161,7 @@ Public Class FrmPxHistorico
             Exit Sub
         End If
         FrmEditarNotas.xID.Text = xLista_Agenda.CurrentRow.Cells("ID").Value
-        FrmEditarNotas.xNotas.Text = xLista_Agenda.CurrentRow.Cells("Notas").Value
+        FrmEditarNotas.xNotas.Text = Convert.ToString(xLista_Agenda.CurrentRow.Cells("Notas").Value)
         FrmEditarNotas.ShowDialog()
         FrmEditarNotas = Nothing
 
