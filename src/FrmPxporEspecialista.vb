@@ -38,19 +38,22 @@ Public Class FrmPxporEspecialista
         sSql = sSql & " AND Dentista=@Especialista and telefono<>'' and orden=1 "
         sSql = sSql & " Order by fecha, sucursal, cubiculo, periodo "
         cn = New SqlConnection(gsConexion)
-        cn.Open()
-        cms = New SqlCommand
-        cms.CommandText = sSql & sClinicas
-        cms.CommandType = CommandType.Text
-        cms.Connection = cn
-        cms.Parameters.AddWithValue("@Desde", Desde)
-        cms.Parameters.AddWithValue("@Hasta", Hasta)
-        cms.Parameters.AddWithValue("@Especialidad", xEspecialidad.Text)
-        cms.Parameters.AddWithValue("@Especialista", xEspecialista.Text)
-        dap = New SqlDataAdapter(cms)
-        data = New DataSet
-        dap.Fill(data)
-        cn.Close()
+        Try
+            cn.Open()
+            cms = New SqlCommand
+            cms.CommandText = sSql & sClinicas
+            cms.CommandType = CommandType.Text
+            cms.Connection = cn
+            cms.Parameters.AddWithValue("@Desde", Desde)
+            cms.Parameters.AddWithValue("@Hasta", Hasta)
+            cms.Parameters.AddWithValue("@Especialidad", xEspecialidad.Text)
+            cms.Parameters.AddWithValue("@Especialista", xEspecialista.Text)
+            dap = New SqlDataAdapter(cms)
+            data = New DataSet
+            dap.Fill(data)
+        Finally
+            cn.Close()
+        End Try
         xLista.DataSource = data.Tables(0).DefaultView
         ' AllowUserToAddRows is False, so Rows.Count holds only the fetched records.
         xMensaje.Text = xLista.Rows.Count & " Registros"
@@ -91,7 +94,7 @@ Public Class FrmPxporEspecialista
         Catch ex As Exception
             cnn.Close()
             Dim intResp As Integer
-            intResp = MsgBox("No hay ESPECIALISTAS asignados a esa especialidad")
+            intResp = MsgBox(ex.Message)
         End Try
         ' This adds a blank entry and clears the selection, so a specialist must be picked again
         ' before LlenaGrid accepts the filter.
