@@ -19,22 +19,23 @@ Public Class FrmRecepSel
             SqlWhere = SqlWhere & " And sucursal=@sucursal"
         End If
 
-        Dim cnn As New SqlConnection(gsConexion)
-        cnn.Open()
-        Dim cmd As New SqlCommand()
-        cmd.CommandText = Sql & SqlWhere
-        cmd.CommandType = CommandType.Text
-        cmd.Connection = cnn
-        ' The parameter is added only when the branch clause was appended, so both depend on the
-        ' same "TODAS" test.
-        If SqlWhere <> "" Then
-            cmd.Parameters.AddWithValue("@sucursal", Me.xSucursal.Text)
-        End If
-        Dim da As New SqlDataAdapter(cmd)
-        Dim ds As New DataSet
-        da.Fill(ds)
+        Using cnn As New SqlConnection(gsConexion)
+            cnn.Open()
+            Dim cmd As New SqlCommand()
+            cmd.CommandText = Sql & SqlWhere
+            cmd.CommandType = CommandType.Text
+            cmd.Connection = cnn
+            ' The parameter is added only when the branch clause was appended, so both depend on the
+            ' same "TODAS" test.
+            If SqlWhere <> "" Then
+                cmd.Parameters.AddWithValue("@sucursal", Me.xSucursal.Text)
+            End If
+            Dim da As New SqlDataAdapter(cmd)
+            Dim ds As New DataSet
+            da.Fill(ds)
 
-        Me.xLista.DataSource = ds.Tables(0).DefaultView
+            Me.xLista.DataSource = ds.Tables(0).DefaultView
+        End Using
 
         If Me.xLista.Rows.Count = 0 Then
             Exit Sub
