@@ -88,6 +88,7 @@ Public Class FrmReporteCitas
             xLista.Columns(I).Visible = False
 
         Next
+        Dn.Close()
 
     End Sub
     Private Sub LLenaGrid_CCFB_ESPEC()
@@ -115,6 +116,7 @@ Public Class FrmReporteCitas
             xLista2.Columns(I).Visible = False
 
         Next
+        Dn.Close()
 
     End Sub
 
@@ -143,6 +145,7 @@ Public Class FrmReporteCitas
             DataGridView1.Columns(I).Visible = False
 
         Next
+        Dn.Close()
 
     End Sub
 
