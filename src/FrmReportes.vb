@@ -17,8 +17,8 @@ Public Class FrmReportes
     Sub LlenaGrid(ByVal psTipoReporte As String)
         Dim lsSQL As String = ""
         Dim xConexion As SqlConnection
-        Dim xComando As SqlCommand
-        Dim DtsAdaptador As SqlDataAdapter
+        Dim xComando As SqlCommand = Nothing
+        Dim DtsAdaptador As SqlDataAdapter = Nothing
         Dim Dts As DataSet
         If xSucursal.Text = "" OrElse xSucursal.Text = "TODOS" Then xSucursal.Text = "TODAS"
         Select Case psTipoReporte
@@ -58,20 +58,26 @@ Public Class FrmReportes
         End Select
         'Habilitando la conexión
         xConexion = New SqlClient.SqlConnection(gsConexion)
-        xConexion.Open()
-        'Ejecutanado el comando
-        xComando = New SqlCommand
-        xComando.CommandText = lsSQL
-        xComando.CommandType = CommandType.Text
-        xComando.Connection = xConexion
-        ' Always added, but only read when a branch filter was appended.
-        xComando.Parameters.AddWithValue("@sucursal", xSucursal.Text)
-        'Agarrando el adaptador
-        DtsAdaptador = New SqlDataAdapter(xComando)
-        'Studio estructura  y sus datos que adaptados lo llevamos al dataset
-        Dts = New DataSet
-        DtsAdaptador.Fill(Dts)
-        xConexion.Close()
+        Try
+            xConexion.Open()
+            'Ejecutanado el comando
+            xComando = New SqlCommand
+            xComando.CommandText = lsSQL
+            xComando.CommandType = CommandType.Text
+            xComando.Connection = xConexion
+            ' Always added, but only read when a branch filter was appended.
+            xComando.Parameters.AddWithValue("@sucursal", xSucursal.Text)
+            'Agarrando el adaptador
+            DtsAdaptador = New SqlDataAdapter(xComando)
+            'Studio estructura  y sus datos que adaptados lo llevamos al dataset
+            Dts = New DataSet
+            DtsAdaptador.Fill(Dts)
+            xConexion.Close()
+        Finally
+            If DtsAdaptador IsNot Nothing Then DtsAdaptador.Dispose()
+            If xComando IsNot Nothing Then xComando.Dispose()
+            xConexion.Dispose()
+        End Try
         'cargando el dataset a la tabla
         Me.xLista.DataSource = Dts.Tables(0).DefaultView
 
