@@ -7,11 +7,13 @@ Public Class FrmSendMsg ' SEND MESSAGE
 
     Private Sub xCopiarTel_Click(sender As Object, e As EventArgs) Handles xCopiarTel.Click
         ' Clipboard.SetText rejects an empty string, so this needs a phone number present.
+        If String.IsNullOrEmpty(xTelefono.Text) Then Return
         Clipboard.SetText(xTelefono.Text)
         xTelCopiado.Visible = True
     End Sub
 
     Private Sub xCopiarMsg_Click(sender As Object, e As EventArgs) Handles xCopiarMsg.Click
+        If String.IsNullOrEmpty(xMensaje.Text) Then Return
         Clipboard.SetText(xMensaje.Text)
         xMsgCopiado.Visible = True
     End Sub
