@@ -86,6 +86,7 @@ Public Class FrmSinCitaProx
         da = New SqlClient.SqlDataAdapter(comm)
         ds = New DataSet()
         da.Fill(ds)
+        cn.Close()
 
         xListaBase.DataSource = ds.Tables(0).DefaultView
         xListaBase.Refresh()
