@@ -29,7 +29,7 @@ Public Class FrmTicketsSoporte
 
     Sub CargaGrid()
         Dim xTabla As String = "", xScript As String
-        Dim oCnx As SqlConnection
+        Dim oCnx As SqlConnection = Nothing
         Dim oCmd As SqlCommand
         Dim oAdaptador As SqlDataAdapter
         Dim oDataSet As DataSet
@@ -74,7 +74,10 @@ Public Class FrmTicketsSoporte
             xLista.DataSource = oDataSet.Tables(0).DefaultView
             xLista.Tag = xScript
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
+        Finally
+            If oCnx IsNot Nothing Then oCnx.Dispose()
         End Try
         ' Index 2 is CLINICA in the select list, so reordering the selected columns changes which
         ' one is hidden. A failed load exits before this line.
