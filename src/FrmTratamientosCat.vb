@@ -1,6 +1,8 @@
 Imports System.Data.SqlClient
 Public Class FrmTratamientosCat
 
+    Private mbGrabado As Boolean
+
     Private Sub SalirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalirToolStripMenuItem.Click
         Me.Close()
     End Sub
@@ -73,6 +75,8 @@ Public Class FrmTratamientosCat
             Me.xLista.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
         Catch ex As Exception
             MessageBox.Show("Error: " + CStr(Err.Number) + " " + Err.Description)
+        Finally
+            If lcnConexion IsNot Nothing Then lcnConexion.Close()
         End Try
     End Sub
 
@@ -102,21 +106,22 @@ Public Class FrmTratamientosCat
     End Sub
 
     Private Sub xPrecioEfe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xPrecioEfe.KeyPress
-        ' Any key that is not a digit is swallowed by replacing it with Chr(0).
-        If Not IsNumeric(e.KeyChar) Then
+        ' Any key that is not a digit, the decimal separator or Backspace is swallowed by
+        ' replacing it with Chr(0).
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar.ToString() <> Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then
             e.KeyChar = Chr(0)
         End If
     End Sub
 
     Private Sub xPrecioSinD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xPrecioSinD.KeyPress
-        If Not IsNumeric(e.KeyChar) Then
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar.ToString() <> Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then
             e.KeyChar = Chr(0)
         End If
 
     End Sub
 
     Private Sub xImporteEsp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xImporteEsp.KeyPress
-        If Not IsNumeric(e.KeyChar) Then
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar.ToString() <> Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then
             e.KeyChar = Chr(0)
         End If
 
@@ -187,8 +192,11 @@ Public Class FrmTratamientosCat
         ' The action is taken from the button caption ("AGREGAR" or "ACTUALIZAR"), so these
         ' captions must match the literals checked in GrabaRegistro.
         GrabaRegistro(xGuardar.Text, xTrata_Studios.Text)
-        ' The form is cleared and the panels are reset even when the save fails, since
-        ' GrabaRegistro reports its own errors and does not return a result.
+        ' The form is cleared and the panels are reset only when the save succeeded;
+        ' GrabaRegistro reports its own errors and sets mbGrabado.
+        If Not mbGrabado Then
+            Exit Sub
+        End If
         xTipoClave.Text = ""
         xClave.Text = ""
         xDescripcion.Text = ""
@@ -209,15 +217,15 @@ Public Class FrmTratamientosCat
         Dim lcnConexion As SqlConnection
         Dim lcmComando As SqlCommand
 
+        mbGrabado = False
         lsSql = ""
         If psAccion = "AGREGAR" Then
             If psTabla = "TRATAMIENTOS" Then
                 lsSql = "INSERT INTO fmsTratamientosCatalogo (tipoTxClave, TxClave, TxNombre, TxPrecioEfe, TxPrecioNor, TxImporteEspec) "
                 lsSql = lsSql & " Values(@Tipo, @Clave, @Descripcion, @PrecioEfe, @PrecioNor, @ImporteEsp)"
             ElseIf psTabla = "ESTUDIOS" Then
-                lsSql = "INSERT INTO fmsEstudiosCatalogo (tipoxClave, StudClave, StudNombre, StudPrecioEfe, StudPrecioNor, StudImporteEspec) "
+                lsSql = "INSERT INTO fmsEstudiosCatalogo (tipoTxClave, StudClave, StudNombre, StudPrecioEfe, StudPrecioNor, StudImporteEspec) "
                 lsSql = lsSql & " Values(@Tipo, @Clave, @Descripcion, @PrecioEfe, @PrecioNor, @ImporteEsp)"
-                Exit Sub
             End If
         ElseIf psAccion = "ACTUALIZAR" Then
             If psTabla = "TRATAMIENTOS" Then
@@ -244,6 +252,7 @@ Public Class FrmTratamientosCat
             lcmComando.Parameters.AddWithValue("@ImporteEsp", CDec(xImporteEsp.Text))
             lcnConexion.Open()
             lcmComando.ExecuteNonQuery()
+            mbGrabado = True
         Catch ex As Exception
             MsgBox("Error " + Err.Description)
         End Try
