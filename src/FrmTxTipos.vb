@@ -65,6 +65,8 @@ Public Class FrmTxTipos
             xLista.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
         Catch ex As Exception
             MessageBox.Show("Error: " & Err.Number & " " & Err.Description)
+        Finally
+            If gloConexion IsNot Nothing Then gloConexion.Close()
         End Try
     End Sub
     Private Sub ModificarTipoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ModificarToolStripMenuItem.Click
@@ -164,9 +166,9 @@ Public Class FrmTxTipos
     End Sub
 
     Private Sub xPorcentaje_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xPorcentaje.KeyPress
-        ' Non-numeric keys become Chr(0) and are dropped. Together with MaxLength 3, this allows
-        ' up to three digits, e.g. 100.
-        If Not IsNumeric(e.KeyChar) Then
+        ' Non-numeric keys other than Backspace become Chr(0) and are dropped. Together with
+        ' MaxLength 3, this allows up to three digits, e.g. 100.
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.KeyChar = ChrW(0)
         End If
     End Sub
