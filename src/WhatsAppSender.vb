@@ -1,12 +1,13 @@
 Imports System.Net.Http
 Imports System.Text
+Imports System.Text.RegularExpressions
 
 Public Class WhatsAppSender
 
 
     ''' <summary>
-    ''' One client serves every post from this sender, so the header set in New applies to all
-    ''' calls.
+    ''' One client serves every post from this sender. The header set in New is the default, and
+    ''' a key sent with a single request takes its place for that request.
     ''' </summary>
     Private ReadOnly client As HttpClient
 
@@ -26,6 +27,7 @@ Public Class WhatsAppSender
         ' quote would end the JSON string early.
         lsMensaje = Replace(lsMensaje, "\", "\\")
         lsMensaje = Replace(lsMensaje, """", "\""")
+        lsMensaje = Regex.Replace(lsMensaje, "[\x00-\x1F]", Function(m) "\u" & AscW(m.Value).ToString("x4"))
         ' The sent text always begins with one space, from the literal before {lsMensaje}.
         Dim json = $"
         {{
@@ -40,9 +42,14 @@ Public Class WhatsAppSender
 
         Dim content = New StringContent(json, Encoding.UTF8, "application/json")
         Try
-            Dim response As HttpResponseMessage = Await client.PostAsync(lsUrl, content)
+            Dim request As New HttpRequestMessage(HttpMethod.Post, lsUrl)
+            request.Content = content
+            request.Headers.Add("apikey", psApiKey)
+            Dim response As HttpResponseMessage = Await client.SendAsync(request)
             Dim responseString As String = Await response.Content.ReadAsStringAsync()
+            response.EnsureSuccessStatusCode()
         Catch ex As Exception
+            MessageBox.Show("Error al enviar mensaje: " & ex.Message)
         End Try
 
     End Function
