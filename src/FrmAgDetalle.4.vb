@@ -333,7 +333,11 @@ Partial Public Class FrmAgDetalle
             Conection.Open()
             xComand.ExecuteNonQuery()
         Catch ex As Exception
-
+            ' The table below would still hold an earlier query's rows, so it is not shown.
+            MsgBox("Error! " & Err.Description)
+            Exit Sub
+        Finally
+            Conection.Close()
         End Try
 
 
@@ -351,6 +355,7 @@ Partial Public Class FrmAgDetalle
 
         DSet = New DataSet
         DAdapter.Fill(DSet)
+        Conection1.Close()
         ' The grid is bound to the table's default view, so it shows every row returned.
         xDisponiblesLista.DataSource = DSet.Tables(0).DefaultView
         xDisponiblesLista.Refresh()
