@@ -82,7 +82,7 @@ Public Class FrmAgendaEspejo
         Dim conn = New SqlConnection(sCon)
         Dim lscommand As String
         ' The procedure runs before the SELECT so that the read sees the rows it prepared. If it
-        ' fails, the error is shown and the read still runs.
+        ' fails, the error is shown and the grid is not reloaded.
         lscommand = "EXEC ArmaDiaEspejo @fecha, @sucursal"
         Dim comm = New SqlCommand(lscommand, conn)
         comm.Parameters.AddWithValue("@fecha", xFechaConsulta.Tag)
@@ -95,6 +95,8 @@ Public Class FrmAgendaEspejo
             conn.Close()
         Catch ex As Exception
             MsgBox("Error! " & Err.Description)
+            conn.Close()
+            Exit Sub
         End Try
 
         Dim lsSQL As String
@@ -113,6 +115,7 @@ Public Class FrmAgendaEspejo
         Dim da As SqlDataAdapter = New SqlDataAdapter(comm2)
         Dim ds As DataSet = New DataSet()
         da.Fill(ds)
+        conn2.Close()
 
         xLista.DataSource = ds.Tables(0).DefaultView
         ' With no periods there is nothing to style or reselect.
@@ -594,7 +597,8 @@ Public Class FrmAgendaEspejo
     End Sub
     ''' <summary>
     ''' Reads the FsAgendaMirror row for date, branch, period and cubicle into the hidden Datos_Cita
-    ''' boxes. Only the first row is read, and errors are ignored.
+    ''' boxes. Only the first row is read. When none can be read, the patient name and appointment
+    ''' id boxes are left empty.
     ''' </summary>
     Private Sub SacaDatos(ByVal psFecha As String, ByVal psSuc As String, ByVal piCubiculo As Integer, ByVal piPeriodo As Integer)
         Dim conn As SqlConnection = New SqlConnection(gsConexion)
@@ -620,6 +624,8 @@ Public Class FrmAgendaEspejo
         Dim dataReader As SqlDataReader
 
         Try
+            dato_idcita.Text = ""
+            dato_ClienteNombre.Text = ""
             conn.Open()
 
             dataReader = comm.ExecuteReader()
@@ -652,6 +658,9 @@ Public Class FrmAgendaEspejo
             dataReader = Nothing
 
         Catch ex As Exception
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
+            conn.Close()
         End Try
 
     End Sub
