@@ -78,6 +78,7 @@ Public Class FrmConcentradoCRUD
         Catch ex As Exception
             MsgBox("ERROR " & Err.Description)
         End Try
+        miConexion.Close()
 
     End Sub
 
@@ -143,6 +144,7 @@ Public Class FrmConcentradoCRUD
         Catch ex As Exception
             MsgBox("ERROR " & Err.Description)
         End Try
+        miConexion.Close()
 
         FrmConcentradoEsp.xFiltrar.PerformClick()
         Me.Close()
@@ -244,8 +246,7 @@ Public Class FrmConcentradoCRUD
             MyReader = Nothing
         Catch ex As Exception
             miConexion.Close()
-            ' Any failure here is reported as having no specialists.
-            MsgBox("No hay ESPECIALISTAS asignados a esa especialidad")
+            MsgBox("ERROR " & ex.Message)
         End Try
         ' Clears the specialist so a doctor from the previous specialty can't carry over.
         xEspecialista.Items.Add("")
