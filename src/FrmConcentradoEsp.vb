@@ -382,17 +382,15 @@ Public Class FrmConcentradoEsp
             If lcTextoBuscado = "CIRUGIA" Then
                 lcTextoBuscado = "CX"
             End If
-            y = especialidadList.IndexOf(lcTextoBuscado)
+            y = Array.IndexOf(especialidadList.Split(New String() {", "}, StringSplitOptions.None), lcTextoBuscado)
             If y < 0 Then
                 lcListaResultados = "ESPECIALIDAD INCORRECTA"
             End If
 
             lcTextoBuscado = xLista.Rows(x).Cells("CLINICA").Value
             lcTextoBuscado = lcTextoBuscado.ToUpper
-            ' InStr is 1-based and returns 0 when the text is not found, so this test uses less
-            ' than 1 where the IndexOf checks above use less than 0.
-            y = InStr("XOCHIMILCO,LINDAVISTA,CENTRO,MIXCOAC,IZTAPALAPA", lcTextoBuscado)
-            If y < 1 Then
+            y = Array.IndexOf(Split("XOCHIMILCO,LINDAVISTA,CENTRO,MIXCOAC,IZTAPALAPA", ","), lcTextoBuscado)
+            If y < 0 Then
                 lcListaResultados = "CLINICA INEXISTENTE"
             End If
 
@@ -609,6 +607,7 @@ Public Class FrmConcentradoEsp
         Catch ex As Exception
             MsgBox("ERROR " & Err.Description)
         End Try
+        sqlCnx.Close()
         ' This reruns the filter so the deleted row disappears from the grid.
         xFiltrar.PerformClick()
 
