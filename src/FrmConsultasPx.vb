@@ -9,12 +9,12 @@ Public Class FrmConsultasPx
     End Sub
 
     ''' <summary>
-    ''' Loads appointments matching the phone and name boxes into the grid, newest first. Any
-    ''' failure is swallowed and the grid keeps what it showed before.
+    ''' Loads appointments matching the phone and name boxes into the grid, newest first. A failure
+    ''' is shown and the grid keeps what it showed before.
     ''' </summary>
     Sub CargaGrid()
         Dim sqlComando As String, sql As String
-        Dim cnnx As SqlClient.SqlConnection
+        Dim cnnx As SqlClient.SqlConnection = Nothing
         Dim crdx As SqlClient.SqlDataAdapter
         Dim Comando As SqlClient.SqlCommand
         Dim dtsx As DataSet
@@ -60,6 +60,9 @@ Public Class FrmConsultasPx
             xLista.Columns(15).Visible = False
             xLista.Columns(16).Visible = False
         Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            If cnnx IsNot Nothing Then cnnx.Dispose()
         End Try
 
     End Sub
