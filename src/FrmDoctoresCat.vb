@@ -21,6 +21,7 @@ Public Class FrmDoctoresCat
         Dim fDataSet As New DataSet
 
         fAdapter.Fill(fDataSet)
+        sConn.Close()
         xLista.DataSource = fDataSet.Tables(0).DefaultView
         ' AllowUserToAddRows is off, so the count has no blank new-row; for example, 12 rows
         ' returned show "12 Registros".
@@ -138,9 +139,9 @@ Public Class FrmDoctoresCat
             MsgBox("Los datos se guardaron con éxito")
         Catch ex As Exception
             MsgBox("ERROR " & ex.Message)
+            Exit Sub
         End Try
-        ' This runs after both success and a caught error, so the form always closes once a save
-        ' is attempted.
+        ' This runs only after a successful save; on an error the typed data stays for a retry.
         Limpiar()
         Me.Close()
     End Sub
