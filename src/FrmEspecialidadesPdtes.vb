@@ -97,6 +97,7 @@ Public Class FrmEspecialidadesPdtes
         SDA = New SqlClient.SqlDataAdapter(xCmd)
         dbDataSet = New DataSet()
         SDA.Fill(dbDataSet)
+        xConn.Close()
         xLista.DataSource = dbDataSet.Tables(0).DefaultView
 
         ' Users cannot add rows, so the row count equals the number of records returned.
@@ -554,6 +555,8 @@ Public Class FrmEspecialidadesPdtes
 
     Private Sub CopiarTelefonoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopiarTelefonoToolStripMenuItem.Click
         If xLista.Rows.Count = 0 Then Exit Sub
+        ' Clipboard.SetText rejects an empty string, so a row without a phone copies nothing.
+        If xLista.CurrentRow.Cells("Telefono").Value = "" Then Exit Sub
         Clipboard.Clear()
         ' The number goes to the clipboard as text, replacing whatever was there.
         Clipboard.SetText(xLista.CurrentRow.Cells("Telefono").Value)
