@@ -81,6 +81,7 @@ Public Class FrmNoConfirmados
         Dim da As New SqlDataAdapter(cmd)
         Dim ds As New DataSet()
         da.Fill(ds)
+        conx.Close()
 
         xLista.DataSource = ds.Tables(0).DefaultView
         xNumRens.Text = xLista.Rows.Count & " Renglones"

@@ -71,6 +71,7 @@ Public Class FrmOGPdtes
         dAD.SelectCommand = comm
         dst = New DataSet()
         dAD.Fill(dst)
+        conn.Close()
         xLista.DataSource = (dst.Tables(0).DefaultView)
         ' Rows.Count equals the data rows only because AllowUserToAddRows is False.
         xBarraMsg.Text = CStr(xLista.Rows.Count) + " Registros"
