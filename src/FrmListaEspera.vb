@@ -14,7 +14,7 @@ Public Class FrmListaEspera
 
     End Sub
     ''' <summary>
-    ''' On any error the grid keeps whatever it showed before and no message appears.
+    ''' On any error the grid keeps whatever it showed before and the error is shown.
     ''' </summary>
     Public Sub CargaGrid()
         Dim sSql As String
@@ -40,7 +40,7 @@ Public Class FrmListaEspera
                 xLista.Columns(1).Visible = False
             End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -94,7 +94,8 @@ Public Class FrmListaEspera
                 xSeleccionaCliente.Columns(4).Visible = False
             End Using
         Catch ex As Exception
-            ' On failure the results panel stays hidden.
+            ' On failure the error is shown and the results panel stays hidden.
+            MsgBox(ex.Message)
             Exit Sub
         End Try
         pClienteSel.Visible = True
@@ -231,8 +232,9 @@ Public Class FrmListaEspera
 
         Catch ex As Exception
             MsgBox("ERROR " & ex.Message)
+            Exit Sub
         End Try
-        ' The panel closes and fields clear whether or not the insert succeeded; the list grid is
+        ' The panel closes and fields clear only after the insert succeeded; the list grid is
         ' reloaded only by Refrescar.
         PanelAgregar.Visible = False
         Call Limpiar()
