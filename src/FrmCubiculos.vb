@@ -199,9 +199,10 @@ Public Class FrmCubiculos
         Catch ex As Exception
             conn.Close()
             MsgBox("ERROR " + ex.Message)
+            Exit Sub
         End Try
-        ' This runs whether or not the save succeeded. The panel stays open and the grid is
-        ' reloaded from the database.
+        ' This runs only after a successful save. The panel stays open and the grid is reloaded
+        ' from the database.
         Limpiar()
         LlenaGrid()
     End Sub
@@ -252,6 +253,7 @@ Public Class FrmCubiculos
         Catch ex As Exception
             conn.Close()
             MsgBox("ERROR " + ex.Message)
+            Exit Sub
         End Try
         Limpiar()
         LlenaGrid()

@@ -63,12 +63,14 @@ Public Class FrmDentistas
             MsgBox("Se guardó correctamente")
         Catch ex As Exception
             MsgBox("ERROR " & Err.Description)
+            cn.Close()
+            Exit Sub
         End Try
 
         cn.Close()
         cmd = Nothing
 
-        ' Closes whether or not the save succeeded.
+        ' Closes only after a successful save; on an error the typed name stays for a retry.
         Me.Close()
     End Sub
 
