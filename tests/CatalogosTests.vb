@@ -65,6 +65,14 @@ Public Class CatalogosTests
         xTratamientos.xDescripcion.Text = "RESINA COMPUESTA"
         xTratamientos.xGuardar.PerformClick()
         Assert.Equal("RESINA COMPUESTA", Escalar("SELECT TxNombre FROM fmsTratamientosCatalogo WHERE TxClave='RES01'"))
+
+        xTratamientos.xTrata_Studios.Text = "ESTUDIOS"
+        xTratamientos.NuevoToolStripMenuItem.PerformClick()
+        xTratamientos.xTipoClave.Text = "RX"
+        xTratamientos.xClave.Text = "RX01"
+        xTratamientos.xDescripcion.Text = "RADIOGRAFIA PANORAMICA"
+        xTratamientos.xGuardar.PerformClick()
+        Assert.Equal("RX", Escalar("SELECT tipoTxClave FROM fmsEstudiosCatalogo WHERE StudClave='RX01'"))
     End Sub
 
     <Fact>
@@ -87,8 +95,11 @@ Public Class CatalogosTests
         Assert.Equal("MODIFICAR", xCubiculos.lblAccion.Text)
         Assert.Equal("3-CENTRO", xCubiculos.xSelClinicas.Text)
         xCubiculos.xSelDescanso.Text = "MARTES"
+        ' Saved without a dentist once the user confirms it.
+        xCubiculos.xSelOG.SelectedIndex = -1
         xCubiculos.xGuardar.PerformClick()
         Assert.Equal("MARTES", Escalar("SELECT diaDescanso FROM RALVIDORClinicasCubs WHERE nombre_clinica='CENTRO' AND cubiculo=2 AND turno='MATUTINO'"))
+        Assert.Equal("", Escalar("SELECT nombre_og FROM RALVIDORClinicasCubs WHERE nombre_clinica='CENTRO' AND cubiculo=2 AND turno='MATUTINO'"))
         Assert.Equal(1L, Escalar("SELECT COUNT(*) FROM RALVIDORClinicasCubs"))
     End Sub
 End Class

@@ -34,6 +34,12 @@ Public Class EspecialistasTests
         xPorClinica.xMesSel.Text = "DICIEMBRE"
         xPorClinica.xMostrar.PerformClick()
         Assert.Contains("31", Dias(xPorClinica.xCalendarioSemanal))
+        ' Each week has a block of three rows. February 2026 begins on a Sunday, which closes the
+        ' first week; Monday the 2nd opens the second block.
+        xPorClinica.xMesSel.Text = "FEBRERO"
+        xPorClinica.xMostrar.PerformClick()
+        Assert.Equal(2, xPorClinica.xCalendarioSemanal.Rows(3).Cells(1).Value)
+        Assert.Equal(28, xPorClinica.xCalendarioSemanal.Rows(12).Cells(11).Value)
     End Sub
 
     <Fact>

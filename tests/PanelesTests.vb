@@ -153,6 +153,18 @@ Public Class PanelesTests
         Assert.Equal("GIL", Escalar("SELECT pac_paterno FROM fmsListaEspera WHERE telefono='5500001600' AND sucursal='IZTAPALAPA'"))
 
         Selecciona(xAgenda, 2, 1)
+        ' After a search that finds no dentist, the save overwrites no one.
+        Avisos.AlAbrir("FrmDentistas", Sub(f)
+                                           Dim xDentistas As FrmDentistas = f
+                                           xDentistas.xBuscar.PerformClick()
+                                           xDentistas.xSucursal.Text = "IZTA"
+                                           xDentistas.xBuscar.PerformClick()
+                                           xDentistas.xDentista.Text = "DRA SOL"
+                                           xDentistas.xGuardar.PerformClick()
+                                           xDentistas.xCerrar.PerformClick()
+                                       End Sub)
+        xAgenda.xDentistas.PerformClick()
+        Assert.Equal(0L, Escalar("SELECT COUNT(*) FROM fmsdoctores WHERE doc_nombre='DRA SOL'"))
         Avisos.AlAbrir("FrmDentistas", Sub(f)
                                            Dim xDentistas As FrmDentistas = f
                                            xDentistas.xBuscar.PerformClick()

@@ -50,12 +50,19 @@ Public Class WhatsAppTests
         xAgenda.MSG_CITAAGENDADA.PerformClick()
         Dim xEnvio As FrmSendMsg = Proyecto.Forms.FrmSendMsg
         Assert.Equal("HOLA PACIENTE 5500001903, TU CITA DE CX QUEDÓ AGENDADA PARA EL " & Format(Today.AddDays(16), "yyyy-MM-dd") & " A LAS 07:30-07:45 EN LA SUCURSAL XOCHIMILCO.", xEnvio.xMensaje.Text)
+        ' A line feed of its own, as pasted text can bring, still gives a message the API takes.
+        xEnvio.xMensaje.Text &= vbLf & "TRAE TU IDENTIFICACIÓN"
         xEnvio.xEnviarWA.PerformClick()
         Assert.Contains("QUEDÓ AGENDADA", Mensajes("5215500001903").Single)
         xAgenda.MSG_REAGENDACITA.PerformClick()
         Proyecto.Forms.FrmSendMsg.xEnviarWA.PerformClick()
         Assert.Equal(2, Mensajes("5215500001903").Count)
         Assert.Contains("SE REAGENDÓ", Mensajes("5215500001903")(1))
+        ' With nothing to copy, the copy buttons do nothing.
+        xEnvio.Limpiar()
+        xEnvio.xCopiarTel.PerformClick()
+        xEnvio.xCopiarMsg.PerformClick()
+        Assert.False(xEnvio.xTelCopiado.Visible Or xEnvio.xMsgCopiado.Visible)
     End Sub
 
     <Fact>
@@ -95,6 +102,11 @@ Public Class WhatsAppTests
             Escalar("UPDATE fmsSucursales SET apikey='' WHERE nombre='NOTIFICACIONES'")
             AgendaConCita("5500001904", "FACEBOOK", 4).ENVIARCONFIRMACIÓNWAToolStripMenuItem.PerformClick()
             Assert.Empty(Mensajes("5215500001904", 2))
+            ' A message the API refuses is reported to the user.
+            Escalar("UPDATE fmsSucursales SET apikey='otra-clave' WHERE nombre='NOTIFICACIONES'")
+            AgendaConCita("5500001905", "FACEBOOK", 5).ENVIARCONFIRMACIÓNWAToolStripMenuItem.PerformClick()
+            Assert.Empty(Mensajes("5215500001905", 2))
+            Assert.Contains("Error al enviar mensaje", Avisos.Todos)
         Finally
             Escalar("UPDATE fmsSucursales SET apikey=@p0 WHERE nombre='NOTIFICACIONES'", lsClave)
         End Try
