@@ -176,13 +176,13 @@ Public Class FrmBuscaCte
         ' Chr(48) case below.
         If Val(e.KeyChar) > 0 Then Exit Sub
         Select Case e.KeyChar
-            Case Chr(13)
+            Case ControlChars.Cr
                 CargaGrid()
-            Case Chr(8)
+            Case ControlChars.Back
             Case Chr(48)
             Case Else
                 ' Setting Chr(0) drops any other key. Enter and Backspace still reach the box.
-                e.KeyChar = Chr(0)
+                e.KeyChar = ControlChars.NullChar
         End Select
     End Sub
 

@@ -51,7 +51,7 @@ Public Class FrmEditarNotas
 
     Private Sub xNotas_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xNotas.KeyPress
         ' Enter adds no line break; it moves focus to Save, which also triggers the trim.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.KeyChar = ""
             xGuardar.Select()
         End If

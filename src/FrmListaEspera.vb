@@ -112,7 +112,7 @@ Public Class FrmListaEspera
         If (sTecla = "0") Then
             Exit Sub
         End If
-        If (sTecla = Chr(8)) Then
+        If (sTecla = ControlChars.Back) Then
             Exit Sub
         End If
         e.KeyChar = UCase(e.KeyChar)
@@ -122,7 +122,7 @@ Public Class FrmListaEspera
         ' Any key whose Val is 0 (letters, symbols) is swallowed, so only digits and backspace
         ' reach the box.
         If Val(e.KeyChar) = 0 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
 
 

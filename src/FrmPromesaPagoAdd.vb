@@ -7,7 +7,7 @@ Public Class FrmPromesaPagoAdd
         ' Only digit keys, backspace and the decimal point get through. The minus sign is
         ' discarded.
         If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> "."c AndAlso e.KeyChar <> ControlChars.Back Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         Else
 
         End If

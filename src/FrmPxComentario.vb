@@ -17,8 +17,8 @@ Public Class FrmPxComentario
     Private Sub xComentario_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xComentario.KeyPress
         ' Enter is swallowed so it adds no line break to the multiline box, and focus moves to
         ' Guardar instead.
-        If e.KeyChar = Chr(13) Then
-            e.KeyChar = Chr(0)
+        If e.KeyChar = ControlChars.Cr Then
+            e.KeyChar = ControlChars.NullChar
             xGuardar.Select()
         End If
 

@@ -102,7 +102,7 @@ Public Class FrmPxHistorico
         Select Case e.KeyChar
             ' Enter searches through the same checks as the button, but an empty box is ignored
             ' without a message.
-            Case Chr(13)
+            Case ControlChars.Cr
 
                 If xTelefono.Text = "" Then
                     Exit Sub
@@ -112,7 +112,7 @@ Public Class FrmPxHistorico
                 Exit Sub
 
 
-            Case Chr(8)
+            Case ControlChars.Back
                 Exit Sub
 
         End Select

@@ -109,20 +109,20 @@ Public Class FrmTratamientosCat
         ' Any key that is not a digit, the decimal separator or Backspace is swallowed by
         ' replacing it with Chr(0).
         If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar.ToString() <> Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 
     Private Sub xPrecioSinD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xPrecioSinD.KeyPress
         If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar.ToString() <> Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
 
     End Sub
 
     Private Sub xImporteEsp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles xImporteEsp.KeyPress
         If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar.ToString() <> Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
         End If
 
     End Sub

@@ -169,7 +169,7 @@ Public Class FrmTxTipos
         ' Non-numeric keys other than Backspace become Chr(0) and are dropped. Together with
         ' MaxLength 3, this allows up to three digits, e.g. 100.
         If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 

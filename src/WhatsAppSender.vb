@@ -21,7 +21,7 @@ Public Class WhatsAppSender
         Dim lsUrl As String = "https://" & psUrlServer & "/message/sendtext/" & psInstancia
         Dim lsMensaje As String
         lsMensaje = psMensaje
-        lsMensaje = Replace(lsMensaje, Chr(13) + Chr(10), "")
+        lsMensaje = Replace(lsMensaje, ControlChars.CrLf, "")
         ' Backslashes must be doubled before quotes are escaped. In the other order, the backslash
         ' added in front of each quote would be doubled too, so a"b would become a\\"b and the
         ' quote would end the JSON string early.
@@ -60,7 +60,7 @@ Public Class WhatsAppSender
         Dim lsUrl = "https://notificaciones-api.example/message/sendtext/NOTIFICACIONES"
         Dim lsMensaje As String
         lsMensaje = FrmSendMsg.xMensaje.Text
-        lsMensaje = Replace(lsMensaje, Chr(13) + Chr(10), "")
+        lsMensaje = Replace(lsMensaje, ControlChars.CrLf, "")
         lsMensaje = Replace(lsMensaje, "\", "\\")
         lsMensaje = Replace(lsMensaje, """", "\""")
 
