@@ -118,7 +118,7 @@ Partial Public Class FrmAgDetalle
             doctor_dataReader = doctor_Comando.ExecuteReader()
             Do While doctor_dataReader.Read
                 liI = CType(doctor_dataReader.Item("doc_cubiculo"), Integer)
-                xLista.Columns(liI + 3).HeaderText = "Cubículo " & CType(liI, String) & " - " & doctor_dataReader.Item("doc_nombre") & " " & doctor_dataReader.Item("doc_apellidos")
+                xLista.Columns(liI + 3).HeaderText = "Cubículo " & liI & " - " & doctor_dataReader.Item("doc_nombre") & " " & doctor_dataReader.Item("doc_apellidos")
             Loop
             doctor_dataReader.Close()
         Catch ex As Exception

@@ -160,7 +160,7 @@ Public Class FrmAgendaEspejo
                 ' that the Catch below reports as "no doctors", and it leaves the remaining
                 ' headers unchanged.
                 liI = CType(doctor_dataReader.Item("doc_cubiculo"), Integer)
-                xLista.Columns(liI + 3).HeaderText = "Cubículo " & CType(liI, String) & " - " & doctor_dataReader.Item("doc_nombre") & " " & doctor_dataReader.Item("doc_apellidos")
+                xLista.Columns(liI + 3).HeaderText = "Cubículo " & liI & " - " & doctor_dataReader.Item("doc_nombre") & " " & doctor_dataReader.Item("doc_apellidos")
             Loop
             doctor_dataReader.Close()
             doctor_Conexion.Close()

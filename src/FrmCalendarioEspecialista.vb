@@ -64,7 +64,7 @@ Public Class FrmCalendarioEspecialista
 
         Dim AÑO As Integer = CType(xAñoSel.Text, Integer)
         ' SelectedIndex starts at 0 and the months are listed from January, so this gives 1 to 12.
-        Dim MES As Integer = CType(xMesSel.SelectedIndex + 1, Integer)
+        Dim MES As Integer = xMesSel.SelectedIndex + 1
 
         Dim startDate As New DateTime(AÑO, MES, 1)
 

@@ -181,13 +181,13 @@ Public Class FrmTratamientosCat
         ' Empty amounts become 0 because GrabaRegistro passes them through CDec, which throws on
         ' an empty string.
         If xPrecioEfe.Text = "" Then
-            xPrecioEfe.Text = CStr(0)
+            xPrecioEfe.Text = "0"
         End If
         If xPrecioSinD.Text = "" Then
-            xPrecioSinD.Text = CStr(0)
+            xPrecioSinD.Text = "0"
         End If
         If xImporteEsp.Text = "" Then
-            xImporteEsp.Text = CStr(0)
+            xImporteEsp.Text = "0"
         End If
         ' The action is taken from the button caption ("AGREGAR" or "ACTUALIZAR"), so these
         ' captions must match the literals checked in GrabaRegistro.
