@@ -16,8 +16,8 @@ Public Class FrmEditarNotas
         ' xID is hidden, so the caller must fill it.
         If xID.Text = "" Then MsgBox("No hay un rengñón seleccionado no se puede guardar") : Exit Sub
         If xNotas.Text = "" Then MsgBox("No puede capturar notas en blanco, ingrese el comentario e intente de nuevo") : Exit Sub
+        ' Guardar closes the form after a successful save; on failure it stays open.
         Guardar()
-        If xID.Text = "" Then Me.Close()
     End Sub
     Private Sub Guardar()
         Dim miString As String = "", ingreso As Integer, fechaticks As String = ""

@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 
 Public Class FrmPxComentario
-    Private mbErrorAlGuardar As Boolean
     Private Sub FrmPxComentario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
@@ -40,10 +39,8 @@ Public Class FrmPxComentario
             MsgBox("No puede capturar un comentario en blanco, ingrese el comentario e intente de nuevo")
             Exit Sub
         End If
-        mbErrorAlGuardar = False
+        ' Guardar closes the form after a successful save; on failure it stays open.
         Guardar()
-        If mbErrorAlGuardar Then Exit Sub
-        Close()
     End Sub
     Private Sub Guardar()
         Dim lsSql As String = ""
@@ -73,7 +70,6 @@ Public Class FrmPxComentario
 
         Catch ex As Exception
             MsgBox("Error " & Err.Description)
-            mbErrorAlGuardar = True
             cn.Close()
             Exit Sub
         End Try
