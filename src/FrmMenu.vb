@@ -22,6 +22,8 @@ Public Class FrmMenu
         ' leaves that button disabled.
         If gsRolUsuario = "GERENCIA" Or gsRolUsuario = "SISTEMAS" Then
             xMenuAsignaEspecs.Enabled = True
+        Else
+            xMenuAsignaEspecs.Enabled = False
         End If
 
         ' Login records are written only after a successful login, because a failed one never
@@ -207,6 +209,11 @@ Public Class FrmMenu
                 xCmd.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("Error " & Err.Description)
+                ' Without their copy in FmsPendientesEsp, freeing the slots below would lose the
+                ' appointments.
+                xConn.Close()
+                xconexion.Close()
+                Exit Sub
             End Try
             xConn.Close()
             xCmd = Nothing

@@ -6,6 +6,9 @@ Public Class LoginTests
     <Fact>
     Public Sub UnUsuarioSembradoEntraYFrmMenuHabilitaSusBotones()
         Dim llAntes As Long = Escalar("SELECT COUNT(*) FROM fmsmovslog WHERE ESTADO='LOGIN' AND usuario='RECEPCION1'")
+        ' A manager logs in first; the next user's role alone decides the specialist calendars.
+        Entra("SISTEMAS", "sistemas")
+        Assert.True(Proyecto.Forms.FrmMenu.xMenuAsignaEspecs.Enabled)
         Avisos.AlAbrir("FrmLogin", Sub(f)
                                           Dim xLogin As FrmLogin = f
                                           xLogin.xUsuario.Text = "RECEPCION1"
