@@ -5,8 +5,11 @@ Imports System.Data.SqlClient
 ''' and, for edits, fills the hidden xRenID box.
 ''' </summary>
 Public Class FrmConcentradoCRUD
+    ' Cleared by a save that is refused or fails, so the window stays open with what was typed.
+    Private mbGrabado As Boolean
 
     Private Sub xGrabar_Click(sender As Object, e As EventArgs) Handles xGrabar.Click
+        mbGrabado = True
 
         ' The mode comes from the exact header text. Any other text, such as the designer default
         ' "Modificando", saves nothing, but the window still refreshes the list and closes.
@@ -15,6 +18,7 @@ Public Class FrmConcentradoCRUD
         ElseIf lblEncabezado.Text = "AGREGAR" Then
             Call AgregaRegistro()
         End If
+        If Not mbGrabado Then Exit Sub
         ' Reruns the filter on the schedule list so the saved row shows up there.
         FrmConcentradoEsp.xFiltrar.PerformClick()
         Me.Close()
@@ -33,6 +37,7 @@ Public Class FrmConcentradoCRUD
         ' entry fails this check.
         If xMes.Text = "" Or xDia.Text = "" Or xAnio.Text = "" Or xEspecialidad.Text = "" Or xEspecialista.Text = "" Then
             MessageBox.Show("Datos incompletos, capture todos los datos necesarios y vuelva a intentar")
+            mbGrabado = False
             Exit Sub
         End If
         nID = xRenID.Text
@@ -77,6 +82,7 @@ Public Class FrmConcentradoCRUD
             nResultado = GrabaLog(Today, Now, gsSucursal, Format(Today, "yyyy-MM-dd"), 0, 0, "Modificar Concentrados", " ", 1, "", gsUsuario, "", "")
         Catch ex As Exception
             MsgBox("ERROR " & Err.Description)
+            mbGrabado = False
         End Try
         miConexion.Close()
 
@@ -92,6 +98,7 @@ Public Class FrmConcentradoCRUD
 
         If xMes.Text = "" Or xDia.Text = "" Or xAnio.Text = "" Or xEspecialidad.Text = "" Or xEspecialista.Text = "" Then
             MessageBox.Show("Datos incompletos, capture todos los datos necesarios y vuelva a intentar")
+            mbGrabado = False
             Exit Sub
         End If
         nID = xRenID.Text
@@ -143,8 +150,10 @@ Public Class FrmConcentradoCRUD
             nResultado = GrabaLog(Today, Now, gsSucursal, Format(Today, "yyyy-MM-dd"), 0, 0, "Modificar Concentrados", " ", 1, "", gsUsuario, "", "")
         Catch ex As Exception
             MsgBox("ERROR " & Err.Description)
+            mbGrabado = False
         End Try
         miConexion.Close()
+        If Not mbGrabado Then Exit Sub
 
         FrmConcentradoEsp.xFiltrar.PerformClick()
         Me.Close()

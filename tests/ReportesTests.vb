@@ -93,15 +93,21 @@ Public Class ReportesTests
         xConcentrado.xCopiar.PerformClick()
         Assert.Equal(1L, Escalar("SELECT COUNT(*) FROM FMSCONCENTRADO WHERE mes='FEBRERO' AND especialista='IVAN' AND dia=5"))
 
+        ' Without a day the save is refused and the window keeps what was typed.
+        Dim lbSigueAbierta As Boolean
         Avisos.AlAbrir("FrmConcentradoCRUD", Sub(f)
                                                  Dim xCrud As FrmConcentradoCRUD = f
-                                                 xCrud.xDia.Text = "9"
                                                  xCrud.xEspecialidad.Text = "PROTESIS"
                                                  xCrud.xEspecialista.Text = "SARA"
                                                  xCrud.xClinica.Text = "MIXCOAC"
                                                  xCrud.xGrabar.PerformClick()
+                                                 lbSigueAbierta = xCrud.Visible And xCrud.xEspecialista.Text = "SARA"
+                                                 xCrud.xDia.Text = "9"
+                                                 xCrud.xGrabar.PerformClick()
                                              End Sub)
         xConcentrado.xAgregar.PerformClick()
+        Assert.True(lbSigueAbierta)
+        Assert.Contains("Datos incompletos", Avisos.Todos)
         Dim liId As Integer = Escalar("SELECT id FROM FMSCONCENTRADO WHERE mes='FEBRERO' AND especialista='SARA'")
         Assert.Equal(12, Escalar("SELECT horas FROM FMSCONCENTRADO WHERE id=@p0", liId))
         xConcentrado.xMostrarMes.PerformClick()
