@@ -622,7 +622,7 @@ Public Class FrmEspecialidadesPdtes
     End Sub
     Private Sub CargaOOGG()
 
-        If xLista.CurrentRow.Cells("clinicaDeseada").Value = "" Then Exit Sub
+        If xLista.CurrentRow.Cells("Clinica").Value = "" Then Exit Sub
         Dim xConn As New SqlConnection(gsConexion)
         Dim RsDentista As SqlDataReader
         Dim sSQl As String = ""
@@ -635,7 +635,7 @@ Public Class FrmEspecialidadesPdtes
 
 
         Dim SDA As New SqlCommand(sSQl, xConn)
-        SDA.Parameters.AddWithValue("@Sucursal", xLista.CurrentRow.Cells("clinicaDeseada").Value)
+        SDA.Parameters.AddWithValue("@Sucursal", xLista.CurrentRow.Cells("Clinica").Value)
         Try
             xConn.Open()
             RsDentista = SDA.ExecuteReader
