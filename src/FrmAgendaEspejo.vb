@@ -597,8 +597,8 @@ Public Class FrmAgendaEspejo
     End Sub
     ''' <summary>
     ''' Reads the FsAgendaMirror row for date, branch, period and cubicle into the hidden Datos_Cita
-    ''' boxes. Only the first row is read. When none can be read, the patient name and appointment
-    ''' id boxes are left empty.
+    ''' boxes. Only the first row is read. When none can be read, the patient name, appointment id
+    ''' and state boxes are left empty.
     ''' </summary>
     Private Sub SacaDatos(ByVal psFecha As String, ByVal psSuc As String, ByVal piCubiculo As Integer, ByVal piPeriodo As Integer)
         Dim conn As SqlConnection = New SqlConnection(gsConexion)
@@ -626,6 +626,7 @@ Public Class FrmAgendaEspejo
         Try
             dato_idcita.Text = ""
             dato_ClienteNombre.Text = ""
+            dato_Estado.Text = ""
             conn.Open()
 
             dataReader = comm.ExecuteReader()
